@@ -99,6 +99,33 @@ Partial Module ModuleGeneral
         Dim AlarmHistorial As Hashtable
     End Structure
 
+    ' Indexes of stcmd_serialport.scmd_machine used by name. CS_NULL sends only CR LF; CS_SLEEP is the discovery
+    ' command (13); page 0 of the main window polls the clock (69) and the people counter (127). The others are
+    ' indexes that this command table leaves free.
+    Public Enum COMMAND
+        CS_NULL = 0
+        CS_SET_MITSUBISHI_DELAY = 1
+        CS_SET_MITSUBISHI_TIMERS = 2
+        CS_GET_RFI_FRAMEWORK = 3
+        CS_SLEEP = 13
+        CS_Get_REFERENCIAL_CALIBRATED = 69
+        CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES = 127
+        CS_ACK_SYSCTRL_OUTSENS = 168
+        CS_ACK_SYSCTRL_OUTACT = 169
+        CS_ACK_SYSCTRL_OUTTC = 171
+        CS_ACK_SYSCTRL_OUTPF = 172
+        CS_ACK_SYSCTRL_OUTTS = 176
+        CS_ACK_SYSCTRL_OUTTB = 177
+        CS_ACK_SYSCTRL_VERSIONSOFT = 178
+        CS_ACK_SYSCTRL_VERSIONHAR = 179
+        CS_ACK_SYSCTRL_DATE = 180
+        CS_ACK_SET_REFERENCIAL_CALIBRATION = 181
+        ACK_SYSCTRL_START_SAVING = 182
+        ACK_SYSCTRL_ATUOM_SAMPLING = 166
+        ACK_SYSCTRL_SETLEVEL = 167
+        ACK_SYSCTRL_SETLEVEL_SEQUENCE = 164
+    End Enum
+
     Public Enum StatusConection
         DISCONNECTED = 0
         CONNECTED = 1
