@@ -82,7 +82,7 @@ Partial Public Class FormShowReport
 
     End Sub
 
-    Private Sub FormReport_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormReport_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         CloseForm()
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class FormShowReport
     End Function
 
     Private Sub FormReport_Load(sender As _
-            Object, e As EventArgs)
+            Object, e As EventArgs) Handles Me.Load
 
         ' Returning here leaves the timer disabled, so nothing is replayed for a missing file.
         If Not System.IO.File.Exists(sReportFileName) Then
@@ -421,24 +421,24 @@ Partial Public Class FormShowReport
 
     End Sub
 
-    Private Sub ToolStripSplitView2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripSplitView2_Click(sender As Object, e As EventArgs) Handles ToolStripSplitView2.Click
         ' View 2 shows the lower RX board and view 1 the upper one, in both split and dual
         ' layouts.
         DisplayReportConfigurationPeopleCounter(InfoReportMachine, tyRxSide.RX_Board_Down)
 
     End Sub
 
-    Private Sub ToolStripSplitView1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripSplitView1_Click(sender As Object, e As EventArgs) Handles ToolStripSplitView1.Click
         DisplayReportConfigurationPeopleCounter(InfoReportMachine, tyRxSide.RX_Board_Up)
 
     End Sub
 
-    Private Sub ToolStripDualView2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripDualView2_Click(sender As Object, e As EventArgs) Handles ToolStripDualView2.Click
         DisplayReportConfigurationPeopleCounter(InfoReportMachine, tyRxSide.RX_Board_Down)
 
     End Sub
 
-    Private Sub ToolStripDualView1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripDualView1_Click(sender As Object, e As EventArgs) Handles ToolStripDualView1.Click
         DisplayReportConfigurationPeopleCounter(InfoReportMachine, tyRxSide.RX_Board_Up)
 
     End Sub
@@ -450,7 +450,18 @@ Partial Public Class FormShowReport
     End Sub
 
     Private Sub ToolStripMenuPrint_Click(sender As Object, e As EventArgs) Handles ToolStripMenuPrint.Click
-
+        ' Prints what the viewer shows: a picture of the window, scaled to the page, in a print preview.
+        Dim bmpReport As New Bitmap(Me.Width, Me.Height)
+        Me.DrawToBitmap(bmpReport, New Rectangle(0, 0, Me.Width, Me.Height))
+        Dim docReport As New Drawing.Printing.PrintDocument
+        AddHandler docReport.PrintPage, Sub(s As Object, ev As Drawing.Printing.PrintPageEventArgs)
+                                            Dim dScale As Double = Math.Min(ev.MarginBounds.Width / bmpReport.Width, ev.MarginBounds.Height / bmpReport.Height)
+                                            ev.Graphics.DrawImage(bmpReport, ev.MarginBounds.Left, ev.MarginBounds.Top, CInt(bmpReport.Width * dScale), CInt(bmpReport.Height * dScale))
+                                        End Sub
+        Dim dlgPreview As New PrintPreviewDialog
+        dlgPreview.Document = docReport
+        dlgPreview.ShowDialog()
+        bmpReport.Dispose()
     End Sub
 
     Private Sub pnlPeopleCounter_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles pnlPeopleCounter.Paint

@@ -74,7 +74,7 @@ Partial Module ModuleReport
 
             FormShowReportClass.TabControlAntennasRX.Visible = True
             FormShowReportClass.cmbMultThreshold.Enabled = True
-            FormShowReportClass.GroupBoxSlideBarsRx.Text = FormMainClass.TabControlAntennasRX.TabPages(0).Text
+            FormShowReportClass.GroupBoxSlideBarsRx.Text = FormShowReportClass.TabControlAntennasRX.TabPages(0).Text
 
             FormShowReportClass.lblS2.Visible = False
             FormShowReportClass.lblN2.Visible = False
