@@ -440,7 +440,7 @@ Partial Public Class FormHistorialData
 
     End Sub
 
-    Private Sub FormHistorialData_SizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormHistorialData_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.SizeChanged
 
         ' Centers the form on the primary screen working area. For example, a width of 1920 and a
         ' form of 1000 give Left = 460.

@@ -1,5 +1,25 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FormHistorialData
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
@@ -51,6 +71,7 @@ Partial Class FormHistorialData
         Dim TreeNode71 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Nodo0", New System.Windows.Forms.TreeNode() {TreeNode70})
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.ImageList2 = New System.Windows.Forms.ImageList(Me.components)
+        Me.TimerHour = New System.Windows.Forms.Timer(Me.components)
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
@@ -458,6 +479,7 @@ Partial Class FormHistorialData
         Me.TabControlHistorialData.Controls.Add(Me.TabPageChart)
         Me.TabControlHistorialData.Controls.Add(Me.TabPageSystems)
         Me.TabControlHistorialData.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TabControlHistorialData.ImageList = Me.ImageList1
         Me.TabControlHistorialData.ItemSize = New System.Drawing.Size(42, 23)
         Me.TabControlHistorialData.Location = New System.Drawing.Point(3, 3)
         Me.TabControlHistorialData.Multiline = True

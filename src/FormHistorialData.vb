@@ -33,6 +33,12 @@ Partial Public Class FormHistorialData
     Friend WithEvents lblFrom As System.Windows.Forms.Label
     Private WithEvents TimerHour As System.Windows.Forms.Timer
 
+    ' Set while the window closes: TimerHour_Tick stops polling.
+    Public bCloseForm As Boolean
+    ' Printers of the table and of the chart (bttPrintData).
+    Private DataGridToPrint As DataGridPrinter
+    Private ChartToPrint As DataGridPrinter
+
     ''' <summary>
     ''' CloseForm runs twice on Cancel, once from the click and once from FormClosing. Everything
     ''' here is a plain assignment, so it must stay safe to repeat.
@@ -59,15 +65,15 @@ Partial Public Class FormHistorialData
         Me.Close()
     End Sub
 
-    Private Sub FormHistorialData_Activated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormHistorialData_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         pickerListFrom.Focus()
     End Sub
 
-    Private Sub FormHistorialData_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub FormHistorialData_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         CloseForm()
     End Sub
 
-    Private Sub FormHistorialData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormHistorialData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Held True for the whole load so that handlers testing this flag ignore the control
         ' changes made during setup. It must be reset to False at the end, or every filter box

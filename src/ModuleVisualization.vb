@@ -272,7 +272,7 @@ Module ModuleVisualization
         Dim iDateFull As Integer
         Dim dDateFrom As Date
         Dim dDateTo As Date
-        Dim iDays As Integer
+        Dim iDays As DateInterval
         Dim sDateElements() As String
 
         Select Case ModuleGeneral.FormHistorialDataClass.cmbPeriod.SelectedIndex
