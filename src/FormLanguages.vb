@@ -6,6 +6,7 @@ Public Class FormLanguages
 
     Private Sub bttDeleteLanguage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttDeleteLanguage.Click
         DeleteLanguageFromDataGrid()
+        UpdateLabelsFromDataGridLanguages()
     End Sub
 
     Private Sub bttSaveLanguages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttSaveLanguages.Click

@@ -205,6 +205,12 @@ Module ModuleLanguages
 
             If b_exist Then
                 FormLanguagesClass.DataGridLanguages.Columns.RemoveAt(n_col)
+                ' The current language keeps its column; deleting it goes back to English.
+                If stconfig.ilanguage = n_col Then
+                    stconfig.ilanguage = 0
+                ElseIf stconfig.ilanguage > n_col Then
+                    stconfig.ilanguage -= 1
+                End If
                 FormLanguagesClass.DataGridLanguages.Refresh()
             Else
                 ' Row 222 holds the "not found" message in the current language.

@@ -1,10 +1,14 @@
-' The language file job, through ModuleLanguages as the program's start runs it.
+' The language file and the languages window's job, through ModuleLanguages as the program runs it.
 <Collection("Program")>
 Public Class LanguagesTests
 
     Public Sub New()
         ProgramFixture.Start()
     End Sub
+
+    Private Function Columns() As Integer
+        Return FormLanguagesClass.DataGridLanguages.ColumnCount
+    End Function
 
     <Fact>
     Public Sub StartCreatesMissingLanguageFileAndRepairsBrokenOne()
@@ -21,6 +25,41 @@ Public Class LanguagesTests
         UpdateLabelsFromLanguagesFile()
         Assert.True(IsLanguageFileOk())
         Assert.Equal(312, FormLanguagesClass.DataGridLanguages.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub AddSaveChooseAndDeleteLanguage()
+        File.Delete(spathLanguages)
+        UpdateLabelsFromLanguagesFile()
+        DialogAnswerer.Answer("Deutsch")
+        AddLanguage()
+        Assert.Equal(2, Columns())
+        FormLanguagesClass.DataGridLanguages.Item(1, 52).Value = "Verbinden"
+        SaveLanguagesIntoFile()
+        Assert.All(File.ReadAllLines(spathLanguages), Sub(l) Assert.Equal(2, Split(l, ", ").Length))
+        Assert.Equal("English, Deutsch", File.ReadAllLines(spathLanguages)(0))
+
+        ' Chosen in the window, the language goes on the captions and survives a reload of the file.
+        UpdateLabelsFromLanguagesFile()
+        FormLanguagesClass.cmbLanguages.SelectedItem = "Deutsch"
+        Assert.Equal("Verbinden", FormMainClass.MenuConnect.Text)
+        UpdateLabelsFromLanguagesFile()
+        Assert.Equal(1, stconfig.ilanguage)
+
+        ' A name that is not there is refused with row 222; English can't be deleted; Deutsch can.
+        DialogAnswerer.Answer("Nope", "OK")
+        DeleteLanguageFromDataGrid()
+        Assert.Contains(sLabels(222), String.Join(vbLf, DialogAnswerer.Shown))
+        DialogAnswerer.Answer("English", "OK")
+        DeleteLanguageFromDataGrid()
+        Assert.Equal(2, Columns())
+        DialogAnswerer.Answer("deutsch")
+        DeleteLanguageFromDataGrid()
+        Assert.Equal(1, Columns())
+        Assert.Equal(0, stconfig.ilanguage)
+        SaveLanguagesIntoFile()
+        Assert.All(File.ReadAllLines(spathLanguages), Sub(l) Assert.Equal(1, Split(l, ", ").Length))
+        stconfig.slanguage = "English"
     End Sub
 
 End Class
