@@ -102,3 +102,18 @@ Partial Module ModuleGeneral
     End Sub
 
 End Module
+
+''' <summary>
+''' Text column of the history grids (AddDataGridColumns). Its copies get their own header cell: Mono's
+''' DataGridViewColumn.Clone shares it, which gave every column the header text of the last one.
+''' </summary>
+Public Class HistorialTextBoxColumn
+    Inherits DataGridViewTextBoxColumn
+
+    Public Overrides Function Clone() As Object
+        Dim column As HistorialTextBoxColumn = CType(MyBase.Clone(), HistorialTextBoxColumn)
+        column.HeaderCell = CType(HeaderCell.Clone(), DataGridViewColumnHeaderCell)
+        Return column
+    End Function
+
+End Class

@@ -770,7 +770,7 @@ Module ModuleVisualization
     Private Sub AddDataGridColumns()
 
         Dim sName As String = ""
-        Dim column As New DataGridViewTextBoxColumn()
+        Dim column As New HistorialTextBoxColumn()
         column.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         column.Width = 60
         column.SortMode = DataGridViewColumnSortMode.NotSortable
