@@ -391,6 +391,9 @@ Module ModuleVisualization
                 ' DateDiff by month counts month boundaries crossed, not full months. 1 Jan to 20
                 ' Mar gives 2, which means rows for January, February and March.
                 iCount = DateDiff(iDays, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
+                ' A last step starting after To (15 Jan to 10 Mar crosses 2 boundaries, but 15 Mar is past
+                ' To) would be an empty row, so it is left out.
+                If DateAdd(iDays, iCount, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date) > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then iCount = iCount - 1
 
                 For iDate = 0 To iCount
 

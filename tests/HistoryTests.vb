@@ -1,0 +1,159 @@
+' The history window's job: the days downloaded from two systems (their replies parsed by HandlerDataReceived, as the
+' link hands them over) summed per period in the table; then its period rules, its date check and its export.
+<Collection("Program")>
+Public Class HistoryTests
+
+    Public Sub New()
+        ProgramFixture.Start()
+        stconfig.sdateformat = "dd/MM/yyyy"
+    End Sub
+
+    ' One history row: status, power-on, jammer, alarms 1-3, ins and outs 1-2, near tag (hex, as the controller sends).
+    Private Shared Function Row(ByVal iAlarms1 As Integer, ByVal iIns1 As Integer) As String
+        Return "600" & iAlarms1.ToString("X3") & "000000" & iIns1.ToString("X3") & "000000000" & "00"
+    End Function
+
+    ' The reply to command 12 for day sYYMMDD: rows for hours 8 and 9 only.
+    Private Shared Function DayReply(ByVal sYYMMDD As String, ByVal iBase As Integer) As String
+        Dim sReply As String = "!D" & sYYMMDD & vbCrLf
+        For iHour As Integer = 0 To 23
+            sReply &= iHour.ToString("00")
+            If iHour = 8 Or iHour = 9 Then sReply &= Row(iBase + iHour, 2 * iHour)
+            sReply &= vbCrLf
+        Next
+        Return sReply & "&"
+    End Function
+
+    ' Hands sText to HandlerDataReceived as the link's receive buffer of channel oKey, as the reply to command 12
+    ' sent for that day (GetHistorialData).
+    Private Shared Sub Receive(ByVal oKey As Object, ByVal sText As String)
+        stcmd_serialport.iptr_cmd_tx = 12
+        stcmd_serialport.scmd_machine(12).sdata_tx = Mid(sText, 5, 4)
+        Dim tModule As Type = GetType(FormMain).Assembly.GetType("Tuning.ModuleCommunication")
+        Dim oTable As Hashtable = CType(tModule.GetField("PhysicalLayerData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Hashtable)
+        ' Typed ValueType, not Object, so that VB does not copy the boxed structure before its field is set.
+        Dim oLayer As ValueType = CType(Activator.CreateInstance(tModule.GetNestedType("InfoPhysicalLayer", Reflection.BindingFlags.NonPublic)), ValueType)
+        oLayer.GetType().GetField("sBufferRx").SetValue(oLayer, sText)
+        oTable(oKey) = oLayer
+        HandlerDataReceived(oKey)
+    End Sub
+
+    ' Two checked systems in one corridor, each with the days 5 and 6 March 2024 received; the history window open.
+    Private Shared Sub OpenWithTwoSystems()
+        If FormHistorialDataClass IsNot Nothing Then FormHistorialDataClass.Close()
+        FormCorridorClass.TreeViewCorridors.Nodes.Clear()
+        Dim corridor As TreeNode = FormCorridorClass.TreeViewCorridors.Nodes.Add("Main entrance")
+        For Each sSerial As String In {"0145", "0146"}
+            Dim m As New MachinesOnSystem_type
+            m.sSerial = sSerial
+            m.sID = sSerial
+            m.oKey = 0
+            m.AlarmHistorial = New Hashtable
+            MachinesOnSystem(sSerial) = m
+            corridor.Nodes.Add("Gate " & sSerial & GetSerialIDBrands(sSerial, sSerial)).Checked = True
+            sMachineSelected = sSerial
+            Dim iBase As Integer = If(sSerial = "0145", 0, 100)
+            stcmd_serialport.icmd_rx_type = 2
+            Receive(0, DayReply("240305", iBase))
+            Receive(0, DayReply("240306", iBase + 10))
+        Next
+        stcmd_serialport.icmd_rx_type = 1
+        corridor.Checked = True
+
+        ShowHistorialData()
+        FormHistorialDataClass.pickerListTo.Value = New Date(2024, 3, 6)
+        FormHistorialDataClass.pickerListFrom.Value = New Date(2024, 3, 5)
+        FormHistorialDataClass.pnlVisualization.Visible = True
+        Refresh_HistorialData(True)
+    End Sub
+
+    Private Shared Function Column(ByVal iColumn As Integer) As List(Of String)
+        Column = New List(Of String)
+        For Each r As DataGridViewRow In FormHistorialDataClass.HistorialTable.Rows
+            Column.Add(CStr(r.Cells(iColumn).Value))
+        Next
+    End Function
+
+    <Fact>
+    Public Sub DaysOfTwoSystemsAreSummedPerDay()
+        OpenWithTwoSystems()
+        With FormHistorialDataClass
+            ' Days view: alarms 1 of both systems, hours 8 and 9: (8+9) + (108+109) and (18+19) + (118+119).
+            Assert.Equal(New List(Of String) From {"05/03/24", "06/03/24"}, Column(0))
+            Assert.Equal("Alarms Tx", .HistorialTable.Columns(1).HeaderText)
+            Assert.Equal(New List(Of String) From {"234", "274"}, Column(1))
+            ' Systems tab: the corridor and each system over both days.
+            Assert.Equal("508", .DataGridSystemsTotal(0, 0).Value)
+            Assert.Equal("54", .DataGridSystemsTotal(0, 1).Value)
+            Assert.Equal("454", .DataGridSystemsTotal(0, 2).Value)
+            Assert.Equal(13, .HistorialChart.Series.Count)
+            Assert.Equal(274, .HistorialChart.Series(0).Points(1).YValues(0))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub PeriodsAreHoursDaysWeeksCutAtToAndMonths()
+        OpenWithTwoSystems()
+        With FormHistorialDataClass
+            ' Hours of the chosen day: 24 rows, hours without data blank.
+            .pickerListDay.Value = New Date(2024, 3, 6)
+            .cmbPeriod.SelectedIndex = 0
+            Assert.Equal(24, .HistorialTable.Rows.Count)
+            Assert.Equal("08", .HistorialTable(0, 8).Value)
+            Assert.Equal("136", .HistorialTable(1, 8).Value)
+            Assert.Equal("138", .HistorialTable(1, 9).Value)
+            Assert.Equal("", .HistorialTable(1, 10).Value)
+
+            ' Weeks from From, the last one cut at To; months likewise.
+            .pickerListTo.Value = New Date(2024, 3, 20)
+            .pickerListFrom.Value = New Date(2024, 3, 1)
+            .cmbPeriod.SelectedIndex = 2
+            Assert.Equal(New List(Of String) From {"01/03/24-07/03/24", "08/03/24-14/03/24", "15/03/24-20/03/24"}, Column(0))
+            Assert.Equal(New List(Of String) From {"508", "", ""}, Column(1))
+
+            .pickerListTo.Value = New Date(2024, 3, 10)
+            .pickerListFrom.Value = New Date(2024, 1, 15)
+            .cmbPeriod.SelectedIndex = 3
+            Assert.Equal(New List(Of String) From {"15/01/24-14/02/24", "15/02/24-10/03/24"}, Column(0))
+            Assert.Equal(New List(Of String) From {"", "508"}, Column(1))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub GetDataWantsFromNotAfterToAndACheckedSystem()
+        OpenWithTwoSystems()
+        With FormHistorialDataClass
+            .pickerListFrom.Value = New Date(2024, 3, 7)
+            DialogAnswerer.Answer("OK")
+            Assert.False(.bHistoricalDatesOK())
+            Assert.Contains(FormLanguagesClass.DataGridLanguages(stconfig.ilanguage, 200).Value, DialogAnswerer.Shown(0))
+            .pickerListFrom.Value = New Date(2024, 3, 6)
+            Assert.True(.bHistoricalDatesOK())
+
+            For Each node As TreeNode In .TreeViewHistorialCorridors.Nodes(0).Nodes
+                node.Checked = False
+            Next
+            DialogAnswerer.Answer("OK")
+            .bttGetAlarmList.PerformClick()
+            Assert.Contains(FormLanguagesClass.DataGridLanguages(stconfig.ilanguage, 257).Value, DialogAnswerer.Shown(0))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheTableAsText()
+        OpenWithTwoSystems()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "history-export.txt")
+        SaveDataGridHistorialIntoTextFile(sFile)
+        Dim lines() As String = File.ReadAllLines(sFile)
+        Assert.Equal(FormHistorialDataClass.lblPeriodTableTitle.Text, lines(0))
+        Assert.Equal(FormHistorialDataClass.HistorialTable.ColumnCount, lines(1).Split(vbTab(0)).Length)
+        Assert.StartsWith("Day" & vbTab & "Alarms Tx" & vbTab, lines(1))
+        Assert.StartsWith("05/03/24" & vbTab & "234" & vbTab, lines(2))
+        Assert.Equal(4, lines.Length)
+        FormHistorialDataClass.Close()
+    End Sub
+
+End Class
