@@ -19,6 +19,11 @@ Partial Module ModuleGeneral
         FormMainClass = My.Forms.FormMain
         FormLanguagesClass = My.Forms.FormLanguages
         FormSettingsClass = My.Forms.FormSettings
+        ' The keyboard window lists the command table when it is created, so the table comes first.
+        InitCommandTable()
+        FormKeyboardClass = My.Forms.FormKeyboard
+        FormClaveClass = My.Forms.FormClave
+        FormCorridorClass = My.Forms.FormCorridor
     End Sub
 
 End Module

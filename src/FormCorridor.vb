@@ -1,0 +1,3 @@
+Public Class FormCorridor
+
+End Class

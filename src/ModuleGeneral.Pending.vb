@@ -1,0 +1,95 @@
+' placeholders until their work lands: routines that other work writes, with their callers' signatures.
+' Each has an empty body or a default return; delete each one when its real body lands.
+Partial Module ModuleGeneral
+
+    ' The command table (link work). Here only sized, so the keyboard window can list it.
+    Public Sub InitCommandTable()
+        ReDim stcmd_serialport.scmd_machine(182)
+        ReDim stcmd_serialport.scmd_modem(1)
+        stcmd_serialport.icmd_rx_type = 1
+    End Sub
+
+    Public Function HandlerCommandReceived(ByVal oKey As Object, ByVal sTramaReceived As String) As Boolean
+        Return False
+    End Function
+
+    Public Sub acces_machine(ByVal oKey As Object)
+    End Sub
+
+    Public Function GetCommands(ByVal iModel As Integer, ByVal iVersion As Integer) As Integer()
+        Return New Integer() {}
+    End Function
+
+    Public Sub UpdateControlsForVersion()
+    End Sub
+
+    Public Sub Reset_Controls()
+    End Sub
+
+    Public Sub Reset_Variables()
+    End Sub
+
+    Public Sub ConfigSystemTransmitterRX1A(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
+    End Sub
+
+    Public Sub ConfigSystemTransmitterRX1B(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
+    End Sub
+
+    Public Sub ConfigSystemTransmitterRX2A(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
+    End Sub
+
+    Public Sub ConfigSystemTransmitterRX2B(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
+    End Sub
+
+    Public Sub DrawSlidebars(ByVal strama As String, ByVal lblVL2 As Label, ByVal pnlV2Buttons As Panel, _
+        ByVal lblVL1 As Label, ByVal pnlV1Buttons As Panel, ByVal lblTemp As Label, ByVal pnlTempButtons As Panel, _
+        ByVal GroupBoxSlideBarsRx As GroupBox, _
+        ByVal lblS1ValueAnt1 As Label, ByVal lblN1ValueAnt1 As Label, ByVal lblS2ValueAnt1 As Label, ByVal lblN2ValueAnt1 As Label, _
+        ByVal lblS1ValueAnt2 As Label, ByVal lblN1ValueAnt2 As Label, ByVal lblS2ValueAnt2 As Label, ByVal lblN2ValueAnt2 As Label, _
+        ByVal lblS1ValueAnt3 As Label, ByVal lblN1ValueAnt3 As Label, ByVal lblS2ValueAnt3 As Label, ByVal lblN2ValueAnt3 As Label)
+    End Sub
+
+    Public Sub ClearSlideBars(ByVal lblVL2 As Label, ByVal pnlV2Buttons As Panel, _
+        ByVal lblVL1 As Label, ByVal pnlV1Buttons As Panel, ByVal lblTemp As Label, ByVal pnlTempButtons As Panel, _
+        ByVal GroupBoxSlideBarsRx As GroupBox, _
+        ByVal lblS1ValueAnt1 As Label, ByVal lblN1ValueAnt1 As Label, ByVal lblS2ValueAnt1 As Label, ByVal lblN2ValueAnt1 As Label, _
+        ByVal lblS1ValueAnt2 As Label, ByVal lblN1ValueAnt2 As Label, ByVal lblS2ValueAnt2 As Label, ByVal lblN2ValueAnt2 As Label, _
+        ByVal lblS1ValueAnt3 As Label, ByVal lblN1ValueAnt3 As Label, ByVal lblS2ValueAnt3 As Label, ByVal lblN2ValueAnt3 As Label)
+    End Sub
+
+    Public Sub DrawLinearDiscovery(ByVal DiscoveryCompletArrayList As ArrayList, ByVal minim As Integer, ByVal lblDiscoverySystem As Label)
+    End Sub
+
+    Public Sub DrawGraphicalDiscovery(ByVal DiscoveryCompletArrayList As ArrayList, ByVal minim As Integer, ByVal lblDiscoverySystem As Label, _
+        ByVal lblColorSystemTx As Label, ByVal lblColorOtherSystems As Label, ByVal lblColorNoise As Label)
+    End Sub
+
+    Public Sub DrawDigitalScope(ByVal ScopeVListByteSingle As ArrayList, ByVal InfoMachineActual As MachinesOnSystem_type, _
+        ByVal GroupBoxSlideBarsRx As GroupBox, _
+        ByVal lblS1ValueAnt1 As Label, ByVal lblN1ValueAnt1 As Label, ByVal lblS2ValueAnt1 As Label, ByVal lblN2ValueAnt1 As Label, _
+        ByVal lblS1ValueAnt2 As Label, ByVal lblN1ValueAnt2 As Label, ByVal lblS2ValueAnt2 As Label, ByVal lblN2ValueAnt2 As Label, _
+        ByVal lblS1ValueAnt3 As Label, ByVal lblN1ValueAnt3 As Label, ByVal lblS2ValueAnt3 As Label, ByVal lblN2ValueAnt3 As Label)
+    End Sub
+
+    Public Sub ClearGraficsAction(ByVal VLabel1 As Label, ByVal VLabel2 As Label, ByVal lblDiscoverySystem As Label, _
+        ByVal Line0ms As Label, ByVal Line5ms As Label, ByVal Line10ms As Label, ByVal Line15ms As Label)
+    End Sub
+
+    Public Function GetSerialIDBrands(ByVal sSerial As String, ByVal sID As String) As String
+        Return ""
+    End Function
+
+    Public Sub GetSystemSerialIDFromNode(ByVal sNodeText As String, ByRef sName As String, ByRef sSerial As String, ByRef sID As String)
+    End Sub
+
+    ' Corridors window (corridor work).
+    Public Sub ShowCorridors()
+    End Sub
+
+    ' History window (history work): the typed global and its refresh live in FormHistorialData / ModuleVisualization.
+    Public FormHistorialDataClass As Object
+
+    Public Sub Refresh_HistorialData(ByVal bUpdateAxisX As Boolean)
+    End Sub
+
+End Module
