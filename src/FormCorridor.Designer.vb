@@ -23,6 +23,10 @@ Partial Class FormCorridor
         Me.ImageListCorridors = New System.Windows.Forms.ImageList(Me.components)
         Me.TreeViewCorridors = New System.Windows.Forms.TreeView
         Me.lblAutotuningTime = New System.Windows.Forms.Label
+        Me.ContextMenuSystem = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.MenuSystemPassword = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuSystemCorridor = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextMenuSystem.SuspendLayout()
         Me.SuspendLayout()
         '
         'ImageListCorridors
@@ -36,6 +40,8 @@ Partial Class FormCorridor
         'TreeViewCorridors
         '
         Me.TreeViewCorridors.CheckBoxes = True
+        Me.TreeViewCorridors.ContextMenuStrip = Me.ContextMenuSystem
+        Me.TreeViewCorridors.ShowNodeToolTips = True
         Me.TreeViewCorridors.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TreeViewCorridors.ImageIndex = 0
         Me.TreeViewCorridors.ImageList = Me.ImageListCorridors
@@ -54,6 +60,21 @@ Partial Class FormCorridor
         Me.lblAutotuningTime.TabIndex = 1
         Me.lblAutotuningTime.Text = ""
         '
+        'ContextMenuSystem
+        '
+        Me.ContextMenuSystem.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuSystemPassword, Me.MenuSystemCorridor})
+        Me.ContextMenuSystem.Name = "ContextMenuSystem"
+        '
+        'MenuSystemPassword
+        '
+        Me.MenuSystemPassword.Name = "MenuSystemPassword"
+        Me.MenuSystemPassword.Text = "Password..."
+        '
+        'MenuSystemCorridor
+        '
+        Me.MenuSystemCorridor.Name = "MenuSystemCorridor"
+        Me.MenuSystemCorridor.Text = "Corridor and name..."
+        '
         'FormCorridor
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -63,6 +84,7 @@ Partial Class FormCorridor
         Me.Controls.Add(Me.TreeViewCorridors)
         Me.Controls.Add(Me.lblAutotuningTime)
         Me.Name = "FormCorridor"
+        Me.ContextMenuSystem.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -70,4 +92,7 @@ Partial Class FormCorridor
     Friend WithEvents ImageListCorridors As System.Windows.Forms.ImageList
     Friend WithEvents TreeViewCorridors As System.Windows.Forms.TreeView
     Friend WithEvents lblAutotuningTime As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuSystem As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MenuSystemPassword As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSystemCorridor As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -112,7 +112,7 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuCorridors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCorridors.Click
-        ShowCorridors()
+        FormCorridorClass.Show()
     End Sub
 
     Private Sub MenuHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHistory.Click

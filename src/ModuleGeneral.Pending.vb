@@ -75,16 +75,8 @@ Partial Module ModuleGeneral
         ByVal Line0ms As Label, ByVal Line5ms As Label, ByVal Line10ms As Label, ByVal Line15ms As Label)
     End Sub
 
-    Public Function GetSerialIDBrands(ByVal sSerial As String, ByVal sID As String) As String
-        Return ""
-    End Function
 
-    Public Sub GetSystemSerialIDFromNode(ByVal sNodeText As String, ByRef sName As String, ByRef sSerial As String, ByRef sID As String)
-    End Sub
 
-    ' Corridors window (corridor work).
-    Public Sub ShowCorridors()
-    End Sub
 
     ' History window (history work): the typed global and its refresh live in FormHistorialData / ModuleVisualization.
     Public FormHistorialDataClass As Object

@@ -218,6 +218,20 @@ Partial Module ModuleGeneral
         Return Mid(sText, iStart, iEnd - iStart)
     End Function
 
+    ' Text of a system node: its name, then its serial and channel ID, e.g. "Gate left (S/N:0145 - ID:0001)".
+    Public Function GetSerialIDBrands(ByVal sSerial As String, ByVal sID As String) As String
+        Return " (S/N:" & sSerial & " - ID:" & sID & ")"
+    End Function
+
+    ' Reads a system node's text back into name, serial and channel ID (the inverse of GetSerialIDBrands).
+    Public Sub GetSystemSerialIDFromNode(ByVal sNodeText As String, ByRef sName As String, ByRef sSerial As String, ByRef sID As String)
+        Dim iBrands As Integer = InStrRev(sNodeText, " (S/N:")
+        If iBrands = 0 Then iBrands = Len(sNodeText) + 1
+        sName = Left(sNodeText, iBrands - 1)
+        sSerial = GetTextBetween(Mid(sNodeText, iBrands), "S/N:", " - ID:")
+        sID = GetTextBetween(Mid(sNodeText, iBrands), " - ID:", ")")
+    End Sub
+
     Public Function GetRight(ByVal s As String, ByVal n As Integer) As String
         Return Strings.Right(s, n)
     End Function
@@ -252,8 +266,14 @@ Partial Module ModuleGeneral
         Try
             With FormLanguagesClass.DataGridLanguages
                 If .RowCount <> 312 Or stconfig.ilanguage >= .ColumnCount Then Return False
-                FormMainClass.MenuConnect.Text = CStr(.Item(stconfig.ilanguage, 52).Value)
-                FormMainClass.MenuDisconnect.Text = CStr(.Item(stconfig.ilanguage, 55).Value)
+                If bStatusConnection = 0 Then
+                    FormMainClass.MenuConnect.Text = CStr(.Item(stconfig.ilanguage, 52).Value)
+                    FormMainClass.StatusLabelComText.Text = CStr(.Item(stconfig.ilanguage, 55).Value)
+                Else
+                    FormMainClass.MenuConnect.Text = CStr(.Item(stconfig.ilanguage, 53).Value)
+                End If
+                ' SendDiscovery starts the discovery while the button shows row 112 of the current language.
+                If Not discovery_on Then FormMainClass.bttDiscovery.Text = CStr(.Item(stconfig.ilanguage, 112).Value)
             End With
             UpdateStatusLabelsFromLanguagesFile()
             Return True
