@@ -24,11 +24,10 @@ Public Class HistoryTests
         Return sReply & "&"
     End Function
 
-    ' Hands sText to HandlerDataReceived as the link's receive buffer of channel oKey, as the reply to command 12
-    ' sent for that day (GetHistorialData).
+    ' Hands sText to HandlerDataReceived as the link's receive buffer of channel oKey: the reply to command 12, with
+    ' no echo of the command in it (iptr_cmd_tx 0: nothing to strip).
     Private Shared Sub Receive(ByVal oKey As Object, ByVal sText As String)
-        stcmd_serialport.iptr_cmd_tx = 12
-        stcmd_serialport.scmd_machine(12).sdata_tx = Mid(sText, 5, 4)
+        stcmd_serialport.iptr_cmd_tx = 0
         Dim tModule As Type = GetType(FormMain).Assembly.GetType("Tuning.ModuleCommunication")
         Dim oTable As Hashtable = CType(tModule.GetField("PhysicalLayerData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Hashtable)
         ' Typed ValueType, not Object, so that VB does not copy the boxed structure before its field is set.
