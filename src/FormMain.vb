@@ -116,7 +116,7 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHistory.Click
-        ' joined by the history/report work
+        ShowHistorialData()
     End Sub
 
     Private Sub MenuSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSettings.Click

@@ -285,6 +285,7 @@ ExitFunc:
                                 iMode = enumErrorResponse.ErrorWithoutAnswer
                             Else
                                 iMode = MsgBox("Cannot receive Historial Data of system: " & sSerial, MsgBoxStyle.RetryCancel, "Error")
+                                GetHistorialDataAllSystems = (iMode = enumErrorResponse.SendAndRecieveCmdFromSystems)
                             End If
                         Else
                             iMode = enumErrorResponse.ErrorWithoutAnswer
