@@ -272,7 +272,7 @@ Module ModuleVisualization
         Dim iDateFull As Integer
         Dim dDateFrom As Date
         Dim dDateTo As Date
-        Dim iDays As Integer
+        Dim iDays As DateInterval
         Dim sDateElements() As String
 
         Select Case ModuleGeneral.FormHistorialDataClass.cmbPeriod.SelectedIndex
@@ -391,6 +391,9 @@ Module ModuleVisualization
                 ' DateDiff by month counts month boundaries crossed, not full months. 1 Jan to 20
                 ' Mar gives 2, which means rows for January, February and March.
                 iCount = DateDiff(iDays, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
+                ' A last step starting after To (15 Jan to 10 Mar crosses 2 boundaries, but 15 Mar is past
+                ' To) would be an empty row, so it is left out.
+                If DateAdd(iDays, iCount, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date) > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then iCount = iCount - 1
 
                 For iDate = 0 To iCount
 
@@ -770,7 +773,7 @@ Module ModuleVisualization
     Private Sub AddDataGridColumns()
 
         Dim sName As String = ""
-        Dim column As New DataGridViewTextBoxColumn()
+        Dim column As New HistorialTextBoxColumn()
         column.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         column.Width = 60
         column.SortMode = DataGridViewColumnSortMode.NotSortable

@@ -5,8 +5,17 @@ Public Class ReportTests
 
     Public Sub New()
         ProgramFixture.Start()
-        ' The viewer matches the file's tags through the keyboard window's command list.
-        Assert.True(FormKeyboardClass.cmbCommands.Items.Count > 182)
+        ' Until the command table is on main (link work) it is only sized: give the commands used here a text
+        ' and a reply head (81 slide bars and 48 scope have their own heads), as the table will.
+        If stcmd_serialport.scmd_machine(71).scmd_tx = "" Then
+            For i As Integer = 0 To 182
+                stcmd_serialport.scmd_machine(i).scmd_tx = "C" & Format(i, "000")
+                stcmd_serialport.scmd_machine(i).scmd_rx = "!A"
+            Next
+            stcmd_serialport.scmd_machine(48).scmd_rx = "!C"
+            stcmd_serialport.scmd_machine(81).scmd_rx = "!S"
+            FormKeyboardClass.LoadCommands()
+        End If
     End Sub
 
     ' One reply frame of command iCmd as the controller sends it: its head (+ word count), the data
@@ -111,19 +120,11 @@ Public Class ReportTests
         End Try
 
         ' A file that does not exist gives the message and loads nothing.
-        Dim sMessage As String = ""
-        Dim tmrClose As New Timer With {.Interval = 200}
-        AddHandler tmrClose.Tick, Sub()
-                                      For Each f As Form In Application.OpenForms
-                                          If f.GetType().Name = "MessageBoxForm" Then sMessage = f.GetType().Name : f.Close() : Exit For
-                                      Next
-                                  End Sub
-        tmrClose.Start()
         InfoReportMachine.iConfiguration = 99
+        DialogAnswerer.Answer("OK")
         fViewer = OpenViewer(Path.Combine(Path.GetTempPath(), "tuning-report-none.rpt"))
-        tmrClose.Stop()
         fViewer.Close()
-        Assert.Equal("MessageBoxForm", sMessage)
+        Assert.Contains("tuning-report-none.rpt doesn't exists.", DialogAnswerer.Shown(0))
         Assert.Equal(99, InfoReportMachine.iConfiguration)
     End Sub
 
