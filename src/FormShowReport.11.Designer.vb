@@ -2929,7 +2929,7 @@ Partial Class FormShowReport
         'txtProblemDescription
         '
         Me.txtProblemDescription.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtProblemDescription.Location = New System.Drawing.Point(490, 54)
+        Me.txtProblemDescription.Location = New System.Drawing.Point(490, 78)
         Me.txtProblemDescription.Name = "txtProblemDescription"
         Me.txtProblemDescription.Size = New System.Drawing.Size(460, 44)
         Me.txtProblemDescription.AutoSize = False
