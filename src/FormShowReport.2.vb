@@ -451,8 +451,15 @@ Partial Public Class FormShowReport
 
     Private Sub ToolStripMenuPrint_Click(sender As Object, e As EventArgs) Handles ToolStripMenuPrint.Click
         ' Prints what the viewer shows: a picture of the window, scaled to the page, in a print preview.
+        ' Without a printer the preview cannot lay out its pages (Mono throws InvalidPrinterException).
+        If Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+            MsgBox("No printer installed.")
+            Exit Sub
+        End If
         Dim bmpReport As New Bitmap(Me.Width, Me.Height)
-        Me.DrawToBitmap(bmpReport, New Rectangle(0, 0, Me.Width, Me.Height))
+        Using g As Graphics = Graphics.FromImage(bmpReport)
+            g.CopyFromScreen(Me.Location, New Point(0, 0), Me.Size)
+        End Using
         Dim docReport As New Drawing.Printing.PrintDocument
         AddHandler docReport.PrintPage, Sub(s As Object, ev As Drawing.Printing.PrintPageEventArgs)
                                             Dim dScale As Double = Math.Min(ev.MarginBounds.Width / bmpReport.Width, ev.MarginBounds.Height / bmpReport.Height)
