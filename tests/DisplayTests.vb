@@ -1,0 +1,120 @@
+' The live displays of an open system on the main window: discovery, slide bars, scope (ModuleGeneral.7.vb).
+<Collection("Program")>
+Public Class DisplayTests
+
+    Public Sub New()
+        ProgramFixture.Start()
+        FormMainClass.optLinear.Checked = True
+        discovery_on = False
+        scope_on = False
+    End Sub
+
+    ' A reply frame with command iCmd's reply head, then the data (the caller has checked the checksum).
+    Private Function Frame(ByVal iCmd As Integer, ByVal sNN As String, ByVal sData As String) As String
+        Dim sHead As String = stcmd_serialport.scmd_machine(iCmd).scmd_rx
+        Return sHead & Mid("!A" & sNN, Len(sHead) + 1) & sData
+    End Function
+
+    ' 128 samples: sFirst for samples 0-63, sSecond for 64-127 (two hex digits each).
+    Private Function Samples(ByVal sFirst As String, ByVal sSecond As String) As String
+        Return Replace(Space(64), " ", sFirst) & Replace(Space(64), " ", sSecond)
+    End Function
+
+    Private Function DiscoveryFrame(ByVal sFirst As String, ByVal sSecond As String) As String
+        Return Frame(13, "3F", Samples(sFirst, sSecond) & "0000")
+    End Function
+
+    ' Colour (ARGB) at sample index's column, dy pixels above (+) or below (-) the middle line.
+    Private Function PixelAt(ByVal index As Integer, ByVal dy As Integer) As Integer
+        Dim bmp As Drawing.Bitmap = FormMainClass.lblDiscoverySystem.Image
+        Return bmp.GetPixel(CInt(index * (bmp.Width - 1) / 127), CInt((bmp.Height - 1) / 2) - dy).ToArgb
+    End Function
+
+    ' Rows of sample index's column drawn in the trace colour, above (+1) or below (-1) the middle line.
+    Private Function TraceRows(ByVal index As Integer, ByVal iSide As Integer) As Integer
+        Dim bmp As Drawing.Bitmap = FormMainClass.lblDiscoverySystem.Image
+        Dim y, iRows As Integer
+        For y = 0 To bmp.Height - 1
+            If Math.Sign((bmp.Height - 1) / 2 - y) = iSide AndAlso _
+               bmp.GetPixel(CInt(index * (bmp.Width - 1) / 127), y).ToArgb = Drawing.Color.Lime.ToArgb Then iRows += 1
+        Next
+        Return iRows
+    End Function
+
+    <Fact>
+    Public Sub DiscoveryReplyTurnsDiscoveryOnAndDrawsTheFrameWithItsAxis()
+        stcmd_serialport.scmd_machine(13).scmd_rx = "!O3F"
+        stcmd_serialport.iptr_cmd_tx = 13
+        FormMainClass.lblDiscoverySystem.Image = Nothing
+        FormMainClass.lblDiscYP6.Text = ""
+
+        ' The reply to 13 goes on to answer the pending command.
+        Assert.False(DrawLiveFrame(DiscoveryFrame("28", "02")))
+        Assert.True(discovery_on)
+        Assert.Equal("54", FormMainClass.lblDiscYP6.Text)
+        Assert.Equal("-27", FormMainClass.lblDiscYN3.Text)
+        Assert.True(TraceRows(10, 1) > 0)
+        Assert.Equal(0, TraceRows(10, -1))
+
+        ' Later frames of the stream are only drawn; the reply to 87 turns discovery off.
+        stcmd_serialport.iptr_cmd_tx = 0
+        Assert.True(DrawLiveFrame(Frame(48, "3F", Samples("7F", "02") & "0000")))
+        Assert.Equal("168", FormMainClass.lblDiscYP6.Text)
+        stcmd_serialport.iptr_cmd_tx = 87
+        Assert.False(DrawLiveFrame(Frame(87, "00", "00000000")))
+        Assert.False(discovery_on)
+        Assert.True(bClearGraphics)
+    End Sub
+
+    ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6.
+    <Theory>
+    <InlineData("01", "12")>
+    <InlineData("D8", "54")>
+    <InlineData("3C", "84")>
+    Public Sub FullScaleIsRoundedUpToAMultipleOfSix(ByVal sPeak As String, ByVal sFullScale As String)
+        stcmd_serialport.iptr_cmd_tx = 13
+        DrawLiveFrame(DiscoveryFrame(sPeak, "00"))
+        Assert.Equal(sFullScale, FormMainClass.lblDiscYP6.Text)
+        Assert.Equal("-" & sFullScale, FormMainClass.lblDiscYN6.Text)
+    End Sub
+
+    ' Positive samples are the own transmitter (above the middle), negative ones other systems (below), and
+    ' samples within the first Y step are noise.
+    <Fact>
+    Public Sub SampleSignGivesSideAndColourOfTheBlocks()
+        FormMainClass.optGraphical.Checked = True
+        stcmd_serialport.iptr_cmd_tx = 13
+        DrawLiveFrame(DiscoveryFrame("28", "D8"))
+        Assert.Equal(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, 5))
+        Assert.NotEqual(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, -5))
+        Assert.Equal(FormMainClass.lblColorOtherSystems.BackColor.ToArgb, PixelAt(100, -5))
+        Assert.NotEqual(FormMainClass.lblColorOtherSystems.BackColor.ToArgb, PixelAt(100, 5))
+
+        DrawLiveFrame(DiscoveryFrame("28", "FA"))
+        Assert.Equal(FormMainClass.lblColorNoise.BackColor.ToArgb, PixelAt(100, -1))
+    End Sub
+
+    ' Slide-bar frame: VL2, VL1, temperature, then S1, N1, S2, N2 of antennas 1-3; a short frame changes nothing.
+    <Fact>
+    Public Sub SlideBarFrameSetsValuesAndLedBars()
+        Dim f As FormMain = FormMainClass
+        Dim sWords As String = "0320" & "02BC" & "0023" & "0040000800380009" & "0030001100280006" & "0020000500180004"
+
+        Assert.True(DrawLiveFrame(Frame(81, "0E", sWords & "0000")))
+        Assert.Equal("800", f.lblVL2.Text)
+        Assert.Equal("700", f.lblVL1.Text)
+        Assert.Equal("35", f.lblTemp.Text)
+        Assert.Equal("17", f.lblN1ValueAnt2.Text)
+        Assert.Equal("4", f.lblN2ValueAnt3.Text)
+        Assert.Equal(Drawing.Color.Lime, f.pnlV2Buttons.Controls("btt_V2_7").BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.pnlV2Buttons.Controls("btt_V2_8").BackColor)
+        Assert.Equal(Drawing.Color.Lime, f.pnlTempButtons.Controls("btt_Temp_5").BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.pnlTempButtons.Controls("btt_Temp_6").BackColor)
+        Assert.Equal(Drawing.Color.Red, f.GroupBoxSlideBarsRx.Controls.Find("btt_R2L1N_1", True)(0).BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.GroupBoxSlideBarsRx.Controls.Find("btt_R2L1N_2", True)(0).BackColor)
+
+        DrawLiveFrame(Frame(81, "0E", "0100"))
+        Assert.Equal("800", f.lblVL2.Text)
+    End Sub
+
+End Class
