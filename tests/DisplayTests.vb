@@ -48,8 +48,8 @@ Public Class DisplayTests
         FormMainClass.lblDiscoverySystem.Image = Nothing
         FormMainClass.lblDiscYP6.Text = ""
 
-        ' The reply to 13 goes on to answer the pending command.
-        Assert.False(DrawLiveFrame(DiscoveryFrame("28", "02")))
+        ' The reply to 13 answers the pending command.
+        Assert.True(HandlerCommandReceived(Nothing, DiscoveryFrame("28", "02")))
         Assert.True(discovery_on)
         Assert.Equal("54", FormMainClass.lblDiscYP6.Text)
         Assert.Equal("-27", FormMainClass.lblDiscYN3.Text)
@@ -57,11 +57,11 @@ Public Class DisplayTests
         Assert.Equal(0, TraceRows(10, -1))
 
         ' Later frames of the stream are only drawn; the reply to 87 turns discovery off.
-        stcmd_serialport.iptr_cmd_tx = 0
-        Assert.True(DrawLiveFrame(Frame(48, "3F", Samples("7F", "02") & "0000")))
+        stcmd_serialport.iptr_cmd_tx = 71
+        Assert.False(HandlerCommandReceived(Nothing, Frame(48, "3F", Samples("7F", "02") & "0000")))
         Assert.Equal("168", FormMainClass.lblDiscYP6.Text)
         stcmd_serialport.iptr_cmd_tx = 87
-        Assert.False(DrawLiveFrame(Frame(87, "00", "00000000")))
+        Assert.True(HandlerCommandReceived(Nothing, Frame(87, "00", "00000000")))
         Assert.False(discovery_on)
         Assert.True(bClearGraphics)
     End Sub
@@ -73,7 +73,7 @@ Public Class DisplayTests
     <InlineData("3C", "84")>
     Public Sub FullScaleIsRoundedUpToAMultipleOfSix(ByVal sPeak As String, ByVal sFullScale As String)
         stcmd_serialport.iptr_cmd_tx = 13
-        DrawLiveFrame(DiscoveryFrame(sPeak, "00"))
+        HandlerCommandReceived(Nothing, DiscoveryFrame(sPeak, "00"))
         Assert.Equal(sFullScale, FormMainClass.lblDiscYP6.Text)
         Assert.Equal("-" & sFullScale, FormMainClass.lblDiscYN6.Text)
     End Sub
@@ -84,13 +84,13 @@ Public Class DisplayTests
     Public Sub SampleSignGivesSideAndColourOfTheBlocks()
         FormMainClass.optGraphical.Checked = True
         stcmd_serialport.iptr_cmd_tx = 13
-        DrawLiveFrame(DiscoveryFrame("28", "D8"))
+        HandlerCommandReceived(Nothing, DiscoveryFrame("28", "D8"))
         Assert.Equal(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, 5))
         Assert.NotEqual(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, -5))
         Assert.Equal(FormMainClass.lblColorOtherSystems.BackColor.ToArgb, PixelAt(100, -5))
         Assert.NotEqual(FormMainClass.lblColorOtherSystems.BackColor.ToArgb, PixelAt(100, 5))
 
-        DrawLiveFrame(DiscoveryFrame("28", "FA"))
+        HandlerCommandReceived(Nothing, DiscoveryFrame("28", "FA"))
         Assert.Equal(FormMainClass.lblColorNoise.BackColor.ToArgb, PixelAt(100, -1))
     End Sub
 
@@ -100,20 +100,21 @@ Public Class DisplayTests
         Dim f As FormMain = FormMainClass
         Dim sWords As String = "0320" & "02BC" & "0023" & "0040000800380009" & "0030001100280006" & "0020000500180004"
 
-        Assert.True(DrawLiveFrame(Frame(81, "0E", sWords & "0000")))
+        stcmd_serialport.iptr_cmd_tx = 71
+        Assert.False(HandlerCommandReceived(Nothing, Frame(81, "0E", sWords & "0000")))
         Assert.Equal("800", f.lblVL2.Text)
         Assert.Equal("700", f.lblVL1.Text)
         Assert.Equal("35", f.lblTemp.Text)
         Assert.Equal("17", f.lblN1ValueAnt2.Text)
         Assert.Equal("4", f.lblN2ValueAnt3.Text)
-        Assert.Equal(Drawing.Color.Lime, f.pnlV2Buttons.Controls("btt_V2_7").BackColor)
-        Assert.Equal(Drawing.Color.DimGray, f.pnlV2Buttons.Controls("btt_V2_8").BackColor)
-        Assert.Equal(Drawing.Color.Lime, f.pnlTempButtons.Controls("btt_Temp_5").BackColor)
-        Assert.Equal(Drawing.Color.DimGray, f.pnlTempButtons.Controls("btt_Temp_6").BackColor)
-        Assert.Equal(Drawing.Color.Red, f.GroupBoxSlideBarsRx.Controls.Find("btt_R2L1N_1", True)(0).BackColor)
-        Assert.Equal(Drawing.Color.DimGray, f.GroupBoxSlideBarsRx.Controls.Find("btt_R2L1N_2", True)(0).BackColor)
+        Assert.Equal(Drawing.Color.Lime, f.btt_V2_7.BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.btt_V2_8.BackColor)
+        Assert.Equal(Drawing.Color.Lime, f.btt_Temp_5.BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.btt_Temp_6.BackColor)
+        Assert.Equal(Drawing.Color.Red, f.btt_R2L1N_1.BackColor)
+        Assert.Equal(Drawing.Color.DimGray, f.btt_R2L1N_2.BackColor)
 
-        DrawLiveFrame(Frame(81, "0E", "0100"))
+        HandlerCommandReceived(Nothing, Frame(81, "0E", "0100"))
         Assert.Equal("800", f.lblVL2.Text)
     End Sub
 
