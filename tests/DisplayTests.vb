@@ -1,12 +1,18 @@
 ' The live displays of an open system on the main window: discovery, slide bars, scope (ModuleGeneral.7.vb).
 <Collection("Program")>
 Public Class DisplayTests
+    Implements IDisposable
 
     Public Sub New()
         ProgramFixture.Start()
         FormMainClass.optLinear.Checked = True
+    End Sub
+
+    ' Discovery off again, as the reply to 87 leaves it, for the tests that follow.
+    Public Sub Dispose() Implements IDisposable.Dispose
         discovery_on = False
-        scope_on = False
+        bClearGraphics = False
+        FormMainClass.bttDiscovery.Text = CStr(FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, 112).Value)
     End Sub
 
     ' A reply frame with command iCmd's reply head, then the data (the caller has checked the checksum).
@@ -43,7 +49,6 @@ Public Class DisplayTests
 
     <Fact>
     Public Sub DiscoveryReplyTurnsDiscoveryOnAndDrawsTheFrameWithItsAxis()
-        stcmd_serialport.scmd_machine(13).scmd_rx = "!O3F"
         stcmd_serialport.iptr_cmd_tx = 13
         FormMainClass.lblDiscoverySystem.Image = Nothing
         FormMainClass.lblDiscYP6.Text = ""
