@@ -112,11 +112,11 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuCorridors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCorridors.Click
-        ShowCorridors()
+        FormCorridorClass.Show()
     End Sub
 
     Private Sub MenuHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHistory.Click
-        ' joined by the history/report work
+        ShowHistorialData()
     End Sub
 
     Private Sub MenuSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSettings.Click

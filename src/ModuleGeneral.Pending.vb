@@ -41,21 +41,7 @@ Partial Module ModuleGeneral
     Public Sub ConfigSystemTransmitterRX2B(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
     End Sub
 
-    Public Function GetSerialIDBrands(ByVal sSerial As String, ByVal sID As String) As String
-        Return ""
-    End Function
 
-    Public Sub GetSystemSerialIDFromNode(ByVal sNodeText As String, ByRef sName As String, ByRef sSerial As String, ByRef sID As String)
-    End Sub
 
-    ' Corridors window (corridor work).
-    Public Sub ShowCorridors()
-    End Sub
-
-    ' History window (history work): the typed global and its refresh live in FormHistorialData / ModuleVisualization.
-    Public FormHistorialDataClass As Object
-
-    Public Sub Refresh_HistorialData(ByVal bUpdateAxisX As Boolean)
-    End Sub
 
 End Module
