@@ -76,6 +76,14 @@ Partial Class FormMain
     Friend WithEvents lblDiscYN4 As System.Windows.Forms.Label
     Friend WithEvents lblDiscYN5 As System.Windows.Forms.Label
     Friend WithEvents lblDiscYN6 As System.Windows.Forms.Label
+    Friend WithEvents optLinear As System.Windows.Forms.RadioButton
+    Friend WithEvents optGraphical As System.Windows.Forms.RadioButton
+    Friend WithEvents lblColorSystemTx As System.Windows.Forms.Label
+    Friend WithEvents lblSystemTxBlocks As System.Windows.Forms.Label
+    Friend WithEvents lblColorOtherSystems As System.Windows.Forms.Label
+    Friend WithEvents lblOtherSystemsTxBlocks As System.Windows.Forms.Label
+    Friend WithEvents lblColorNoise As System.Windows.Forms.Label
+    Friend WithEvents lblSystemNoise As System.Windows.Forms.Label
     Friend WithEvents GroupBoxVoltagesTemp As System.Windows.Forms.GroupBox
     Friend WithEvents lblVoltageLoop1 As System.Windows.Forms.Label
     Friend WithEvents pnlV1Buttons As System.Windows.Forms.Panel

@@ -108,6 +108,14 @@ Partial Class FormMain
         Me.lblDiscYN4 = New System.Windows.Forms.Label
         Me.lblDiscYN5 = New System.Windows.Forms.Label
         Me.lblDiscYN6 = New System.Windows.Forms.Label
+        Me.optLinear = New System.Windows.Forms.RadioButton
+        Me.optGraphical = New System.Windows.Forms.RadioButton
+        Me.lblColorSystemTx = New System.Windows.Forms.Label
+        Me.lblSystemTxBlocks = New System.Windows.Forms.Label
+        Me.lblColorOtherSystems = New System.Windows.Forms.Label
+        Me.lblOtherSystemsTxBlocks = New System.Windows.Forms.Label
+        Me.lblColorNoise = New System.Windows.Forms.Label
+        Me.lblSystemNoise = New System.Windows.Forms.Label
         Me.GroupBoxVoltagesTemp = New System.Windows.Forms.GroupBox
         Me.lblVoltageLoop1 = New System.Windows.Forms.Label
         Me.pnlV1Buttons = New System.Windows.Forms.Panel
@@ -1124,6 +1132,14 @@ Partial Class FormMain
         Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblDiscYN4)
         Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblDiscYN5)
         Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblDiscYN6)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.optLinear)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.optGraphical)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblColorSystemTx)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblSystemTxBlocks)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblColorOtherSystems)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblOtherSystemsTxBlocks)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblColorNoise)
+        Me.GroupBoxScopeDiscovery.Controls.Add(Me.lblSystemNoise)
         Me.GroupBoxScopeDiscovery.Location = New System.Drawing.Point(8, 8)
         Me.GroupBoxScopeDiscovery.Name = "GroupBoxScopeDiscovery"
         Me.GroupBoxScopeDiscovery.Size = New System.Drawing.Size(470, 340)
@@ -1142,41 +1158,41 @@ Partial Class FormMain
         'Line0ms
         '
         Me.Line0ms.BackColor = System.Drawing.Color.Gray
-        Me.Line0ms.Location = New System.Drawing.Point(60, 60)
+        Me.Line0ms.Location = New System.Drawing.Point(60, 61)
         Me.Line0ms.Name = "Line0ms"
-        Me.Line0ms.Size = New System.Drawing.Size(1, 260)
+        Me.Line0ms.Size = New System.Drawing.Size(1, 241)
         Me.Line0ms.TabIndex = 1
         '
         'Line5ms
         '
         Me.Line5ms.BackColor = System.Drawing.Color.Gray
-        Me.Line5ms.Location = New System.Drawing.Point(156, 60)
+        Me.Line5ms.Location = New System.Drawing.Point(156, 61)
         Me.Line5ms.Name = "Line5ms"
-        Me.Line5ms.Size = New System.Drawing.Size(1, 260)
+        Me.Line5ms.Size = New System.Drawing.Size(1, 241)
         Me.Line5ms.TabIndex = 2
         '
         'Line10ms
         '
         Me.Line10ms.BackColor = System.Drawing.Color.Gray
-        Me.Line10ms.Location = New System.Drawing.Point(252, 60)
+        Me.Line10ms.Location = New System.Drawing.Point(252, 61)
         Me.Line10ms.Name = "Line10ms"
-        Me.Line10ms.Size = New System.Drawing.Size(1, 260)
+        Me.Line10ms.Size = New System.Drawing.Size(1, 241)
         Me.Line10ms.TabIndex = 3
         '
         'Line15ms
         '
         Me.Line15ms.BackColor = System.Drawing.Color.Gray
-        Me.Line15ms.Location = New System.Drawing.Point(348, 60)
+        Me.Line15ms.Location = New System.Drawing.Point(348, 61)
         Me.Line15ms.Name = "Line15ms"
-        Me.Line15ms.Size = New System.Drawing.Size(1, 260)
+        Me.Line15ms.Size = New System.Drawing.Size(1, 241)
         Me.Line15ms.TabIndex = 4
         '
         'lblDiscoverySystem
         '
         Me.lblDiscoverySystem.BackColor = System.Drawing.Color.Black
-        Me.lblDiscoverySystem.Location = New System.Drawing.Point(60, 60)
+        Me.lblDiscoverySystem.Location = New System.Drawing.Point(60, 61)
         Me.lblDiscoverySystem.Name = "lblDiscoverySystem"
-        Me.lblDiscoverySystem.Size = New System.Drawing.Size(384, 260)
+        Me.lblDiscoverySystem.Size = New System.Drawing.Size(384, 241)
         Me.lblDiscoverySystem.TabIndex = 5
         '
         'lblDiscYP6
@@ -1295,6 +1311,71 @@ Partial Class FormMain
         Me.lblDiscYN6.Size = New System.Drawing.Size(48, 14)
         Me.lblDiscYN6.TabIndex = 18
         Me.lblDiscYN6.Text = ""
+        '
+        'optLinear
+        '
+        Me.optLinear.Text = "Linear"
+        Me.optLinear.Location = New System.Drawing.Point(128, 24)
+        Me.optLinear.Name = "optLinear"
+        Me.optLinear.Size = New System.Drawing.Size(64, 20)
+        Me.optLinear.TabIndex = 19
+        '
+        'optGraphical
+        '
+        Me.optGraphical.Text = "Graphical"
+        Me.optGraphical.Checked = True
+        Me.optGraphical.Location = New System.Drawing.Point(194, 24)
+        Me.optGraphical.Name = "optGraphical"
+        Me.optGraphical.Size = New System.Drawing.Size(80, 20)
+        Me.optGraphical.TabIndex = 20
+        '
+        'lblColorSystemTx
+        '
+        Me.lblColorSystemTx.BackColor = System.Drawing.Color.Lime
+        Me.lblColorSystemTx.Location = New System.Drawing.Point(280, 29)
+        Me.lblColorSystemTx.Name = "lblColorSystemTx"
+        Me.lblColorSystemTx.Size = New System.Drawing.Size(10, 10)
+        Me.lblColorSystemTx.TabIndex = 21
+        '
+        'lblSystemTxBlocks
+        '
+        Me.lblSystemTxBlocks.Text = "System"
+        Me.lblSystemTxBlocks.Location = New System.Drawing.Point(292, 26)
+        Me.lblSystemTxBlocks.Name = "lblSystemTxBlocks"
+        Me.lblSystemTxBlocks.Size = New System.Drawing.Size(52, 16)
+        Me.lblSystemTxBlocks.TabIndex = 22
+        '
+        'lblColorOtherSystems
+        '
+        Me.lblColorOtherSystems.BackColor = System.Drawing.Color.Red
+        Me.lblColorOtherSystems.Location = New System.Drawing.Point(346, 29)
+        Me.lblColorOtherSystems.Name = "lblColorOtherSystems"
+        Me.lblColorOtherSystems.Size = New System.Drawing.Size(10, 10)
+        Me.lblColorOtherSystems.TabIndex = 23
+        '
+        'lblOtherSystemsTxBlocks
+        '
+        Me.lblOtherSystemsTxBlocks.Text = "Others"
+        Me.lblOtherSystemsTxBlocks.Location = New System.Drawing.Point(358, 26)
+        Me.lblOtherSystemsTxBlocks.Name = "lblOtherSystemsTxBlocks"
+        Me.lblOtherSystemsTxBlocks.Size = New System.Drawing.Size(46, 16)
+        Me.lblOtherSystemsTxBlocks.TabIndex = 24
+        '
+        'lblColorNoise
+        '
+        Me.lblColorNoise.BackColor = System.Drawing.Color.Yellow
+        Me.lblColorNoise.Location = New System.Drawing.Point(406, 29)
+        Me.lblColorNoise.Name = "lblColorNoise"
+        Me.lblColorNoise.Size = New System.Drawing.Size(10, 10)
+        Me.lblColorNoise.TabIndex = 25
+        '
+        'lblSystemNoise
+        '
+        Me.lblSystemNoise.Text = "Noise"
+        Me.lblSystemNoise.Location = New System.Drawing.Point(418, 26)
+        Me.lblSystemNoise.Name = "lblSystemNoise"
+        Me.lblSystemNoise.Size = New System.Drawing.Size(46, 16)
+        Me.lblSystemNoise.TabIndex = 26
         '
         'GroupBoxVoltagesTemp
         '

@@ -115,7 +115,7 @@ Partial Module ModuleGeneral
         "",
         "",
         "Discovery",
-        "",
+        "Stop discovery",
         "",
         "",
         "",
