@@ -23,7 +23,7 @@ Partial Class FormShowReport
         End Try
     End Sub
 
-    'Only the controls that the code reads or writes are created; the other declared fields stay Nothing.
+    'Only the controls that the code reads or writes (the LED buttons by name, in DrawSlidebars) are created; the other declared fields stay Nothing.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -104,11 +104,59 @@ Partial Class FormShowReport
         Me.GroupBoxVoltagesTemp = New System.Windows.Forms.GroupBox
         Me.lblVL1 = New System.Windows.Forms.Label
         Me.pnlV1Buttons = New System.Windows.Forms.Panel
+        Me.btt_V1_0 = New System.Windows.Forms.Button
+        Me.btt_V1_1 = New System.Windows.Forms.Button
+        Me.btt_V1_2 = New System.Windows.Forms.Button
+        Me.btt_V1_3 = New System.Windows.Forms.Button
+        Me.btt_V1_4 = New System.Windows.Forms.Button
+        Me.btt_V1_5 = New System.Windows.Forms.Button
+        Me.btt_V1_6 = New System.Windows.Forms.Button
+        Me.btt_V1_7 = New System.Windows.Forms.Button
+        Me.btt_V1_8 = New System.Windows.Forms.Button
+        Me.btt_V1_9 = New System.Windows.Forms.Button
+        Me.btt_V1_10 = New System.Windows.Forms.Button
+        Me.btt_V1_11 = New System.Windows.Forms.Button
+        Me.btt_V1_12 = New System.Windows.Forms.Button
+        Me.btt_V1_13 = New System.Windows.Forms.Button
+        Me.btt_V1_14 = New System.Windows.Forms.Button
+        Me.btt_V1_15 = New System.Windows.Forms.Button
         Me.lblVoltageLoop2 = New System.Windows.Forms.Label
         Me.lblVL2 = New System.Windows.Forms.Label
         Me.pnlV2Buttons = New System.Windows.Forms.Panel
+        Me.btt_V2_0 = New System.Windows.Forms.Button
+        Me.btt_V2_1 = New System.Windows.Forms.Button
+        Me.btt_V2_2 = New System.Windows.Forms.Button
+        Me.btt_V2_3 = New System.Windows.Forms.Button
+        Me.btt_V2_4 = New System.Windows.Forms.Button
+        Me.btt_V2_5 = New System.Windows.Forms.Button
+        Me.btt_V2_6 = New System.Windows.Forms.Button
+        Me.btt_V2_7 = New System.Windows.Forms.Button
+        Me.btt_V2_8 = New System.Windows.Forms.Button
+        Me.btt_V2_9 = New System.Windows.Forms.Button
+        Me.btt_V2_10 = New System.Windows.Forms.Button
+        Me.btt_V2_11 = New System.Windows.Forms.Button
+        Me.btt_V2_12 = New System.Windows.Forms.Button
+        Me.btt_V2_13 = New System.Windows.Forms.Button
+        Me.btt_V2_14 = New System.Windows.Forms.Button
+        Me.btt_V2_15 = New System.Windows.Forms.Button
         Me.lblTemp = New System.Windows.Forms.Label
         Me.pnlTempButtons = New System.Windows.Forms.Panel
+        Me.btt_Temp_0 = New System.Windows.Forms.Button
+        Me.btt_Temp_1 = New System.Windows.Forms.Button
+        Me.btt_Temp_2 = New System.Windows.Forms.Button
+        Me.btt_Temp_3 = New System.Windows.Forms.Button
+        Me.btt_Temp_4 = New System.Windows.Forms.Button
+        Me.btt_Temp_5 = New System.Windows.Forms.Button
+        Me.btt_Temp_6 = New System.Windows.Forms.Button
+        Me.btt_Temp_7 = New System.Windows.Forms.Button
+        Me.btt_Temp_8 = New System.Windows.Forms.Button
+        Me.btt_Temp_9 = New System.Windows.Forms.Button
+        Me.btt_Temp_10 = New System.Windows.Forms.Button
+        Me.btt_Temp_11 = New System.Windows.Forms.Button
+        Me.btt_Temp_12 = New System.Windows.Forms.Button
+        Me.btt_Temp_13 = New System.Windows.Forms.Button
+        Me.btt_Temp_14 = New System.Windows.Forms.Button
+        Me.btt_Temp_15 = New System.Windows.Forms.Button
         Me.GroupBoxScopeDiscovery = New System.Windows.Forms.GroupBox
         Me.optLinear = New System.Windows.Forms.RadioButton
         Me.optGraphical = New System.Windows.Forms.RadioButton
@@ -185,10 +233,212 @@ Partial Class FormShowReport
         Me.lblS2 = New System.Windows.Forms.Label
         Me.lblN2 = New System.Windows.Forms.Label
         Me.pnlRxLedsLevelsAnt1 = New System.Windows.Forms.Panel
+        Me.PanelR1L1Signal = New System.Windows.Forms.Panel
+        Me.btt_R1L1S_0 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_1 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_2 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_3 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_4 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_5 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_6 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_7 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_8 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_9 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_10 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_11 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_12 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_13 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_14 = New System.Windows.Forms.Button
+        Me.btt_R1L1S_15 = New System.Windows.Forms.Button
+        Me.PanelR1L1Noise = New System.Windows.Forms.Panel
+        Me.btt_R1L1N_0 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_1 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_2 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_3 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_4 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_5 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_6 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_7 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_8 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_9 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_10 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_11 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_12 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_13 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_14 = New System.Windows.Forms.Button
+        Me.btt_R1L1N_15 = New System.Windows.Forms.Button
         Me.PanelR1L2Signal = New System.Windows.Forms.Panel
+        Me.btt_R1L2S_0 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_1 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_2 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_3 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_4 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_5 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_6 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_7 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_8 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_9 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_10 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_11 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_12 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_13 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_14 = New System.Windows.Forms.Button
+        Me.btt_R1L2S_15 = New System.Windows.Forms.Button
         Me.PanelR1L2Noise = New System.Windows.Forms.Panel
+        Me.btt_R1L2N_0 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_1 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_2 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_3 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_4 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_5 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_6 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_7 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_8 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_9 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_10 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_11 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_12 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_13 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_14 = New System.Windows.Forms.Button
+        Me.btt_R1L2N_15 = New System.Windows.Forms.Button
         Me.pnlRxLedsLevelsAnt2 = New System.Windows.Forms.Panel
+        Me.PanelR2L1Signal = New System.Windows.Forms.Panel
+        Me.btt_R2L1S_0 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_1 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_2 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_3 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_4 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_5 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_6 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_7 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_8 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_9 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_10 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_11 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_12 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_13 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_14 = New System.Windows.Forms.Button
+        Me.btt_R2L1S_15 = New System.Windows.Forms.Button
+        Me.PanelR2L1Noise = New System.Windows.Forms.Panel
+        Me.btt_R2L1N_0 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_1 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_2 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_3 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_4 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_5 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_6 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_7 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_8 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_9 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_10 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_11 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_12 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_13 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_14 = New System.Windows.Forms.Button
+        Me.btt_R2L1N_15 = New System.Windows.Forms.Button
+        Me.PanelR2L2Signal = New System.Windows.Forms.Panel
+        Me.btt_R2L2S_0 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_1 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_2 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_3 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_4 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_5 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_6 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_7 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_8 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_9 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_10 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_11 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_12 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_13 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_14 = New System.Windows.Forms.Button
+        Me.btt_R2L2S_15 = New System.Windows.Forms.Button
+        Me.PanelR2L2Noise = New System.Windows.Forms.Panel
+        Me.btt_R2L2N_0 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_1 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_2 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_3 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_4 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_5 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_6 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_7 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_8 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_9 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_10 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_11 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_12 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_13 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_14 = New System.Windows.Forms.Button
+        Me.btt_R2L2N_15 = New System.Windows.Forms.Button
         Me.pnlRxLedsLevelsAnt3 = New System.Windows.Forms.Panel
+        Me.PanelR3L1Signal = New System.Windows.Forms.Panel
+        Me.btt_R3L1S_0 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_1 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_2 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_3 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_4 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_5 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_6 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_7 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_8 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_9 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_10 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_11 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_12 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_13 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_14 = New System.Windows.Forms.Button
+        Me.btt_R3L1S_15 = New System.Windows.Forms.Button
+        Me.PanelR3L1Noise = New System.Windows.Forms.Panel
+        Me.btt_R3L1N_0 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_1 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_2 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_3 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_4 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_5 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_6 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_7 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_8 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_9 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_10 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_11 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_12 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_13 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_14 = New System.Windows.Forms.Button
+        Me.btt_R3L1N_15 = New System.Windows.Forms.Button
+        Me.PanelR3L2Signal = New System.Windows.Forms.Panel
+        Me.btt_R3L2S_0 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_1 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_2 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_3 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_4 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_5 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_6 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_7 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_8 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_9 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_10 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_11 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_12 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_13 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_14 = New System.Windows.Forms.Button
+        Me.btt_R3L2S_15 = New System.Windows.Forms.Button
+        Me.PanelR3L2Noise = New System.Windows.Forms.Panel
+        Me.btt_R3L2N_0 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_1 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_2 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_3 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_4 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_5 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_6 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_7 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_8 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_9 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_10 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_11 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_12 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_13 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_14 = New System.Windows.Forms.Button
+        Me.btt_R3L2N_15 = New System.Windows.Forms.Button
         Me.pnlDigitalValuesA1 = New System.Windows.Forms.Panel
         Me.lblS1ValueAnt1 = New System.Windows.Forms.Label
         Me.lblN1ValueAnt1 = New System.Windows.Forms.Label
@@ -374,6 +624,9 @@ Partial Class FormShowReport
         Me.GroupBoxTX1Capacitors.SuspendLayout()
         Me.GroupBoxTX1Turns.SuspendLayout()
         Me.GroupBoxVoltagesTemp.SuspendLayout()
+        Me.pnlV1Buttons.SuspendLayout()
+        Me.pnlV2Buttons.SuspendLayout()
+        Me.pnlTempButtons.SuspendLayout()
         Me.GroupBoxScopeDiscovery.SuspendLayout()
         Me.TabPageReceiver.SuspendLayout()
         Me.TabControlRxMono.SuspendLayout()
@@ -386,6 +639,20 @@ Partial Class FormShowReport
         Me.GroupBoxSlideBarsRx.SuspendLayout()
         Me.pnlRxLabels.SuspendLayout()
         Me.pnlRxLedsLevelsAnt1.SuspendLayout()
+        Me.PanelR1L1Signal.SuspendLayout()
+        Me.PanelR1L1Noise.SuspendLayout()
+        Me.PanelR1L2Signal.SuspendLayout()
+        Me.PanelR1L2Noise.SuspendLayout()
+        Me.pnlRxLedsLevelsAnt2.SuspendLayout()
+        Me.PanelR2L1Signal.SuspendLayout()
+        Me.PanelR2L1Noise.SuspendLayout()
+        Me.PanelR2L2Signal.SuspendLayout()
+        Me.PanelR2L2Noise.SuspendLayout()
+        Me.pnlRxLedsLevelsAnt3.SuspendLayout()
+        Me.PanelR3L1Signal.SuspendLayout()
+        Me.PanelR3L1Noise.SuspendLayout()
+        Me.PanelR3L2Signal.SuspendLayout()
+        Me.PanelR3L2Noise.SuspendLayout()
         Me.pnlDigitalValuesA1.SuspendLayout()
         Me.pnlDigitalValuesA2.SuspendLayout()
         Me.pnlDigitalValuesA3.SuspendLayout()
@@ -1074,10 +1341,153 @@ Partial Class FormShowReport
         '
         'pnlV1Buttons
         '
-        Me.pnlV1Buttons.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_0)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_1)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_2)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_3)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_4)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_5)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_6)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_7)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_8)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_9)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_10)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_11)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_12)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_13)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_14)
+        Me.pnlV1Buttons.Controls.Add(Me.btt_V1_15)
         Me.pnlV1Buttons.Location = New System.Drawing.Point(10, 42)
         Me.pnlV1Buttons.Name = "pnlV1Buttons"
         Me.pnlV1Buttons.Size = New System.Drawing.Size(210, 16)
+        '
+        'btt_V1_0
+        '
+        Me.btt_V1_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_0.TabStop = False
+        Me.btt_V1_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_V1_0.Name = "btt_V1_0"
+        Me.btt_V1_0.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_1
+        '
+        Me.btt_V1_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_1.TabStop = False
+        Me.btt_V1_1.Location = New System.Drawing.Point(14, 1)
+        Me.btt_V1_1.Name = "btt_V1_1"
+        Me.btt_V1_1.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_2
+        '
+        Me.btt_V1_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_2.TabStop = False
+        Me.btt_V1_2.Location = New System.Drawing.Point(27, 1)
+        Me.btt_V1_2.Name = "btt_V1_2"
+        Me.btt_V1_2.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_3
+        '
+        Me.btt_V1_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_3.TabStop = False
+        Me.btt_V1_3.Location = New System.Drawing.Point(40, 1)
+        Me.btt_V1_3.Name = "btt_V1_3"
+        Me.btt_V1_3.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_4
+        '
+        Me.btt_V1_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_4.TabStop = False
+        Me.btt_V1_4.Location = New System.Drawing.Point(53, 1)
+        Me.btt_V1_4.Name = "btt_V1_4"
+        Me.btt_V1_4.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_5
+        '
+        Me.btt_V1_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_5.TabStop = False
+        Me.btt_V1_5.Location = New System.Drawing.Point(66, 1)
+        Me.btt_V1_5.Name = "btt_V1_5"
+        Me.btt_V1_5.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_6
+        '
+        Me.btt_V1_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_6.TabStop = False
+        Me.btt_V1_6.Location = New System.Drawing.Point(79, 1)
+        Me.btt_V1_6.Name = "btt_V1_6"
+        Me.btt_V1_6.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_7
+        '
+        Me.btt_V1_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_7.TabStop = False
+        Me.btt_V1_7.Location = New System.Drawing.Point(92, 1)
+        Me.btt_V1_7.Name = "btt_V1_7"
+        Me.btt_V1_7.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_8
+        '
+        Me.btt_V1_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_8.TabStop = False
+        Me.btt_V1_8.Location = New System.Drawing.Point(105, 1)
+        Me.btt_V1_8.Name = "btt_V1_8"
+        Me.btt_V1_8.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_9
+        '
+        Me.btt_V1_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_9.TabStop = False
+        Me.btt_V1_9.Location = New System.Drawing.Point(118, 1)
+        Me.btt_V1_9.Name = "btt_V1_9"
+        Me.btt_V1_9.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_10
+        '
+        Me.btt_V1_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_10.TabStop = False
+        Me.btt_V1_10.Location = New System.Drawing.Point(131, 1)
+        Me.btt_V1_10.Name = "btt_V1_10"
+        Me.btt_V1_10.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_11
+        '
+        Me.btt_V1_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_11.TabStop = False
+        Me.btt_V1_11.Location = New System.Drawing.Point(144, 1)
+        Me.btt_V1_11.Name = "btt_V1_11"
+        Me.btt_V1_11.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_12
+        '
+        Me.btt_V1_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_12.TabStop = False
+        Me.btt_V1_12.Location = New System.Drawing.Point(157, 1)
+        Me.btt_V1_12.Name = "btt_V1_12"
+        Me.btt_V1_12.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_13
+        '
+        Me.btt_V1_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_13.TabStop = False
+        Me.btt_V1_13.Location = New System.Drawing.Point(170, 1)
+        Me.btt_V1_13.Name = "btt_V1_13"
+        Me.btt_V1_13.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_14
+        '
+        Me.btt_V1_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_14.TabStop = False
+        Me.btt_V1_14.Location = New System.Drawing.Point(183, 1)
+        Me.btt_V1_14.Name = "btt_V1_14"
+        Me.btt_V1_14.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V1_15
+        '
+        Me.btt_V1_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V1_15.TabStop = False
+        Me.btt_V1_15.Location = New System.Drawing.Point(196, 1)
+        Me.btt_V1_15.Name = "btt_V1_15"
+        Me.btt_V1_15.Size = New System.Drawing.Size(12, 12)
         '
         'lblVoltageLoop2
         '
@@ -1097,10 +1507,153 @@ Partial Class FormShowReport
         '
         'pnlV2Buttons
         '
-        Me.pnlV2Buttons.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_0)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_1)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_2)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_3)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_4)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_5)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_6)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_7)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_8)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_9)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_10)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_11)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_12)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_13)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_14)
+        Me.pnlV2Buttons.Controls.Add(Me.btt_V2_15)
         Me.pnlV2Buttons.Location = New System.Drawing.Point(10, 90)
         Me.pnlV2Buttons.Name = "pnlV2Buttons"
         Me.pnlV2Buttons.Size = New System.Drawing.Size(210, 16)
+        '
+        'btt_V2_0
+        '
+        Me.btt_V2_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_0.TabStop = False
+        Me.btt_V2_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_V2_0.Name = "btt_V2_0"
+        Me.btt_V2_0.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_1
+        '
+        Me.btt_V2_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_1.TabStop = False
+        Me.btt_V2_1.Location = New System.Drawing.Point(14, 1)
+        Me.btt_V2_1.Name = "btt_V2_1"
+        Me.btt_V2_1.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_2
+        '
+        Me.btt_V2_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_2.TabStop = False
+        Me.btt_V2_2.Location = New System.Drawing.Point(27, 1)
+        Me.btt_V2_2.Name = "btt_V2_2"
+        Me.btt_V2_2.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_3
+        '
+        Me.btt_V2_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_3.TabStop = False
+        Me.btt_V2_3.Location = New System.Drawing.Point(40, 1)
+        Me.btt_V2_3.Name = "btt_V2_3"
+        Me.btt_V2_3.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_4
+        '
+        Me.btt_V2_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_4.TabStop = False
+        Me.btt_V2_4.Location = New System.Drawing.Point(53, 1)
+        Me.btt_V2_4.Name = "btt_V2_4"
+        Me.btt_V2_4.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_5
+        '
+        Me.btt_V2_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_5.TabStop = False
+        Me.btt_V2_5.Location = New System.Drawing.Point(66, 1)
+        Me.btt_V2_5.Name = "btt_V2_5"
+        Me.btt_V2_5.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_6
+        '
+        Me.btt_V2_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_6.TabStop = False
+        Me.btt_V2_6.Location = New System.Drawing.Point(79, 1)
+        Me.btt_V2_6.Name = "btt_V2_6"
+        Me.btt_V2_6.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_7
+        '
+        Me.btt_V2_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_7.TabStop = False
+        Me.btt_V2_7.Location = New System.Drawing.Point(92, 1)
+        Me.btt_V2_7.Name = "btt_V2_7"
+        Me.btt_V2_7.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_8
+        '
+        Me.btt_V2_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_8.TabStop = False
+        Me.btt_V2_8.Location = New System.Drawing.Point(105, 1)
+        Me.btt_V2_8.Name = "btt_V2_8"
+        Me.btt_V2_8.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_9
+        '
+        Me.btt_V2_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_9.TabStop = False
+        Me.btt_V2_9.Location = New System.Drawing.Point(118, 1)
+        Me.btt_V2_9.Name = "btt_V2_9"
+        Me.btt_V2_9.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_10
+        '
+        Me.btt_V2_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_10.TabStop = False
+        Me.btt_V2_10.Location = New System.Drawing.Point(131, 1)
+        Me.btt_V2_10.Name = "btt_V2_10"
+        Me.btt_V2_10.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_11
+        '
+        Me.btt_V2_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_11.TabStop = False
+        Me.btt_V2_11.Location = New System.Drawing.Point(144, 1)
+        Me.btt_V2_11.Name = "btt_V2_11"
+        Me.btt_V2_11.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_12
+        '
+        Me.btt_V2_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_12.TabStop = False
+        Me.btt_V2_12.Location = New System.Drawing.Point(157, 1)
+        Me.btt_V2_12.Name = "btt_V2_12"
+        Me.btt_V2_12.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_13
+        '
+        Me.btt_V2_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_13.TabStop = False
+        Me.btt_V2_13.Location = New System.Drawing.Point(170, 1)
+        Me.btt_V2_13.Name = "btt_V2_13"
+        Me.btt_V2_13.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_14
+        '
+        Me.btt_V2_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_14.TabStop = False
+        Me.btt_V2_14.Location = New System.Drawing.Point(183, 1)
+        Me.btt_V2_14.Name = "btt_V2_14"
+        Me.btt_V2_14.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_V2_15
+        '
+        Me.btt_V2_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_V2_15.TabStop = False
+        Me.btt_V2_15.Location = New System.Drawing.Point(196, 1)
+        Me.btt_V2_15.Name = "btt_V2_15"
+        Me.btt_V2_15.Size = New System.Drawing.Size(12, 12)
         '
         'lblTemp
         '
@@ -1112,10 +1665,153 @@ Partial Class FormShowReport
         '
         'pnlTempButtons
         '
-        Me.pnlTempButtons.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_0)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_1)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_2)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_3)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_4)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_5)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_6)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_7)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_8)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_9)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_10)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_11)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_12)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_13)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_14)
+        Me.pnlTempButtons.Controls.Add(Me.btt_Temp_15)
         Me.pnlTempButtons.Location = New System.Drawing.Point(10, 142)
         Me.pnlTempButtons.Name = "pnlTempButtons"
         Me.pnlTempButtons.Size = New System.Drawing.Size(210, 16)
+        '
+        'btt_Temp_0
+        '
+        Me.btt_Temp_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_0.TabStop = False
+        Me.btt_Temp_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_Temp_0.Name = "btt_Temp_0"
+        Me.btt_Temp_0.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_1
+        '
+        Me.btt_Temp_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_1.TabStop = False
+        Me.btt_Temp_1.Location = New System.Drawing.Point(14, 1)
+        Me.btt_Temp_1.Name = "btt_Temp_1"
+        Me.btt_Temp_1.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_2
+        '
+        Me.btt_Temp_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_2.TabStop = False
+        Me.btt_Temp_2.Location = New System.Drawing.Point(27, 1)
+        Me.btt_Temp_2.Name = "btt_Temp_2"
+        Me.btt_Temp_2.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_3
+        '
+        Me.btt_Temp_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_3.TabStop = False
+        Me.btt_Temp_3.Location = New System.Drawing.Point(40, 1)
+        Me.btt_Temp_3.Name = "btt_Temp_3"
+        Me.btt_Temp_3.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_4
+        '
+        Me.btt_Temp_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_4.TabStop = False
+        Me.btt_Temp_4.Location = New System.Drawing.Point(53, 1)
+        Me.btt_Temp_4.Name = "btt_Temp_4"
+        Me.btt_Temp_4.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_5
+        '
+        Me.btt_Temp_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_5.TabStop = False
+        Me.btt_Temp_5.Location = New System.Drawing.Point(66, 1)
+        Me.btt_Temp_5.Name = "btt_Temp_5"
+        Me.btt_Temp_5.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_6
+        '
+        Me.btt_Temp_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_6.TabStop = False
+        Me.btt_Temp_6.Location = New System.Drawing.Point(79, 1)
+        Me.btt_Temp_6.Name = "btt_Temp_6"
+        Me.btt_Temp_6.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_7
+        '
+        Me.btt_Temp_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_7.TabStop = False
+        Me.btt_Temp_7.Location = New System.Drawing.Point(92, 1)
+        Me.btt_Temp_7.Name = "btt_Temp_7"
+        Me.btt_Temp_7.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_8
+        '
+        Me.btt_Temp_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_8.TabStop = False
+        Me.btt_Temp_8.Location = New System.Drawing.Point(105, 1)
+        Me.btt_Temp_8.Name = "btt_Temp_8"
+        Me.btt_Temp_8.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_9
+        '
+        Me.btt_Temp_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_9.TabStop = False
+        Me.btt_Temp_9.Location = New System.Drawing.Point(118, 1)
+        Me.btt_Temp_9.Name = "btt_Temp_9"
+        Me.btt_Temp_9.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_10
+        '
+        Me.btt_Temp_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_10.TabStop = False
+        Me.btt_Temp_10.Location = New System.Drawing.Point(131, 1)
+        Me.btt_Temp_10.Name = "btt_Temp_10"
+        Me.btt_Temp_10.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_11
+        '
+        Me.btt_Temp_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_11.TabStop = False
+        Me.btt_Temp_11.Location = New System.Drawing.Point(144, 1)
+        Me.btt_Temp_11.Name = "btt_Temp_11"
+        Me.btt_Temp_11.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_12
+        '
+        Me.btt_Temp_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_12.TabStop = False
+        Me.btt_Temp_12.Location = New System.Drawing.Point(157, 1)
+        Me.btt_Temp_12.Name = "btt_Temp_12"
+        Me.btt_Temp_12.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_13
+        '
+        Me.btt_Temp_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_13.TabStop = False
+        Me.btt_Temp_13.Location = New System.Drawing.Point(170, 1)
+        Me.btt_Temp_13.Name = "btt_Temp_13"
+        Me.btt_Temp_13.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_14
+        '
+        Me.btt_Temp_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_14.TabStop = False
+        Me.btt_Temp_14.Location = New System.Drawing.Point(183, 1)
+        Me.btt_Temp_14.Name = "btt_Temp_14"
+        Me.btt_Temp_14.Size = New System.Drawing.Size(12, 12)
+        '
+        'btt_Temp_15
+        '
+        Me.btt_Temp_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_Temp_15.TabStop = False
+        Me.btt_Temp_15.Location = New System.Drawing.Point(196, 1)
+        Me.btt_Temp_15.Name = "btt_Temp_15"
+        Me.btt_Temp_15.Size = New System.Drawing.Size(12, 12)
         '
         'GroupBoxScopeDiscovery
         '
@@ -1711,37 +2407,1835 @@ Partial Class FormShowReport
         '
         'pnlRxLedsLevelsAnt1
         '
+        Me.pnlRxLedsLevelsAnt1.Controls.Add(Me.PanelR1L1Signal)
+        Me.pnlRxLedsLevelsAnt1.Controls.Add(Me.PanelR1L1Noise)
         Me.pnlRxLedsLevelsAnt1.Controls.Add(Me.PanelR1L2Signal)
         Me.pnlRxLedsLevelsAnt1.Controls.Add(Me.PanelR1L2Noise)
         Me.pnlRxLedsLevelsAnt1.Location = New System.Drawing.Point(70, 25)
         Me.pnlRxLedsLevelsAnt1.Name = "pnlRxLedsLevelsAnt1"
         Me.pnlRxLedsLevelsAnt1.Size = New System.Drawing.Size(300, 100)
         '
+        'PanelR1L1Signal
+        '
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_0)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_1)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_2)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_3)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_4)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_5)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_6)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_7)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_8)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_9)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_10)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_11)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_12)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_13)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_14)
+        Me.PanelR1L1Signal.Controls.Add(Me.btt_R1L1S_15)
+        Me.PanelR1L1Signal.Location = New System.Drawing.Point(0, 5)
+        Me.PanelR1L1Signal.Name = "PanelR1L1Signal"
+        Me.PanelR1L1Signal.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R1L1S_0
+        '
+        Me.btt_R1L1S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_0.TabStop = False
+        Me.btt_R1L1S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R1L1S_0.Name = "btt_R1L1S_0"
+        Me.btt_R1L1S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_1
+        '
+        Me.btt_R1L1S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_1.TabStop = False
+        Me.btt_R1L1S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R1L1S_1.Name = "btt_R1L1S_1"
+        Me.btt_R1L1S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_2
+        '
+        Me.btt_R1L1S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_2.TabStop = False
+        Me.btt_R1L1S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R1L1S_2.Name = "btt_R1L1S_2"
+        Me.btt_R1L1S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_3
+        '
+        Me.btt_R1L1S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_3.TabStop = False
+        Me.btt_R1L1S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R1L1S_3.Name = "btt_R1L1S_3"
+        Me.btt_R1L1S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_4
+        '
+        Me.btt_R1L1S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_4.TabStop = False
+        Me.btt_R1L1S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R1L1S_4.Name = "btt_R1L1S_4"
+        Me.btt_R1L1S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_5
+        '
+        Me.btt_R1L1S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_5.TabStop = False
+        Me.btt_R1L1S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R1L1S_5.Name = "btt_R1L1S_5"
+        Me.btt_R1L1S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_6
+        '
+        Me.btt_R1L1S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_6.TabStop = False
+        Me.btt_R1L1S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R1L1S_6.Name = "btt_R1L1S_6"
+        Me.btt_R1L1S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_7
+        '
+        Me.btt_R1L1S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_7.TabStop = False
+        Me.btt_R1L1S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R1L1S_7.Name = "btt_R1L1S_7"
+        Me.btt_R1L1S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_8
+        '
+        Me.btt_R1L1S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_8.TabStop = False
+        Me.btt_R1L1S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R1L1S_8.Name = "btt_R1L1S_8"
+        Me.btt_R1L1S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_9
+        '
+        Me.btt_R1L1S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_9.TabStop = False
+        Me.btt_R1L1S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R1L1S_9.Name = "btt_R1L1S_9"
+        Me.btt_R1L1S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_10
+        '
+        Me.btt_R1L1S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_10.TabStop = False
+        Me.btt_R1L1S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R1L1S_10.Name = "btt_R1L1S_10"
+        Me.btt_R1L1S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_11
+        '
+        Me.btt_R1L1S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_11.TabStop = False
+        Me.btt_R1L1S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R1L1S_11.Name = "btt_R1L1S_11"
+        Me.btt_R1L1S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_12
+        '
+        Me.btt_R1L1S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_12.TabStop = False
+        Me.btt_R1L1S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R1L1S_12.Name = "btt_R1L1S_12"
+        Me.btt_R1L1S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_13
+        '
+        Me.btt_R1L1S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_13.TabStop = False
+        Me.btt_R1L1S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R1L1S_13.Name = "btt_R1L1S_13"
+        Me.btt_R1L1S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_14
+        '
+        Me.btt_R1L1S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_14.TabStop = False
+        Me.btt_R1L1S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R1L1S_14.Name = "btt_R1L1S_14"
+        Me.btt_R1L1S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1S_15
+        '
+        Me.btt_R1L1S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1S_15.TabStop = False
+        Me.btt_R1L1S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R1L1S_15.Name = "btt_R1L1S_15"
+        Me.btt_R1L1S_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR1L1Noise
+        '
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_0)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_1)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_2)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_3)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_4)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_5)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_6)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_7)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_8)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_9)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_10)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_11)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_12)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_13)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_14)
+        Me.PanelR1L1Noise.Controls.Add(Me.btt_R1L1N_15)
+        Me.PanelR1L1Noise.Location = New System.Drawing.Point(0, 30)
+        Me.PanelR1L1Noise.Name = "PanelR1L1Noise"
+        Me.PanelR1L1Noise.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R1L1N_0
+        '
+        Me.btt_R1L1N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_0.TabStop = False
+        Me.btt_R1L1N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R1L1N_0.Name = "btt_R1L1N_0"
+        Me.btt_R1L1N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_1
+        '
+        Me.btt_R1L1N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_1.TabStop = False
+        Me.btt_R1L1N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R1L1N_1.Name = "btt_R1L1N_1"
+        Me.btt_R1L1N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_2
+        '
+        Me.btt_R1L1N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_2.TabStop = False
+        Me.btt_R1L1N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R1L1N_2.Name = "btt_R1L1N_2"
+        Me.btt_R1L1N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_3
+        '
+        Me.btt_R1L1N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_3.TabStop = False
+        Me.btt_R1L1N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R1L1N_3.Name = "btt_R1L1N_3"
+        Me.btt_R1L1N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_4
+        '
+        Me.btt_R1L1N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_4.TabStop = False
+        Me.btt_R1L1N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R1L1N_4.Name = "btt_R1L1N_4"
+        Me.btt_R1L1N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_5
+        '
+        Me.btt_R1L1N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_5.TabStop = False
+        Me.btt_R1L1N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R1L1N_5.Name = "btt_R1L1N_5"
+        Me.btt_R1L1N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_6
+        '
+        Me.btt_R1L1N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_6.TabStop = False
+        Me.btt_R1L1N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R1L1N_6.Name = "btt_R1L1N_6"
+        Me.btt_R1L1N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_7
+        '
+        Me.btt_R1L1N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_7.TabStop = False
+        Me.btt_R1L1N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R1L1N_7.Name = "btt_R1L1N_7"
+        Me.btt_R1L1N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_8
+        '
+        Me.btt_R1L1N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_8.TabStop = False
+        Me.btt_R1L1N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R1L1N_8.Name = "btt_R1L1N_8"
+        Me.btt_R1L1N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_9
+        '
+        Me.btt_R1L1N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_9.TabStop = False
+        Me.btt_R1L1N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R1L1N_9.Name = "btt_R1L1N_9"
+        Me.btt_R1L1N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_10
+        '
+        Me.btt_R1L1N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_10.TabStop = False
+        Me.btt_R1L1N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R1L1N_10.Name = "btt_R1L1N_10"
+        Me.btt_R1L1N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_11
+        '
+        Me.btt_R1L1N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_11.TabStop = False
+        Me.btt_R1L1N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R1L1N_11.Name = "btt_R1L1N_11"
+        Me.btt_R1L1N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_12
+        '
+        Me.btt_R1L1N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_12.TabStop = False
+        Me.btt_R1L1N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R1L1N_12.Name = "btt_R1L1N_12"
+        Me.btt_R1L1N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_13
+        '
+        Me.btt_R1L1N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_13.TabStop = False
+        Me.btt_R1L1N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R1L1N_13.Name = "btt_R1L1N_13"
+        Me.btt_R1L1N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_14
+        '
+        Me.btt_R1L1N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_14.TabStop = False
+        Me.btt_R1L1N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R1L1N_14.Name = "btt_R1L1N_14"
+        Me.btt_R1L1N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L1N_15
+        '
+        Me.btt_R1L1N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L1N_15.TabStop = False
+        Me.btt_R1L1N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R1L1N_15.Name = "btt_R1L1N_15"
+        Me.btt_R1L1N_15.Size = New System.Drawing.Size(16, 16)
+        '
         'PanelR1L2Signal
         '
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_0)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_1)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_2)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_3)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_4)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_5)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_6)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_7)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_8)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_9)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_10)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_11)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_12)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_13)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_14)
+        Me.PanelR1L2Signal.Controls.Add(Me.btt_R1L2S_15)
         Me.PanelR1L2Signal.Location = New System.Drawing.Point(0, 55)
         Me.PanelR1L2Signal.Name = "PanelR1L2Signal"
         Me.PanelR1L2Signal.Size = New System.Drawing.Size(300, 20)
         '
+        'btt_R1L2S_0
+        '
+        Me.btt_R1L2S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_0.TabStop = False
+        Me.btt_R1L2S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R1L2S_0.Name = "btt_R1L2S_0"
+        Me.btt_R1L2S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_1
+        '
+        Me.btt_R1L2S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_1.TabStop = False
+        Me.btt_R1L2S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R1L2S_1.Name = "btt_R1L2S_1"
+        Me.btt_R1L2S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_2
+        '
+        Me.btt_R1L2S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_2.TabStop = False
+        Me.btt_R1L2S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R1L2S_2.Name = "btt_R1L2S_2"
+        Me.btt_R1L2S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_3
+        '
+        Me.btt_R1L2S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_3.TabStop = False
+        Me.btt_R1L2S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R1L2S_3.Name = "btt_R1L2S_3"
+        Me.btt_R1L2S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_4
+        '
+        Me.btt_R1L2S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_4.TabStop = False
+        Me.btt_R1L2S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R1L2S_4.Name = "btt_R1L2S_4"
+        Me.btt_R1L2S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_5
+        '
+        Me.btt_R1L2S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_5.TabStop = False
+        Me.btt_R1L2S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R1L2S_5.Name = "btt_R1L2S_5"
+        Me.btt_R1L2S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_6
+        '
+        Me.btt_R1L2S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_6.TabStop = False
+        Me.btt_R1L2S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R1L2S_6.Name = "btt_R1L2S_6"
+        Me.btt_R1L2S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_7
+        '
+        Me.btt_R1L2S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_7.TabStop = False
+        Me.btt_R1L2S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R1L2S_7.Name = "btt_R1L2S_7"
+        Me.btt_R1L2S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_8
+        '
+        Me.btt_R1L2S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_8.TabStop = False
+        Me.btt_R1L2S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R1L2S_8.Name = "btt_R1L2S_8"
+        Me.btt_R1L2S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_9
+        '
+        Me.btt_R1L2S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_9.TabStop = False
+        Me.btt_R1L2S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R1L2S_9.Name = "btt_R1L2S_9"
+        Me.btt_R1L2S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_10
+        '
+        Me.btt_R1L2S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_10.TabStop = False
+        Me.btt_R1L2S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R1L2S_10.Name = "btt_R1L2S_10"
+        Me.btt_R1L2S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_11
+        '
+        Me.btt_R1L2S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_11.TabStop = False
+        Me.btt_R1L2S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R1L2S_11.Name = "btt_R1L2S_11"
+        Me.btt_R1L2S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_12
+        '
+        Me.btt_R1L2S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_12.TabStop = False
+        Me.btt_R1L2S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R1L2S_12.Name = "btt_R1L2S_12"
+        Me.btt_R1L2S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_13
+        '
+        Me.btt_R1L2S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_13.TabStop = False
+        Me.btt_R1L2S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R1L2S_13.Name = "btt_R1L2S_13"
+        Me.btt_R1L2S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_14
+        '
+        Me.btt_R1L2S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_14.TabStop = False
+        Me.btt_R1L2S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R1L2S_14.Name = "btt_R1L2S_14"
+        Me.btt_R1L2S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2S_15
+        '
+        Me.btt_R1L2S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2S_15.TabStop = False
+        Me.btt_R1L2S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R1L2S_15.Name = "btt_R1L2S_15"
+        Me.btt_R1L2S_15.Size = New System.Drawing.Size(16, 16)
+        '
         'PanelR1L2Noise
         '
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_0)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_1)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_2)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_3)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_4)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_5)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_6)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_7)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_8)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_9)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_10)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_11)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_12)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_13)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_14)
+        Me.PanelR1L2Noise.Controls.Add(Me.btt_R1L2N_15)
         Me.PanelR1L2Noise.Location = New System.Drawing.Point(0, 80)
         Me.PanelR1L2Noise.Name = "PanelR1L2Noise"
         Me.PanelR1L2Noise.Size = New System.Drawing.Size(300, 20)
         '
+        'btt_R1L2N_0
+        '
+        Me.btt_R1L2N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_0.TabStop = False
+        Me.btt_R1L2N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R1L2N_0.Name = "btt_R1L2N_0"
+        Me.btt_R1L2N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_1
+        '
+        Me.btt_R1L2N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_1.TabStop = False
+        Me.btt_R1L2N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R1L2N_1.Name = "btt_R1L2N_1"
+        Me.btt_R1L2N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_2
+        '
+        Me.btt_R1L2N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_2.TabStop = False
+        Me.btt_R1L2N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R1L2N_2.Name = "btt_R1L2N_2"
+        Me.btt_R1L2N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_3
+        '
+        Me.btt_R1L2N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_3.TabStop = False
+        Me.btt_R1L2N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R1L2N_3.Name = "btt_R1L2N_3"
+        Me.btt_R1L2N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_4
+        '
+        Me.btt_R1L2N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_4.TabStop = False
+        Me.btt_R1L2N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R1L2N_4.Name = "btt_R1L2N_4"
+        Me.btt_R1L2N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_5
+        '
+        Me.btt_R1L2N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_5.TabStop = False
+        Me.btt_R1L2N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R1L2N_5.Name = "btt_R1L2N_5"
+        Me.btt_R1L2N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_6
+        '
+        Me.btt_R1L2N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_6.TabStop = False
+        Me.btt_R1L2N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R1L2N_6.Name = "btt_R1L2N_6"
+        Me.btt_R1L2N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_7
+        '
+        Me.btt_R1L2N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_7.TabStop = False
+        Me.btt_R1L2N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R1L2N_7.Name = "btt_R1L2N_7"
+        Me.btt_R1L2N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_8
+        '
+        Me.btt_R1L2N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_8.TabStop = False
+        Me.btt_R1L2N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R1L2N_8.Name = "btt_R1L2N_8"
+        Me.btt_R1L2N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_9
+        '
+        Me.btt_R1L2N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_9.TabStop = False
+        Me.btt_R1L2N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R1L2N_9.Name = "btt_R1L2N_9"
+        Me.btt_R1L2N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_10
+        '
+        Me.btt_R1L2N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_10.TabStop = False
+        Me.btt_R1L2N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R1L2N_10.Name = "btt_R1L2N_10"
+        Me.btt_R1L2N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_11
+        '
+        Me.btt_R1L2N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_11.TabStop = False
+        Me.btt_R1L2N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R1L2N_11.Name = "btt_R1L2N_11"
+        Me.btt_R1L2N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_12
+        '
+        Me.btt_R1L2N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_12.TabStop = False
+        Me.btt_R1L2N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R1L2N_12.Name = "btt_R1L2N_12"
+        Me.btt_R1L2N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_13
+        '
+        Me.btt_R1L2N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_13.TabStop = False
+        Me.btt_R1L2N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R1L2N_13.Name = "btt_R1L2N_13"
+        Me.btt_R1L2N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_14
+        '
+        Me.btt_R1L2N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_14.TabStop = False
+        Me.btt_R1L2N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R1L2N_14.Name = "btt_R1L2N_14"
+        Me.btt_R1L2N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R1L2N_15
+        '
+        Me.btt_R1L2N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R1L2N_15.TabStop = False
+        Me.btt_R1L2N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R1L2N_15.Name = "btt_R1L2N_15"
+        Me.btt_R1L2N_15.Size = New System.Drawing.Size(16, 16)
+        '
         'pnlRxLedsLevelsAnt2
         '
+        Me.pnlRxLedsLevelsAnt2.Controls.Add(Me.PanelR2L1Signal)
+        Me.pnlRxLedsLevelsAnt2.Controls.Add(Me.PanelR2L1Noise)
+        Me.pnlRxLedsLevelsAnt2.Controls.Add(Me.PanelR2L2Signal)
+        Me.pnlRxLedsLevelsAnt2.Controls.Add(Me.PanelR2L2Noise)
         Me.pnlRxLedsLevelsAnt2.Visible = False
         Me.pnlRxLedsLevelsAnt2.Location = New System.Drawing.Point(70, 25)
         Me.pnlRxLedsLevelsAnt2.Name = "pnlRxLedsLevelsAnt2"
         Me.pnlRxLedsLevelsAnt2.Size = New System.Drawing.Size(300, 100)
         '
+        'PanelR2L1Signal
+        '
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_0)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_1)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_2)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_3)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_4)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_5)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_6)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_7)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_8)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_9)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_10)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_11)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_12)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_13)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_14)
+        Me.PanelR2L1Signal.Controls.Add(Me.btt_R2L1S_15)
+        Me.PanelR2L1Signal.Location = New System.Drawing.Point(0, 5)
+        Me.PanelR2L1Signal.Name = "PanelR2L1Signal"
+        Me.PanelR2L1Signal.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R2L1S_0
+        '
+        Me.btt_R2L1S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_0.TabStop = False
+        Me.btt_R2L1S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R2L1S_0.Name = "btt_R2L1S_0"
+        Me.btt_R2L1S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_1
+        '
+        Me.btt_R2L1S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_1.TabStop = False
+        Me.btt_R2L1S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R2L1S_1.Name = "btt_R2L1S_1"
+        Me.btt_R2L1S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_2
+        '
+        Me.btt_R2L1S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_2.TabStop = False
+        Me.btt_R2L1S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R2L1S_2.Name = "btt_R2L1S_2"
+        Me.btt_R2L1S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_3
+        '
+        Me.btt_R2L1S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_3.TabStop = False
+        Me.btt_R2L1S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R2L1S_3.Name = "btt_R2L1S_3"
+        Me.btt_R2L1S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_4
+        '
+        Me.btt_R2L1S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_4.TabStop = False
+        Me.btt_R2L1S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R2L1S_4.Name = "btt_R2L1S_4"
+        Me.btt_R2L1S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_5
+        '
+        Me.btt_R2L1S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_5.TabStop = False
+        Me.btt_R2L1S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R2L1S_5.Name = "btt_R2L1S_5"
+        Me.btt_R2L1S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_6
+        '
+        Me.btt_R2L1S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_6.TabStop = False
+        Me.btt_R2L1S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R2L1S_6.Name = "btt_R2L1S_6"
+        Me.btt_R2L1S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_7
+        '
+        Me.btt_R2L1S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_7.TabStop = False
+        Me.btt_R2L1S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R2L1S_7.Name = "btt_R2L1S_7"
+        Me.btt_R2L1S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_8
+        '
+        Me.btt_R2L1S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_8.TabStop = False
+        Me.btt_R2L1S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R2L1S_8.Name = "btt_R2L1S_8"
+        Me.btt_R2L1S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_9
+        '
+        Me.btt_R2L1S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_9.TabStop = False
+        Me.btt_R2L1S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R2L1S_9.Name = "btt_R2L1S_9"
+        Me.btt_R2L1S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_10
+        '
+        Me.btt_R2L1S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_10.TabStop = False
+        Me.btt_R2L1S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R2L1S_10.Name = "btt_R2L1S_10"
+        Me.btt_R2L1S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_11
+        '
+        Me.btt_R2L1S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_11.TabStop = False
+        Me.btt_R2L1S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R2L1S_11.Name = "btt_R2L1S_11"
+        Me.btt_R2L1S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_12
+        '
+        Me.btt_R2L1S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_12.TabStop = False
+        Me.btt_R2L1S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R2L1S_12.Name = "btt_R2L1S_12"
+        Me.btt_R2L1S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_13
+        '
+        Me.btt_R2L1S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_13.TabStop = False
+        Me.btt_R2L1S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R2L1S_13.Name = "btt_R2L1S_13"
+        Me.btt_R2L1S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_14
+        '
+        Me.btt_R2L1S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_14.TabStop = False
+        Me.btt_R2L1S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R2L1S_14.Name = "btt_R2L1S_14"
+        Me.btt_R2L1S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1S_15
+        '
+        Me.btt_R2L1S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1S_15.TabStop = False
+        Me.btt_R2L1S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R2L1S_15.Name = "btt_R2L1S_15"
+        Me.btt_R2L1S_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR2L1Noise
+        '
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_0)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_1)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_2)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_3)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_4)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_5)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_6)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_7)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_8)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_9)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_10)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_11)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_12)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_13)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_14)
+        Me.PanelR2L1Noise.Controls.Add(Me.btt_R2L1N_15)
+        Me.PanelR2L1Noise.Location = New System.Drawing.Point(0, 30)
+        Me.PanelR2L1Noise.Name = "PanelR2L1Noise"
+        Me.PanelR2L1Noise.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R2L1N_0
+        '
+        Me.btt_R2L1N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_0.TabStop = False
+        Me.btt_R2L1N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R2L1N_0.Name = "btt_R2L1N_0"
+        Me.btt_R2L1N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_1
+        '
+        Me.btt_R2L1N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_1.TabStop = False
+        Me.btt_R2L1N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R2L1N_1.Name = "btt_R2L1N_1"
+        Me.btt_R2L1N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_2
+        '
+        Me.btt_R2L1N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_2.TabStop = False
+        Me.btt_R2L1N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R2L1N_2.Name = "btt_R2L1N_2"
+        Me.btt_R2L1N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_3
+        '
+        Me.btt_R2L1N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_3.TabStop = False
+        Me.btt_R2L1N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R2L1N_3.Name = "btt_R2L1N_3"
+        Me.btt_R2L1N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_4
+        '
+        Me.btt_R2L1N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_4.TabStop = False
+        Me.btt_R2L1N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R2L1N_4.Name = "btt_R2L1N_4"
+        Me.btt_R2L1N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_5
+        '
+        Me.btt_R2L1N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_5.TabStop = False
+        Me.btt_R2L1N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R2L1N_5.Name = "btt_R2L1N_5"
+        Me.btt_R2L1N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_6
+        '
+        Me.btt_R2L1N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_6.TabStop = False
+        Me.btt_R2L1N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R2L1N_6.Name = "btt_R2L1N_6"
+        Me.btt_R2L1N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_7
+        '
+        Me.btt_R2L1N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_7.TabStop = False
+        Me.btt_R2L1N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R2L1N_7.Name = "btt_R2L1N_7"
+        Me.btt_R2L1N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_8
+        '
+        Me.btt_R2L1N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_8.TabStop = False
+        Me.btt_R2L1N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R2L1N_8.Name = "btt_R2L1N_8"
+        Me.btt_R2L1N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_9
+        '
+        Me.btt_R2L1N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_9.TabStop = False
+        Me.btt_R2L1N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R2L1N_9.Name = "btt_R2L1N_9"
+        Me.btt_R2L1N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_10
+        '
+        Me.btt_R2L1N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_10.TabStop = False
+        Me.btt_R2L1N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R2L1N_10.Name = "btt_R2L1N_10"
+        Me.btt_R2L1N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_11
+        '
+        Me.btt_R2L1N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_11.TabStop = False
+        Me.btt_R2L1N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R2L1N_11.Name = "btt_R2L1N_11"
+        Me.btt_R2L1N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_12
+        '
+        Me.btt_R2L1N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_12.TabStop = False
+        Me.btt_R2L1N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R2L1N_12.Name = "btt_R2L1N_12"
+        Me.btt_R2L1N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_13
+        '
+        Me.btt_R2L1N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_13.TabStop = False
+        Me.btt_R2L1N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R2L1N_13.Name = "btt_R2L1N_13"
+        Me.btt_R2L1N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_14
+        '
+        Me.btt_R2L1N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_14.TabStop = False
+        Me.btt_R2L1N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R2L1N_14.Name = "btt_R2L1N_14"
+        Me.btt_R2L1N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L1N_15
+        '
+        Me.btt_R2L1N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L1N_15.TabStop = False
+        Me.btt_R2L1N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R2L1N_15.Name = "btt_R2L1N_15"
+        Me.btt_R2L1N_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR2L2Signal
+        '
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_0)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_1)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_2)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_3)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_4)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_5)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_6)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_7)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_8)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_9)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_10)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_11)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_12)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_13)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_14)
+        Me.PanelR2L2Signal.Controls.Add(Me.btt_R2L2S_15)
+        Me.PanelR2L2Signal.Location = New System.Drawing.Point(0, 55)
+        Me.PanelR2L2Signal.Name = "PanelR2L2Signal"
+        Me.PanelR2L2Signal.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R2L2S_0
+        '
+        Me.btt_R2L2S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_0.TabStop = False
+        Me.btt_R2L2S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R2L2S_0.Name = "btt_R2L2S_0"
+        Me.btt_R2L2S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_1
+        '
+        Me.btt_R2L2S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_1.TabStop = False
+        Me.btt_R2L2S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R2L2S_1.Name = "btt_R2L2S_1"
+        Me.btt_R2L2S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_2
+        '
+        Me.btt_R2L2S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_2.TabStop = False
+        Me.btt_R2L2S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R2L2S_2.Name = "btt_R2L2S_2"
+        Me.btt_R2L2S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_3
+        '
+        Me.btt_R2L2S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_3.TabStop = False
+        Me.btt_R2L2S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R2L2S_3.Name = "btt_R2L2S_3"
+        Me.btt_R2L2S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_4
+        '
+        Me.btt_R2L2S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_4.TabStop = False
+        Me.btt_R2L2S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R2L2S_4.Name = "btt_R2L2S_4"
+        Me.btt_R2L2S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_5
+        '
+        Me.btt_R2L2S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_5.TabStop = False
+        Me.btt_R2L2S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R2L2S_5.Name = "btt_R2L2S_5"
+        Me.btt_R2L2S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_6
+        '
+        Me.btt_R2L2S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_6.TabStop = False
+        Me.btt_R2L2S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R2L2S_6.Name = "btt_R2L2S_6"
+        Me.btt_R2L2S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_7
+        '
+        Me.btt_R2L2S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_7.TabStop = False
+        Me.btt_R2L2S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R2L2S_7.Name = "btt_R2L2S_7"
+        Me.btt_R2L2S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_8
+        '
+        Me.btt_R2L2S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_8.TabStop = False
+        Me.btt_R2L2S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R2L2S_8.Name = "btt_R2L2S_8"
+        Me.btt_R2L2S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_9
+        '
+        Me.btt_R2L2S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_9.TabStop = False
+        Me.btt_R2L2S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R2L2S_9.Name = "btt_R2L2S_9"
+        Me.btt_R2L2S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_10
+        '
+        Me.btt_R2L2S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_10.TabStop = False
+        Me.btt_R2L2S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R2L2S_10.Name = "btt_R2L2S_10"
+        Me.btt_R2L2S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_11
+        '
+        Me.btt_R2L2S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_11.TabStop = False
+        Me.btt_R2L2S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R2L2S_11.Name = "btt_R2L2S_11"
+        Me.btt_R2L2S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_12
+        '
+        Me.btt_R2L2S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_12.TabStop = False
+        Me.btt_R2L2S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R2L2S_12.Name = "btt_R2L2S_12"
+        Me.btt_R2L2S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_13
+        '
+        Me.btt_R2L2S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_13.TabStop = False
+        Me.btt_R2L2S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R2L2S_13.Name = "btt_R2L2S_13"
+        Me.btt_R2L2S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_14
+        '
+        Me.btt_R2L2S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_14.TabStop = False
+        Me.btt_R2L2S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R2L2S_14.Name = "btt_R2L2S_14"
+        Me.btt_R2L2S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2S_15
+        '
+        Me.btt_R2L2S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2S_15.TabStop = False
+        Me.btt_R2L2S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R2L2S_15.Name = "btt_R2L2S_15"
+        Me.btt_R2L2S_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR2L2Noise
+        '
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_0)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_1)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_2)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_3)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_4)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_5)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_6)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_7)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_8)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_9)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_10)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_11)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_12)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_13)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_14)
+        Me.PanelR2L2Noise.Controls.Add(Me.btt_R2L2N_15)
+        Me.PanelR2L2Noise.Location = New System.Drawing.Point(0, 80)
+        Me.PanelR2L2Noise.Name = "PanelR2L2Noise"
+        Me.PanelR2L2Noise.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R2L2N_0
+        '
+        Me.btt_R2L2N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_0.TabStop = False
+        Me.btt_R2L2N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R2L2N_0.Name = "btt_R2L2N_0"
+        Me.btt_R2L2N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_1
+        '
+        Me.btt_R2L2N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_1.TabStop = False
+        Me.btt_R2L2N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R2L2N_1.Name = "btt_R2L2N_1"
+        Me.btt_R2L2N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_2
+        '
+        Me.btt_R2L2N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_2.TabStop = False
+        Me.btt_R2L2N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R2L2N_2.Name = "btt_R2L2N_2"
+        Me.btt_R2L2N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_3
+        '
+        Me.btt_R2L2N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_3.TabStop = False
+        Me.btt_R2L2N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R2L2N_3.Name = "btt_R2L2N_3"
+        Me.btt_R2L2N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_4
+        '
+        Me.btt_R2L2N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_4.TabStop = False
+        Me.btt_R2L2N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R2L2N_4.Name = "btt_R2L2N_4"
+        Me.btt_R2L2N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_5
+        '
+        Me.btt_R2L2N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_5.TabStop = False
+        Me.btt_R2L2N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R2L2N_5.Name = "btt_R2L2N_5"
+        Me.btt_R2L2N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_6
+        '
+        Me.btt_R2L2N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_6.TabStop = False
+        Me.btt_R2L2N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R2L2N_6.Name = "btt_R2L2N_6"
+        Me.btt_R2L2N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_7
+        '
+        Me.btt_R2L2N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_7.TabStop = False
+        Me.btt_R2L2N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R2L2N_7.Name = "btt_R2L2N_7"
+        Me.btt_R2L2N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_8
+        '
+        Me.btt_R2L2N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_8.TabStop = False
+        Me.btt_R2L2N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R2L2N_8.Name = "btt_R2L2N_8"
+        Me.btt_R2L2N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_9
+        '
+        Me.btt_R2L2N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_9.TabStop = False
+        Me.btt_R2L2N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R2L2N_9.Name = "btt_R2L2N_9"
+        Me.btt_R2L2N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_10
+        '
+        Me.btt_R2L2N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_10.TabStop = False
+        Me.btt_R2L2N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R2L2N_10.Name = "btt_R2L2N_10"
+        Me.btt_R2L2N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_11
+        '
+        Me.btt_R2L2N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_11.TabStop = False
+        Me.btt_R2L2N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R2L2N_11.Name = "btt_R2L2N_11"
+        Me.btt_R2L2N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_12
+        '
+        Me.btt_R2L2N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_12.TabStop = False
+        Me.btt_R2L2N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R2L2N_12.Name = "btt_R2L2N_12"
+        Me.btt_R2L2N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_13
+        '
+        Me.btt_R2L2N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_13.TabStop = False
+        Me.btt_R2L2N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R2L2N_13.Name = "btt_R2L2N_13"
+        Me.btt_R2L2N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_14
+        '
+        Me.btt_R2L2N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_14.TabStop = False
+        Me.btt_R2L2N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R2L2N_14.Name = "btt_R2L2N_14"
+        Me.btt_R2L2N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R2L2N_15
+        '
+        Me.btt_R2L2N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R2L2N_15.TabStop = False
+        Me.btt_R2L2N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R2L2N_15.Name = "btt_R2L2N_15"
+        Me.btt_R2L2N_15.Size = New System.Drawing.Size(16, 16)
+        '
         'pnlRxLedsLevelsAnt3
         '
+        Me.pnlRxLedsLevelsAnt3.Controls.Add(Me.PanelR3L1Signal)
+        Me.pnlRxLedsLevelsAnt3.Controls.Add(Me.PanelR3L1Noise)
+        Me.pnlRxLedsLevelsAnt3.Controls.Add(Me.PanelR3L2Signal)
+        Me.pnlRxLedsLevelsAnt3.Controls.Add(Me.PanelR3L2Noise)
         Me.pnlRxLedsLevelsAnt3.Visible = False
         Me.pnlRxLedsLevelsAnt3.Location = New System.Drawing.Point(70, 25)
         Me.pnlRxLedsLevelsAnt3.Name = "pnlRxLedsLevelsAnt3"
         Me.pnlRxLedsLevelsAnt3.Size = New System.Drawing.Size(300, 100)
+        '
+        'PanelR3L1Signal
+        '
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_0)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_1)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_2)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_3)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_4)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_5)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_6)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_7)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_8)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_9)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_10)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_11)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_12)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_13)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_14)
+        Me.PanelR3L1Signal.Controls.Add(Me.btt_R3L1S_15)
+        Me.PanelR3L1Signal.Location = New System.Drawing.Point(0, 5)
+        Me.PanelR3L1Signal.Name = "PanelR3L1Signal"
+        Me.PanelR3L1Signal.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R3L1S_0
+        '
+        Me.btt_R3L1S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_0.TabStop = False
+        Me.btt_R3L1S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R3L1S_0.Name = "btt_R3L1S_0"
+        Me.btt_R3L1S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_1
+        '
+        Me.btt_R3L1S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_1.TabStop = False
+        Me.btt_R3L1S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R3L1S_1.Name = "btt_R3L1S_1"
+        Me.btt_R3L1S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_2
+        '
+        Me.btt_R3L1S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_2.TabStop = False
+        Me.btt_R3L1S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R3L1S_2.Name = "btt_R3L1S_2"
+        Me.btt_R3L1S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_3
+        '
+        Me.btt_R3L1S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_3.TabStop = False
+        Me.btt_R3L1S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R3L1S_3.Name = "btt_R3L1S_3"
+        Me.btt_R3L1S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_4
+        '
+        Me.btt_R3L1S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_4.TabStop = False
+        Me.btt_R3L1S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R3L1S_4.Name = "btt_R3L1S_4"
+        Me.btt_R3L1S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_5
+        '
+        Me.btt_R3L1S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_5.TabStop = False
+        Me.btt_R3L1S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R3L1S_5.Name = "btt_R3L1S_5"
+        Me.btt_R3L1S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_6
+        '
+        Me.btt_R3L1S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_6.TabStop = False
+        Me.btt_R3L1S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R3L1S_6.Name = "btt_R3L1S_6"
+        Me.btt_R3L1S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_7
+        '
+        Me.btt_R3L1S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_7.TabStop = False
+        Me.btt_R3L1S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R3L1S_7.Name = "btt_R3L1S_7"
+        Me.btt_R3L1S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_8
+        '
+        Me.btt_R3L1S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_8.TabStop = False
+        Me.btt_R3L1S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R3L1S_8.Name = "btt_R3L1S_8"
+        Me.btt_R3L1S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_9
+        '
+        Me.btt_R3L1S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_9.TabStop = False
+        Me.btt_R3L1S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R3L1S_9.Name = "btt_R3L1S_9"
+        Me.btt_R3L1S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_10
+        '
+        Me.btt_R3L1S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_10.TabStop = False
+        Me.btt_R3L1S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R3L1S_10.Name = "btt_R3L1S_10"
+        Me.btt_R3L1S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_11
+        '
+        Me.btt_R3L1S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_11.TabStop = False
+        Me.btt_R3L1S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R3L1S_11.Name = "btt_R3L1S_11"
+        Me.btt_R3L1S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_12
+        '
+        Me.btt_R3L1S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_12.TabStop = False
+        Me.btt_R3L1S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R3L1S_12.Name = "btt_R3L1S_12"
+        Me.btt_R3L1S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_13
+        '
+        Me.btt_R3L1S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_13.TabStop = False
+        Me.btt_R3L1S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R3L1S_13.Name = "btt_R3L1S_13"
+        Me.btt_R3L1S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_14
+        '
+        Me.btt_R3L1S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_14.TabStop = False
+        Me.btt_R3L1S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R3L1S_14.Name = "btt_R3L1S_14"
+        Me.btt_R3L1S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1S_15
+        '
+        Me.btt_R3L1S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1S_15.TabStop = False
+        Me.btt_R3L1S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R3L1S_15.Name = "btt_R3L1S_15"
+        Me.btt_R3L1S_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR3L1Noise
+        '
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_0)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_1)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_2)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_3)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_4)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_5)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_6)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_7)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_8)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_9)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_10)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_11)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_12)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_13)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_14)
+        Me.PanelR3L1Noise.Controls.Add(Me.btt_R3L1N_15)
+        Me.PanelR3L1Noise.Location = New System.Drawing.Point(0, 30)
+        Me.PanelR3L1Noise.Name = "PanelR3L1Noise"
+        Me.PanelR3L1Noise.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R3L1N_0
+        '
+        Me.btt_R3L1N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_0.TabStop = False
+        Me.btt_R3L1N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R3L1N_0.Name = "btt_R3L1N_0"
+        Me.btt_R3L1N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_1
+        '
+        Me.btt_R3L1N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_1.TabStop = False
+        Me.btt_R3L1N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R3L1N_1.Name = "btt_R3L1N_1"
+        Me.btt_R3L1N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_2
+        '
+        Me.btt_R3L1N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_2.TabStop = False
+        Me.btt_R3L1N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R3L1N_2.Name = "btt_R3L1N_2"
+        Me.btt_R3L1N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_3
+        '
+        Me.btt_R3L1N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_3.TabStop = False
+        Me.btt_R3L1N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R3L1N_3.Name = "btt_R3L1N_3"
+        Me.btt_R3L1N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_4
+        '
+        Me.btt_R3L1N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_4.TabStop = False
+        Me.btt_R3L1N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R3L1N_4.Name = "btt_R3L1N_4"
+        Me.btt_R3L1N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_5
+        '
+        Me.btt_R3L1N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_5.TabStop = False
+        Me.btt_R3L1N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R3L1N_5.Name = "btt_R3L1N_5"
+        Me.btt_R3L1N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_6
+        '
+        Me.btt_R3L1N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_6.TabStop = False
+        Me.btt_R3L1N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R3L1N_6.Name = "btt_R3L1N_6"
+        Me.btt_R3L1N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_7
+        '
+        Me.btt_R3L1N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_7.TabStop = False
+        Me.btt_R3L1N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R3L1N_7.Name = "btt_R3L1N_7"
+        Me.btt_R3L1N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_8
+        '
+        Me.btt_R3L1N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_8.TabStop = False
+        Me.btt_R3L1N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R3L1N_8.Name = "btt_R3L1N_8"
+        Me.btt_R3L1N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_9
+        '
+        Me.btt_R3L1N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_9.TabStop = False
+        Me.btt_R3L1N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R3L1N_9.Name = "btt_R3L1N_9"
+        Me.btt_R3L1N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_10
+        '
+        Me.btt_R3L1N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_10.TabStop = False
+        Me.btt_R3L1N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R3L1N_10.Name = "btt_R3L1N_10"
+        Me.btt_R3L1N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_11
+        '
+        Me.btt_R3L1N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_11.TabStop = False
+        Me.btt_R3L1N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R3L1N_11.Name = "btt_R3L1N_11"
+        Me.btt_R3L1N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_12
+        '
+        Me.btt_R3L1N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_12.TabStop = False
+        Me.btt_R3L1N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R3L1N_12.Name = "btt_R3L1N_12"
+        Me.btt_R3L1N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_13
+        '
+        Me.btt_R3L1N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_13.TabStop = False
+        Me.btt_R3L1N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R3L1N_13.Name = "btt_R3L1N_13"
+        Me.btt_R3L1N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_14
+        '
+        Me.btt_R3L1N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_14.TabStop = False
+        Me.btt_R3L1N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R3L1N_14.Name = "btt_R3L1N_14"
+        Me.btt_R3L1N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L1N_15
+        '
+        Me.btt_R3L1N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L1N_15.TabStop = False
+        Me.btt_R3L1N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R3L1N_15.Name = "btt_R3L1N_15"
+        Me.btt_R3L1N_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR3L2Signal
+        '
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_0)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_1)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_2)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_3)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_4)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_5)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_6)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_7)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_8)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_9)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_10)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_11)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_12)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_13)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_14)
+        Me.PanelR3L2Signal.Controls.Add(Me.btt_R3L2S_15)
+        Me.PanelR3L2Signal.Location = New System.Drawing.Point(0, 55)
+        Me.PanelR3L2Signal.Name = "PanelR3L2Signal"
+        Me.PanelR3L2Signal.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R3L2S_0
+        '
+        Me.btt_R3L2S_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_0.TabStop = False
+        Me.btt_R3L2S_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R3L2S_0.Name = "btt_R3L2S_0"
+        Me.btt_R3L2S_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_1
+        '
+        Me.btt_R3L2S_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_1.TabStop = False
+        Me.btt_R3L2S_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R3L2S_1.Name = "btt_R3L2S_1"
+        Me.btt_R3L2S_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_2
+        '
+        Me.btt_R3L2S_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_2.TabStop = False
+        Me.btt_R3L2S_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R3L2S_2.Name = "btt_R3L2S_2"
+        Me.btt_R3L2S_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_3
+        '
+        Me.btt_R3L2S_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_3.TabStop = False
+        Me.btt_R3L2S_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R3L2S_3.Name = "btt_R3L2S_3"
+        Me.btt_R3L2S_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_4
+        '
+        Me.btt_R3L2S_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_4.TabStop = False
+        Me.btt_R3L2S_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R3L2S_4.Name = "btt_R3L2S_4"
+        Me.btt_R3L2S_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_5
+        '
+        Me.btt_R3L2S_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_5.TabStop = False
+        Me.btt_R3L2S_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R3L2S_5.Name = "btt_R3L2S_5"
+        Me.btt_R3L2S_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_6
+        '
+        Me.btt_R3L2S_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_6.TabStop = False
+        Me.btt_R3L2S_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R3L2S_6.Name = "btt_R3L2S_6"
+        Me.btt_R3L2S_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_7
+        '
+        Me.btt_R3L2S_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_7.TabStop = False
+        Me.btt_R3L2S_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R3L2S_7.Name = "btt_R3L2S_7"
+        Me.btt_R3L2S_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_8
+        '
+        Me.btt_R3L2S_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_8.TabStop = False
+        Me.btt_R3L2S_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R3L2S_8.Name = "btt_R3L2S_8"
+        Me.btt_R3L2S_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_9
+        '
+        Me.btt_R3L2S_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_9.TabStop = False
+        Me.btt_R3L2S_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R3L2S_9.Name = "btt_R3L2S_9"
+        Me.btt_R3L2S_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_10
+        '
+        Me.btt_R3L2S_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_10.TabStop = False
+        Me.btt_R3L2S_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R3L2S_10.Name = "btt_R3L2S_10"
+        Me.btt_R3L2S_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_11
+        '
+        Me.btt_R3L2S_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_11.TabStop = False
+        Me.btt_R3L2S_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R3L2S_11.Name = "btt_R3L2S_11"
+        Me.btt_R3L2S_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_12
+        '
+        Me.btt_R3L2S_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_12.TabStop = False
+        Me.btt_R3L2S_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R3L2S_12.Name = "btt_R3L2S_12"
+        Me.btt_R3L2S_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_13
+        '
+        Me.btt_R3L2S_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_13.TabStop = False
+        Me.btt_R3L2S_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R3L2S_13.Name = "btt_R3L2S_13"
+        Me.btt_R3L2S_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_14
+        '
+        Me.btt_R3L2S_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_14.TabStop = False
+        Me.btt_R3L2S_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R3L2S_14.Name = "btt_R3L2S_14"
+        Me.btt_R3L2S_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2S_15
+        '
+        Me.btt_R3L2S_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2S_15.TabStop = False
+        Me.btt_R3L2S_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R3L2S_15.Name = "btt_R3L2S_15"
+        Me.btt_R3L2S_15.Size = New System.Drawing.Size(16, 16)
+        '
+        'PanelR3L2Noise
+        '
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_0)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_1)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_2)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_3)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_4)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_5)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_6)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_7)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_8)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_9)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_10)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_11)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_12)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_13)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_14)
+        Me.PanelR3L2Noise.Controls.Add(Me.btt_R3L2N_15)
+        Me.PanelR3L2Noise.Location = New System.Drawing.Point(0, 80)
+        Me.PanelR3L2Noise.Name = "PanelR3L2Noise"
+        Me.PanelR3L2Noise.Size = New System.Drawing.Size(300, 20)
+        '
+        'btt_R3L2N_0
+        '
+        Me.btt_R3L2N_0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_0.TabStop = False
+        Me.btt_R3L2N_0.Location = New System.Drawing.Point(1, 1)
+        Me.btt_R3L2N_0.Name = "btt_R3L2N_0"
+        Me.btt_R3L2N_0.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_1
+        '
+        Me.btt_R3L2N_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_1.TabStop = False
+        Me.btt_R3L2N_1.Location = New System.Drawing.Point(19, 1)
+        Me.btt_R3L2N_1.Name = "btt_R3L2N_1"
+        Me.btt_R3L2N_1.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_2
+        '
+        Me.btt_R3L2N_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_2.TabStop = False
+        Me.btt_R3L2N_2.Location = New System.Drawing.Point(37, 1)
+        Me.btt_R3L2N_2.Name = "btt_R3L2N_2"
+        Me.btt_R3L2N_2.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_3
+        '
+        Me.btt_R3L2N_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_3.TabStop = False
+        Me.btt_R3L2N_3.Location = New System.Drawing.Point(55, 1)
+        Me.btt_R3L2N_3.Name = "btt_R3L2N_3"
+        Me.btt_R3L2N_3.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_4
+        '
+        Me.btt_R3L2N_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_4.TabStop = False
+        Me.btt_R3L2N_4.Location = New System.Drawing.Point(73, 1)
+        Me.btt_R3L2N_4.Name = "btt_R3L2N_4"
+        Me.btt_R3L2N_4.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_5
+        '
+        Me.btt_R3L2N_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_5.TabStop = False
+        Me.btt_R3L2N_5.Location = New System.Drawing.Point(91, 1)
+        Me.btt_R3L2N_5.Name = "btt_R3L2N_5"
+        Me.btt_R3L2N_5.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_6
+        '
+        Me.btt_R3L2N_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_6.TabStop = False
+        Me.btt_R3L2N_6.Location = New System.Drawing.Point(109, 1)
+        Me.btt_R3L2N_6.Name = "btt_R3L2N_6"
+        Me.btt_R3L2N_6.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_7
+        '
+        Me.btt_R3L2N_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_7.TabStop = False
+        Me.btt_R3L2N_7.Location = New System.Drawing.Point(127, 1)
+        Me.btt_R3L2N_7.Name = "btt_R3L2N_7"
+        Me.btt_R3L2N_7.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_8
+        '
+        Me.btt_R3L2N_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_8.TabStop = False
+        Me.btt_R3L2N_8.Location = New System.Drawing.Point(145, 1)
+        Me.btt_R3L2N_8.Name = "btt_R3L2N_8"
+        Me.btt_R3L2N_8.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_9
+        '
+        Me.btt_R3L2N_9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_9.TabStop = False
+        Me.btt_R3L2N_9.Location = New System.Drawing.Point(163, 1)
+        Me.btt_R3L2N_9.Name = "btt_R3L2N_9"
+        Me.btt_R3L2N_9.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_10
+        '
+        Me.btt_R3L2N_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_10.TabStop = False
+        Me.btt_R3L2N_10.Location = New System.Drawing.Point(181, 1)
+        Me.btt_R3L2N_10.Name = "btt_R3L2N_10"
+        Me.btt_R3L2N_10.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_11
+        '
+        Me.btt_R3L2N_11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_11.TabStop = False
+        Me.btt_R3L2N_11.Location = New System.Drawing.Point(199, 1)
+        Me.btt_R3L2N_11.Name = "btt_R3L2N_11"
+        Me.btt_R3L2N_11.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_12
+        '
+        Me.btt_R3L2N_12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_12.TabStop = False
+        Me.btt_R3L2N_12.Location = New System.Drawing.Point(217, 1)
+        Me.btt_R3L2N_12.Name = "btt_R3L2N_12"
+        Me.btt_R3L2N_12.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_13
+        '
+        Me.btt_R3L2N_13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_13.TabStop = False
+        Me.btt_R3L2N_13.Location = New System.Drawing.Point(235, 1)
+        Me.btt_R3L2N_13.Name = "btt_R3L2N_13"
+        Me.btt_R3L2N_13.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_14
+        '
+        Me.btt_R3L2N_14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_14.TabStop = False
+        Me.btt_R3L2N_14.Location = New System.Drawing.Point(253, 1)
+        Me.btt_R3L2N_14.Name = "btt_R3L2N_14"
+        Me.btt_R3L2N_14.Size = New System.Drawing.Size(16, 16)
+        '
+        'btt_R3L2N_15
+        '
+        Me.btt_R3L2N_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btt_R3L2N_15.TabStop = False
+        Me.btt_R3L2N_15.Location = New System.Drawing.Point(271, 1)
+        Me.btt_R3L2N_15.Name = "btt_R3L2N_15"
+        Me.btt_R3L2N_15.Size = New System.Drawing.Size(16, 16)
         '
         'pnlDigitalValuesA1
         '
@@ -3015,6 +5509,20 @@ Partial Class FormShowReport
         Me.pnlDigitalValuesA3.ResumeLayout(False)
         Me.pnlDigitalValuesA2.ResumeLayout(False)
         Me.pnlDigitalValuesA1.ResumeLayout(False)
+        Me.PanelR3L2Noise.ResumeLayout(False)
+        Me.PanelR3L2Signal.ResumeLayout(False)
+        Me.PanelR3L1Noise.ResumeLayout(False)
+        Me.PanelR3L1Signal.ResumeLayout(False)
+        Me.pnlRxLedsLevelsAnt3.ResumeLayout(False)
+        Me.PanelR2L2Noise.ResumeLayout(False)
+        Me.PanelR2L2Signal.ResumeLayout(False)
+        Me.PanelR2L1Noise.ResumeLayout(False)
+        Me.PanelR2L1Signal.ResumeLayout(False)
+        Me.pnlRxLedsLevelsAnt2.ResumeLayout(False)
+        Me.PanelR1L2Noise.ResumeLayout(False)
+        Me.PanelR1L2Signal.ResumeLayout(False)
+        Me.PanelR1L1Noise.ResumeLayout(False)
+        Me.PanelR1L1Signal.ResumeLayout(False)
         Me.pnlRxLedsLevelsAnt1.ResumeLayout(False)
         Me.pnlRxLabels.ResumeLayout(False)
         Me.GroupBoxSlideBarsRx.ResumeLayout(False)
@@ -3027,6 +5535,9 @@ Partial Class FormShowReport
         Me.TabControlRxMono.ResumeLayout(False)
         Me.TabPageReceiver.ResumeLayout(False)
         Me.GroupBoxScopeDiscovery.ResumeLayout(False)
+        Me.pnlTempButtons.ResumeLayout(False)
+        Me.pnlV2Buttons.ResumeLayout(False)
+        Me.pnlV1Buttons.ResumeLayout(False)
         Me.GroupBoxVoltagesTemp.ResumeLayout(False)
         Me.GroupBoxTX1Turns.ResumeLayout(False)
         Me.GroupBoxTX1Capacitors.ResumeLayout(False)

@@ -89,6 +89,13 @@ Public Class ReportTests
             Assert.Equal(1, InfoReportMachine.iConfiguration)
             Assert.Equal(1, arrDS.Count)
             Assert.Equal(1, arrSH.Count)
+            ' The timer replays the recorded slide bars (loop-1 voltage 0x0300) every half second.
+            Dim tEnd As Date = Now.AddSeconds(2)
+            While fViewer.lblVL1.Text <> "768" And Now < tEnd
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Assert.Equal("768", fViewer.lblVL1.Text)
         Finally
             fViewer.Close()
         End Try
