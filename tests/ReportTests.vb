@@ -2,6 +2,9 @@
 ' window's "Open report" does it, then the rules LoadReport rests on.
 <Collection("Program")>
 Public Class ReportTests
+    Implements IDisposable
+
+    Private bTableFilled As Boolean
 
     Public Sub New()
         ProgramFixture.Start()
@@ -14,6 +17,15 @@ Public Class ReportTests
             Next
             stcmd_serialport.scmd_machine(48).scmd_rx = "!C"
             stcmd_serialport.scmd_machine(81).scmd_rx = "!S"
+            FormKeyboardClass.LoadCommands()
+            bTableFilled = True
+        End If
+    End Sub
+
+    ' The table as the other tests find it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If bTableFilled Then
+            InitCommandTable()
             FormKeyboardClass.LoadCommands()
         End If
     End Sub
