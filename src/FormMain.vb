@@ -70,11 +70,11 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuOpenReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenReport.Click
-        ' joined by the history/report work
+        OpenReport()
     End Sub
 
     Private Sub MenuSaveReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSaveReport.Click
-        ' joined by the history/report work
+        SaveReport()
     End Sub
 
     Private Sub MenuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExit.Click
