@@ -36,7 +36,7 @@ Partial Module ModuleGeneral
         Dim iready_tx As Integer
         Dim icmd_rx_type As Integer
     End Structure
-    Public stcmd_serialport As stcmd_serialport_type
+    Public stcmd_serialport As stcmd_serialport_type = GetCommandTable()
 
     ' Counters of one hour (or of the current hour) of a system.
     Public Structure InfoTablesResultDatosHoraType

@@ -1,0 +1,230 @@
+Partial Module ModuleGeneral
+
+    ' Command table of the controllers: index i of scmd_machine is command i of the program (the COMMAND enum,
+    ' the sequences of the modules and the keyboard window's list use these indexes).
+    ' scmd_tx: text sent ("!" and two characters; the three "!TH" reads are told apart by their data).
+    ' scmd_rx: head that the reply must start with. "!A" + NN is the ordinary answer of NN + 1 words (the generic
+    ' OK "!A0000000000" is "!A00" with one word 0000); the other heads: "!S08" status (9 words, word 1 = serial),
+    ' "!I00" channel ID, "!O3F" the 128 samples of discovery and scope, "!B0E" the slide bars (15 words),
+    ' "!T" the totals, "!X" the LCD texts, "!D" the history of a day. An empty scmd_rx marks a command without reply.
+    Public Function GetCommandTable() As stcmd_serialport_type
+        Dim stTable As stcmd_serialport_type
+        Dim i As Integer
+
+        ReDim stTable.scmd_machine(182)
+        ReDim stTable.scmd_modem(1)
+
+        ' Indexes that no code uses keep a name of their own, so every text of the list stays unique.
+        For i = 0 To 182
+            SetCommand(stTable, i, "!Q" & Right("00" & CStr(i), 3), "!A00")
+        Next
+
+        SetCommand(stTable, 0, "", "")                  ' CS_NULL: only CR LF; 0 is also the search pointer
+        SetCommand(stTable, 1, "!MD", "!A00")           ' CS_SET_MITSUBISHI_DELAY
+        SetCommand(stTable, 2, "!MT", "!A00")           ' CS_SET_MITSUBISHI_TIMERS
+        SetCommand(stTable, 3, "!RF", "!A00")           ' CS_GET_RFI_FRAMEWORK
+        SetCommand(stTable, 5, "!GP", "!A00")           ' general parameter
+        SetCommand(stTable, 8, "!BZ", "!A00")           ' tag-alarm buzzer (old firmware)
+        SetCommand(stTable, 10, "!CA", "!A00")          ' capacitors
+        SetCommand(stTable, 12, "!HI", "!D")            ' history of a day (MMDD)
+        SetCommand(stTable, 13, "!DS", "!O3F")          ' discovery samples (CS_SLEEP)
+        SetCommand(stTable, 15, "!HF", "!A00")          ' hard filter
+        SetCommand(stTable, 17, "!JT", "!A00")          ' jammer threshold
+        SetCommand(stTable, 19, "!L1", "!A00")          ' tag-alarm flashes RX antenna 1
+        SetCommand(stTable, 20, "!L2", "!A00")          ' antenna 2
+        SetCommand(stTable, 21, "!L3", "!A00")          ' antenna 3
+        SetCommand(stTable, 22, "!PM", "!A00")          ' maintenance password
+        SetCommand(stTable, 23, "!CM", "!A00")          ' change maintenance password
+        SetCommand(stTable, 26, "!N1", "!A00")          ' noise antenna 1
+        SetCommand(stTable, 27, "!N2", "!A00")          ' noise antenna 2
+        SetCommand(stTable, 28, "!N3", "!A00")          ' noise antenna 3
+        SetCommand(stTable, 29, "!SN", "!A00")          ' silence near tag
+        SetCommand(stTable, 30, "!NF", "!A00")          ' narrow filter
+        SetCommand(stTable, 32, "!OC", "!A00")          ' open the channel of a serial (or ID)
+        SetCommand(stTable, 33, "!LM", "!A00")          ' LED mode
+        SetCommand(stTable, 35, "!P1", "!A00")          ' receiver loop 1 antenna 1
+        SetCommand(stTable, 36, "!P2", "!A00")          ' receiver loop 2 antenna 1
+        SetCommand(stTable, 37, "!P3", "!A00")          ' loop 1 antenna 2
+        SetCommand(stTable, 38, "!P4", "!A00")          ' loop 2 antenna 2
+        SetCommand(stTable, 39, "!P5", "!A00")          ' loop 1 antenna 3
+        SetCommand(stTable, 40, "!P6", "!A00")          ' loop 2 antenna 3
+        SetCommand(stTable, 41, "!RT", "!A00")          ' RS232 tag alarm
+        SetCommand(stTable, 42, "!CF", "!A00")          ' configuration bits
+        SetCommand(stTable, 43, "!RL", "!A00")          ' relay time
+        SetCommand(stTable, 45, "!DF", "!A00")          ' defaults
+        SetCommand(stTable, 46, "!DE", "!A00")          ' defaults of the EEPROM
+        SetCommand(stTable, 48, "!SC", "!O3F")          ' calibration info (scope samples)
+        SetCommand(stTable, 49, "!SD", "!A00")          ' set delay
+        SetCommand(stTable, 50, "!G0", "!A00")          ' gain
+        SetCommand(stTable, 51, "!G1", "!A00")          ' gain antenna 1
+        SetCommand(stTable, 52, "!G2", "!A00")          ' gain antenna 2
+        SetCommand(stTable, 53, "!G3", "!A00")          ' gain antenna 3
+        SetCommand(stTable, 54, "!PT", "!A00")          ' pointer
+        SetCommand(stTable, 59, "!SL", "!A02")          ' serial, hardware and software levels
+        SetCommand(stTable, 60, "!PW", "!A00")          ' password
+        SetCommand(stTable, 61, "!CP", "!A00")          ' change password
+        SetCommand(stTable, 62, "!MO", "!A00")          ' mode
+        SetCommand(stTable, 63, "!TH", "!A00")          ' threshold (read as steps)
+        SetCommand(stTable, 64, "!T1", "!A00")          ' threshold antenna 1
+        SetCommand(stTable, 65, "!T2", "!A00")          ' threshold antenna 2
+        SetCommand(stTable, 66, "!T3", "!A00")          ' threshold antenna 3
+        SetCommand(stTable, 67, "!TC", "!T")            ' total counters
+        SetCommand(stTable, 68, "!SK", "!A00")          ' set the clock (YYMMDDhhmmss)
+        SetCommand(stTable, 69, "!HE", "!A02")          ' clock (YYMMDDhhmmss)
+        SetCommand(stTable, 71, "!VE", "!A00")          ' model and firmware version
+        SetCommand(stTable, 72, "!S1", "!A00")          ' save, part 1
+        SetCommand(stTable, 73, "!S2", "!A00")          ' save, part 2
+        SetCommand(stTable, 74, "!S3", "!A00")          ' save, part 3
+        SetCommand(stTable, 76, "!SV", "!A00")          ' save (models 0-2)
+        SetCommand(stTable, 80, "!IS", "!A00")          ' ignore switches
+        SetCommand(stTable, 81, "!SH", "!B0E")          ' slide bars
+        SetCommand(stTable, 82, "!PC", "!A00")          ' people counters on/off
+        SetCommand(stTable, 83, "!PA", "!A00")          ' people counter 1 side set-up
+        SetCommand(stTable, 84, "!PB", "!A00")          ' people counter 2 side set-up
+        SetCommand(stTable, 85, "!TH", "!A00")          ' threshold value
+        SetCommand(stTable, 86, "!TH", "!A00")          ' threshold multiplier (data 0001)
+        SetCommand(stTable, 87, "!EC", "!A00")          ' leave discovery (enter calibration)
+        SetCommand(stTable, 88, "!AQ", "!A00")          ' acquisition
+        SetCommand(stTable, 89, "!SS", "!A00")          ' stop scope
+        SetCommand(stTable, 92, "!MM", "!A00")          ' multimode
+        SetCommand(stTable, 93, "!TX", "!A00")          ' transmitters
+        SetCommand(stTable, 94, "!TA", "!A00")          ' transmitter 1
+        SetCommand(stTable, 95, "!TB", "!A00")          ' transmitter 2
+        SetCommand(stTable, 96, "!C2", "!A00")          ' capacitor antenna 2
+        SetCommand(stTable, 97, "!C3", "!A00")          ' capacitor antenna 3
+        SetCommand(stTable, 98, "!MU", "!A00")          ' threshold multipliers
+        SetCommand(stTable, 99, "!RR", "!A00")          ' remote receivers
+        SetCommand(stTable, 100, "!R2", "!A00")         ' remote receiver antenna 2
+        SetCommand(stTable, 101, "!R3", "!A00")         ' remote receiver antenna 3
+        SetCommand(stTable, 102, "!Y1", "!A00")         ' synchronism reset, step 1
+        SetCommand(stTable, 103, "!Y2", "!A00")         ' step 2
+        SetCommand(stTable, 104, "!Y3", "!A00")         ' step 3
+        SetCommand(stTable, 105, "!CC", "")             ' close the channel (no reply)
+        SetCommand(stTable, 106, "!EX", "")             ' end of session (no reply)
+        SetCommand(stTable, 107, "!LE", "")             ' (no reply)
+        SetCommand(stTable, 108, "!CI", "")             ' channel identification (no reply)
+        SetCommand(stTable, 109, "!V1", "!A00")         ' transmitter 1 voltage
+        SetCommand(stTable, 110, "!K1", "!A00")         ' skip test 1
+        SetCommand(stTable, 111, "!K2", "!A00")         ' skip test 2
+        SetCommand(stTable, 112, "!K3", "!A00")         ' skip test 3
+        SetCommand(stTable, 113, "!K4", "!A00")         ' skip test 4
+        SetCommand(stTable, 114, "!FT", "!A00")         ' from / to hours
+        SetCommand(stTable, 115, "!PO", "!A00")         ' people-counter order
+        SetCommand(stTable, 116, "!O1", "!A00")         ' order people counter 1
+        SetCommand(stTable, 117, "!O2", "!A00")         ' order people counter 2
+        SetCommand(stTable, 118, "!BT", "!A02")         ' beep timing (models 0-2)
+        SetCommand(stTable, 120, "!SI", "!A00")         ' silence ins
+        SetCommand(stTable, 121, "!SO", "!A00")         ' silence outs
+        SetCommand(stTable, 122, "!J1", "!A00")         ' silence ins PC1
+        SetCommand(stTable, 123, "!J2", "!A00")         ' silence outs PC1
+        SetCommand(stTable, 124, "!J3", "!A00")         ' silence ins PC2
+        SetCommand(stTable, 125, "!J4", "!A00")         ' silence outs PC2
+        SetCommand(stTable, 126, "!BG", "!A00")         ' background
+        SetCommand(stTable, 127, "!PE", "!A0B")         ' people counter and alarms (live)
+        SetCommand(stTable, 128, "!WR", "!A00")         ' register write
+        SetCommand(stTable, 129, "!IR", "!A00")         ' people-counter antennas
+        SetCommand(stTable, 130, "!ST", "!S08")         ' status (search: word 1 = serial)
+        SetCommand(stTable, 132, "!NR", "")             ' (no reply)
+        SetCommand(stTable, 133, "!ID", "!I00")         ' channel ID
+        SetCommand(stTable, 134, "!SY", "!A00")         ' synchronism
+        SetCommand(stTable, 136, "!M1", "!X")           ' LCD text tag alarm
+        SetCommand(stTable, 137, "!E2", "!A00")         ' RS232 jammer
+        SetCommand(stTable, 138, "!H2", "!A00")         ' silence jammer
+        SetCommand(stTable, 139, "!M2", "!X")           ' LCD text jammer
+        SetCommand(stTable, 140, "!E3", "!A00")         ' RS232 near tag
+        SetCommand(stTable, 141, "!H3", "!A00")         ' silence near tag
+        SetCommand(stTable, 142, "!M3", "!X")           ' LCD text near tag
+        SetCommand(stTable, 143, "!E4", "!A00")         ' RS232 bad sync
+        SetCommand(stTable, 144, "!H4", "!A00")         ' silence bad sync
+        SetCommand(stTable, 145, "!M4", "!X")           ' LCD text sync
+        SetCommand(stTable, 146, "!E5", "!A00")         ' RS232 outs
+        SetCommand(stTable, 147, "!M5", "!X")           ' LCD text outs
+        SetCommand(stTable, 148, "!E6", "!A00")         ' RS232 ins
+        SetCommand(stTable, 149, "!M6", "!X")           ' LCD text ins
+        SetCommand(stTable, 150, "!E7", "!A00")         ' RS232 people counter locked
+        SetCommand(stTable, 151, "!M7", "!X")           ' LCD text people counter locked
+        SetCommand(stTable, 152, "!H7", "!A00")         ' silence people counter locked
+        SetCommand(stTable, 153, "!H1", "!A00")         ' silence tag alarm
+        SetCommand(stTable, 154, "!Z1", "!A04")         ' alarm group: tag alarm
+        SetCommand(stTable, 155, "!Z2", "!A04")         ' near tag
+        SetCommand(stTable, 156, "!Z3", "!A04")         ' jammer
+        SetCommand(stTable, 157, "!Z4", "!A04")         ' ins
+        SetCommand(stTable, 158, "!Z5", "!A04")         ' outs
+        SetCommand(stTable, 159, "!Z6", "!A04")         ' bad sync
+        SetCommand(stTable, 160, "!Z7", "!A04")         ' people counter locked
+        SetCommand(stTable, 163, "!HC", "!A0B")         ' counters of the current hour
+        SetCommand(stTable, 164, "!LQ", "!A00")         ' ACK_SYSCTRL_SETLEVEL_SEQUENCE
+        SetCommand(stTable, 165, "!CL", "!A00")         ' capacitors loop 1
+        SetCommand(stTable, 166, "!AM", "!A00")         ' ACK_SYSCTRL_ATUOM_SAMPLING
+        SetCommand(stTable, 167, "!LV", "!A00")         ' ACK_SYSCTRL_SETLEVEL
+        SetCommand(stTable, 168, "!OS", "!A00")         ' CS_ACK_SYSCTRL_OUTSENS
+        SetCommand(stTable, 169, "!OA", "!A00")         ' CS_ACK_SYSCTRL_OUTACT
+        SetCommand(stTable, 170, "!CO", "!A00")         ' coil loop 1
+        SetCommand(stTable, 171, "!OT", "!A00")         ' CS_ACK_SYSCTRL_OUTTC
+        SetCommand(stTable, 172, "!OP", "!A00")         ' CS_ACK_SYSCTRL_OUTPF
+        SetCommand(stTable, 173, "!MQ", "!A00")         ' maintenance access question (data = serial)
+        SetCommand(stTable, 174, "!PX", "!A00")         ' maintenance password, no retry
+        SetCommand(stTable, 175, "!PY", "!A00")         ' password, no retry
+        SetCommand(stTable, 176, "!OU", "!A00")         ' CS_ACK_SYSCTRL_OUTTS
+        SetCommand(stTable, 177, "!OB", "!A00")         ' CS_ACK_SYSCTRL_OUTTB
+        SetCommand(stTable, 178, "!VS", "!A00")         ' CS_ACK_SYSCTRL_VERSIONSOFT
+        SetCommand(stTable, 179, "!VH", "!A00")         ' CS_ACK_SYSCTRL_VERSIONHAR
+        SetCommand(stTable, 180, "!DT", "!A00")         ' CS_ACK_SYSCTRL_DATE
+        SetCommand(stTable, 181, "!RC", "!A00")         ' CS_ACK_SET_REFERENCIAL_CALIBRATION
+        SetCommand(stTable, 182, "!SA", "!A00")         ' ACK_SYSCTRL_START_SAVING
+
+        ' Modem (icmd_rx_type 0): a reply is found by InStr of scmd_rx in the text received.
+        stTable.scmd_modem(0).scmd_tx = "AT"            ' probe
+        stTable.scmd_modem(0).scmd_rx = "OK"
+        stTable.scmd_modem(1).scmd_tx = "ATDT"          ' dial the number in sdata_tx
+        stTable.scmd_modem(1).scmd_rx = "CONNECT"
+        For i = 0 To 1
+            stTable.scmd_modem(i).sdata_tx = ""
+            stTable.scmd_modem(i).sdata_rx = ""
+        Next
+
+        stTable.iptr_cmd_tx = 0
+        stTable.iready_tx = 1
+        stTable.icmd_rx_type = 1
+        Return stTable
+    End Function
+
+    Private Sub SetCommand(ByRef stTable As stcmd_serialport_type, ByVal i As Integer, ByVal sTx As String, ByVal sRx As String)
+        stTable.scmd_machine(i).scmd_tx = sTx
+        stTable.scmd_machine(i).sdata_tx = ""
+        stTable.scmd_machine(i).scmd_rx = sRx
+        stTable.scmd_machine(i).sdata_rx = ""
+    End Sub
+
+    ''' <summary>
+    ''' A whole frame, checksum checked, taken from the buffer of oKey (HandlerDataReceived). True when it answers
+    ''' the pending command (stcmd_serialport.iptr_cmd_tx): the next command is then sent.
+    ''' </summary>
+    Public Function HandlerCommandReceived(ByVal oKey As Object, ByVal sTramaReceived As String) As Boolean
+        Dim iptr As Integer = stcmd_serialport.iptr_cmd_tx
+        Dim sHead As String
+
+        ' Search (SearchMachines sets the pointer to 0): status replies give the serials, ID replies the channels.
+        If iptr = 0 Then
+            sHead = stcmd_serialport.scmd_machine(130).scmd_rx
+            If Left(sTramaReceived, Len(sHead)) = sHead Then
+                AddIDOnSystemsFound(oKey, sTramaReceived)
+            End If
+            sHead = stcmd_serialport.scmd_machine(133).scmd_rx
+            If Left(sTramaReceived, Len(sHead)) = sHead Then
+                GetSerialNumber(oKey, Mid(sTramaReceived, 5, 4))
+            End If
+            Return False
+        End If
+
+        ' Only replies that start with the head of the pending command answer it; the others are dropped.
+        sHead = stcmd_serialport.scmd_machine(iptr).scmd_rx
+        If sHead = "" Or Left(sTramaReceived, Len(sHead)) <> sHead Then
+            Return False
+        End If
+
+        stcmd_serialport.scmd_machine(iptr).sdata_rx = sTramaReceived
+        Return True
+    End Function
+
+End Module
