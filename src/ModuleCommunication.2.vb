@@ -441,7 +441,7 @@ Partial Module ModuleCommunication
                     PhysicalLayerData(0) = SocketClient
                     FormMainClass.StatusLabelComText.Text = FormLanguagesClass.DataGridLanguages.Item(stConfig.iLanguage, 53).Value & " " & sData
                 End If
-            ElseIf bStatusConnection <> 0 Then
+            Else
                 MsgBox(sMessage & " " & sData, MsgBoxStyle.OkOnly, "Warning")
                 SetConnection(0)
             End If
@@ -596,9 +596,9 @@ Partial Module ModuleCommunication
                 stcmd_serialport.sCmd_Machine(133).sdata_Rx = ""
                 SendSequenceToSystem(oKey, bytSearchID, True)
                 If stcmd_serialport.sCmd_Machine(133).sdata_Rx <> "" Then
-                    ' Characters 5 to 8 of the reply are passed as the second argument, and the
-                    ' serial number just queried is passed as the third.
-                    UpdateTreview(oKey, Mid(stcmd_serialport.sCmd_Machine(133).sdata_Rx, 5, 4), sSerialNumber, 107)
+                    ' The serial number just queried is the system, and characters 5 to 8 of the
+                    ' reply are its channel ID.
+                    UpdateTreview(oKey, sSerialNumber, Mid(stcmd_serialport.sCmd_Machine(133).sdata_Rx, 5, 4), 107)
                 End If
             Next
         Catch ex As Exception
