@@ -189,6 +189,11 @@ Partial Module ModuleGeneral
         Return stTable
     End Function
 
+    ' The table as the program starts with it (CreateForms, before the keyboard window lists it).
+    Public Sub InitCommandTable()
+        stcmd_serialport = GetCommandTable()
+    End Sub
+
     Private Sub SetCommand(ByRef stTable As stcmd_serialport_type, ByVal i As Integer, ByVal sTx As String, ByVal sRx As String)
         stTable.scmd_machine(i).scmd_tx = sTx
         stTable.scmd_machine(i).sdata_tx = ""
@@ -226,5 +231,34 @@ Partial Module ModuleGeneral
         stcmd_serialport.scmd_machine(iptr).sdata_rx = sTramaReceived
         Return True
     End Function
+
+    ''' <summary>
+    ''' Globals of the open system (SetConnection in every state, CloseSystem). Once disconnected, the link's
+    ''' channels and the systems found on it are forgotten, so the next Connect starts afresh.
+    ''' </summary>
+    Public Sub Reset_Variables()
+        sMachineSelected = ""
+        bSaveData = False
+        bHoraOnTime = False
+        ErrorTimesHora = 0
+        scope_on = False
+        discovery_on = False
+        bAccessMachine = False
+        If bStatusConnection = 0 Then
+            ClearPhysicalLayerData()
+            MachinesOnSystem.Clear()
+            SystemsFound.Clear()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The main window's system controls back to empty (SetConnection, CloseSystem); disconnected, the tree of
+    ''' systems too.
+    ''' </summary>
+    Public Sub Reset_Controls()
+        If bStatusConnection = 0 Then
+            FormMainClass.TreeViewChannels.Nodes.Clear()
+        End If
+    End Sub
 
 End Module

@@ -1,0 +1,196 @@
+' The link to the gate controllers, through ModuleCommunication as the main window's menu joins it: the TCP
+' client and server modes against the controller stand-in (stubs/Controller, started here on a free loopback
+' port), the frame rules of the receiving side, and the connect failures.
+<Collection("Program")>
+Public Class LinkTests
+
+    Public Sub New()
+        ProgramFixture.Start()
+    End Sub
+
+    <Fact>
+    Public Sub ClientModeConnectsSearchesAndListsBothSystems()
+        Dim iPort As Integer = FreePort()
+        Using oController As Process = StartController("listen", iPort)
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
+            AssertSearchListsBothSystems()
+            FormMainClass.MenuDisconnect.PerformClick()
+            Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
+            Assert.True(FormMainClass.MenuConnect.Enabled)
+            oController.Kill()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ServerModeAcceptsTheControllerAndListsBothSystems()
+        Dim iPort As Integer = FreePort()
+        SetLink(3, iPort)
+        FormMainClass.MenuConnect.PerformClick()
+        Using oController As Process = StartController("connect", iPort)
+            WaitFor(Function() bStatusConnection = 2)
+            Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
+            AssertSearchListsBothSystems()
+            FormMainClass.MenuDisconnect.PerformClick()
+            Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
+            oController.Kill()
+        End Using
+    End Sub
+
+    ' Frames as CheckSumOK and GetWordsExpected judge them, and as HandlerDataReceived takes them from the link:
+    ' a good reply answers the pending command, a bad checksum is dropped, a reply split over two reads waits.
+    <Fact>
+    Public Sub FramesAreCheckedAndTakenWholeFromTheLink()
+        Assert.Equal(20, GetWordsExpected("!A02"))
+        Assert.Equal(24, GetWordsExpected("!X10"))
+        Assert.Equal(0, GetWordsExpected("!102"))
+        Assert.True(CheckSumOK("!A020815122001451B7A", 20))
+        Assert.False(CheckSumOK("!A020815122001451B7B", 20))
+        Assert.True(CheckSumOK("!X03ABC00C6", 11))
+
+        Dim iPort As Integer = FreePort()
+        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, iPort)
+        oListener.Start()
+        SetLink(2, iPort)
+        FormMainClass.MenuConnect.PerformClick()
+        Using oPeer As Net.Sockets.TcpClient = oListener.AcceptTcpClient()
+            oListener.Stop()
+            Dim oStream As Net.Sockets.NetworkStream = oPeer.GetStream()
+            TimerSystemFound.Enabled = False
+            FormMainClass.pnlSearchSystems.Visible = False
+
+            stcmd_serialport.iptr_cmd_tx = 71
+            stcmd_serialport.scmd_machine(71).sdata_rx = ""
+            stcmd_serialport.iready_tx = 0
+            Write(oStream, "!A0004910492" & vbCrLf)
+            Pump(600)
+            Assert.Equal("", stcmd_serialport.scmd_machine(71).sdata_rx)
+            Assert.Equal(0, stcmd_serialport.iready_tx)
+
+            Write(oStream, "!A000491")
+            Pump(600)
+            Assert.Equal(0, stcmd_serialport.iready_tx)
+            Write(oStream, "0491" & vbCrLf)
+            WaitFor(Function() stcmd_serialport.iready_tx = 1)
+            Assert.Equal("!A0004910491", stcmd_serialport.scmd_machine(71).sdata_rx)
+            FormMainClass.MenuDisconnect.PerformClick()
+        End Using
+    End Sub
+
+    ' Nothing listening on the TCP client's port, and a serial port that does not exist: each shows its message
+    ' (rows 208 and 207) and the window stays disconnected.
+    <Fact>
+    Public Sub ConnectFailuresShowTheirMessageAndStayDisconnected()
+        SetLink(2, FreePort())
+        Assert.StartsWith(LanguageRow(208), MessageShownBy(Sub() FormMainClass.MenuConnect.PerformClick()))
+        Assert.Equal(0, bStatusConnection)
+        Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
+
+        SetLink(0, 0)
+        FormSettingsClass.cmbComm.Text = "/dev/ttyNOSUCHPORT"
+        Assert.Equal(LanguageRow(207), MessageShownBy(Sub() FormMainClass.MenuConnect.PerformClick()))
+        Assert.Equal(0, bStatusConnection)
+        Assert.True(FormMainClass.MenuConnect.Enabled)
+    End Sub
+
+    ' The end of the search (the countdown's OK) lists each system once, sorted by channel ID, ID as child.
+    Private Sub AssertSearchListsBothSystems()
+        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+        Dim nodes As TreeNodeCollection = FormMainClass.TreeViewChannels.Nodes
+        Assert.Equal(2, nodes.Count)
+        Assert.Equal("SN: 0145", nodes(0).Text)
+        Assert.Equal("0001", nodes(0).Nodes(0).Text)
+        Assert.Equal("SN: 0815", nodes(1).Text)
+        Assert.Equal("0002", nodes(1).Nodes(0).Text)
+        Assert.Equal(2, MachinesOnSystem.Count)
+    End Sub
+
+    Private Sub SetLink(ByVal iType As Integer, ByVal iPort As Integer)
+        stconfig.icommunication_type = iType
+        stconfig.sip = "127.0.0.1"
+        stconfig.sport_ip = CStr(iPort)
+        FormSettingsClass.rbTCPServer.Checked = (iType = 3)
+        FormSettingsClass.txtIP.Text = stconfig.sip
+        FormSettingsClass.txtIP_PORT.Text = stconfig.sport_ip
+    End Sub
+
+    Private Function LanguageRow(ByVal iRow As Integer) As String
+        Return CStr(FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, iRow).Value)
+    End Function
+
+    ' The stand-in on a copy of its two-controller state file; returns once it listens or tries to connect.
+    Private Function StartController(ByVal sMode As String, ByVal iPort As Integer) As Process
+        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim sState As String = Path.Combine(Path.GetTempPath(), "two-gates-" & iPort & ".txt")
+        File.Copy(Path.Combine(sDir, "two-gates.txt"), sState, True)
+        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & sState & """ " & sMode & " " & iPort)
+        oInfo.UseShellExecute = False
+        oInfo.RedirectStandardOutput = (sMode = "listen")
+        Dim oProcess As Process = Process.Start(oInfo)
+        If sMode = "listen" Then oProcess.StandardOutput.ReadLine()
+        Return oProcess
+    End Function
+
+    Private Function FreePort() As Integer
+        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oListener.Start()
+        Dim iPort As Integer = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
+        oListener.Stop()
+        Return iPort
+    End Function
+
+    Private Sub Write(ByVal oStream As Net.Sockets.NetworkStream, ByVal sText As String)
+        Dim bytes() As Byte = Text.Encoding.ASCII.GetBytes(sText)
+        oStream.Write(bytes, 0, bytes.Length)
+    End Sub
+
+    ' Lets the program's timers run (the tests run on the windows' thread).
+    Private Sub Pump(ByVal iMilliseconds As Integer)
+        Dim tEnd As Date = Date.Now.AddMilliseconds(iMilliseconds)
+        While Date.Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Sub WaitFor(ByVal bCondition As Func(Of Boolean))
+        Dim tEnd As Date = Date.Now.AddSeconds(20)
+        While Not bCondition() And Date.Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(bCondition())
+    End Sub
+
+    ' The text of the message box that the action shows (MsgBox), closed as the user would close it.
+    Private Function MessageShownBy(ByVal oAction As Action) As String
+        Dim sText As String = Nothing
+        Dim oTimer As New Timer With {.Interval = 200}
+        AddHandler oTimer.Tick, Sub()
+                                    For Each oForm As Form In Application.OpenForms
+                                        If oForm.GetType().Name.Contains("MessageBox") Then
+                                            sText = MessageBoxText(oForm)
+                                            oTimer.Stop()
+                                            oForm.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        oTimer.Start()
+        oAction()
+        oTimer.Stop()
+        Return sText
+    End Function
+
+    Private Function MessageBoxText(ByVal oForm As Form) As String
+        For Each oField As Reflection.FieldInfo In oForm.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If oField.FieldType Is GetType(String) AndAlso oField.Name.ToLower().Contains("text") Then
+                Return CStr(oField.GetValue(oForm))
+            End If
+        Next
+        Return oForm.Text
+    End Function
+
+End Class
