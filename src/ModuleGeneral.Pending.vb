@@ -2,17 +2,6 @@
 ' Each has an empty body or a default return; delete each one when its real body lands.
 Partial Module ModuleGeneral
 
-    ' The command table (link work). Here only sized, so the keyboard window can list it.
-    Public Sub InitCommandTable()
-        ReDim stcmd_serialport.scmd_machine(182)
-        ReDim stcmd_serialport.scmd_modem(1)
-        stcmd_serialport.icmd_rx_type = 1
-    End Sub
-
-    Public Function HandlerCommandReceived(ByVal oKey As Object, ByVal sTramaReceived As String) As Boolean
-        Return False
-    End Function
-
     Public Sub acces_machine(ByVal oKey As Object)
     End Sub
 
@@ -23,11 +12,7 @@ Partial Module ModuleGeneral
     Public Sub UpdateControlsForVersion()
     End Sub
 
-    Public Sub Reset_Controls()
-    End Sub
 
-    Public Sub Reset_Variables()
-    End Sub
 
     Public Sub ConfigSystemTransmitterRX1A(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
     End Sub

@@ -4,14 +4,17 @@
 <Collection("Program")>
 Public Class LinkTests
 
+    ' Each test starts from the disconnected program (the other tests may leave systems or channels behind).
     Public Sub New()
         ProgramFixture.Start()
+        SetConnection(0)
     End Sub
 
     <Fact>
     Public Sub ClientModeConnectsSearchesAndListsBothSystems()
         Dim iPort As Integer = FreePort()
-        Using oController As Process = StartController("listen", iPort)
+        Dim oController As Process = StartController("listen", iPort)
+        Try
             SetLink(2, iPort)
             FormMainClass.MenuConnect.PerformClick()
             Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
@@ -19,8 +22,9 @@ Public Class LinkTests
             FormMainClass.MenuDisconnect.PerformClick()
             Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
             Assert.True(FormMainClass.MenuConnect.Enabled)
+        Finally
             oController.Kill()
-        End Using
+        End Try
     End Sub
 
     <Fact>
@@ -28,14 +32,16 @@ Public Class LinkTests
         Dim iPort As Integer = FreePort()
         SetLink(3, iPort)
         FormMainClass.MenuConnect.PerformClick()
-        Using oController As Process = StartController("connect", iPort)
+        Dim oController As Process = StartController("connect", iPort)
+        Try
             WaitFor(Function() bStatusConnection = 2)
             Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
             AssertSearchListsBothSystems()
             FormMainClass.MenuDisconnect.PerformClick()
             Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
+        Finally
             oController.Kill()
-        End Using
+        End Try
     End Sub
 
     ' Frames as CheckSumOK and GetWordsExpected judge them, and as HandlerDataReceived takes them from the link:
@@ -127,7 +133,7 @@ Public Class LinkTests
         File.Copy(Path.Combine(sDir, "two-gates.txt"), sState, True)
         Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & sState & """ " & sMode & " " & iPort)
         oInfo.UseShellExecute = False
-        oInfo.RedirectStandardOutput = (sMode = "listen")
+        oInfo.RedirectStandardOutput = True
         Dim oProcess As Process = Process.Start(oInfo)
         If sMode = "listen" Then oProcess.StandardOutput.ReadLine()
         Return oProcess

@@ -20,7 +20,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Text
 
-Module Controller
+Partial Module Controller
 
     Private sStateFile As String
     Private Units As New List(Of Dictionary(Of String, String))
@@ -239,6 +239,8 @@ Module Controller
                 Return Frame(sCmdRx(82), sPC)
             Case 12                                     ' history of the day MMDD
                 Return HistoryDay(unit, sData)
+            Case 163                                    ' counters of the current hour
+                Return HourNow(unit)
         End Select
 
         ' Any other command: data stores the value, no data reads it.
@@ -279,7 +281,7 @@ Module Controller
 
     ' "!D" YYMMDD, then the 24 rows "HH" + row, each ended by CR LF, then "&".
     Private Function HistoryDay(ByVal unit As Dictionary(Of String, String), ByVal sMMDD As String) As String
-        Dim sDay As String = ClockNow(unit).ToString("yy") & sMMDD
+        Dim sDay As String = HistoryDate(unit, sMMDD)
         Dim rows() As String = GetValue(unit, "h" & sDay).Split("|"c)
         Dim sb As New StringBuilder("!D" & sDay & vbCrLf)
         For i As Integer = 0 To 23
