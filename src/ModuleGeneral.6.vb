@@ -222,6 +222,9 @@ Partial Module ModuleGeneral
             Return False
         End If
 
+        ' Display frames (slide bars, scope, discovery) are drawn on the main window.
+        If DrawLiveFrame(sTramaReceived) Then Return False
+
         ' Only replies that start with the head of the pending command answer it; the others are dropped.
         sHead = stcmd_serialport.scmd_machine(iptr).scmd_rx
         If sHead = "" Or Left(sTramaReceived, Len(sHead)) <> sHead Then

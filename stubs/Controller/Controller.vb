@@ -120,6 +120,7 @@ Partial Module Controller
         Dim sPending As String = ""
         OpenUnit = Nothing
         Do
+            SendDiscoveryStream(oStream)
             Dim n As Integer
             Try
                 n = oStream.Read(buffer, 0, buffer.Length)
@@ -149,7 +150,7 @@ Partial Module Controller
     ' The reply of the controllers to one line (several frames, each ended by CR LF), "" when none answers.
     Function Answer(ByVal sLine As String) As String
         Dim iCmd As Integer = FindCommand(sLine)
-        If iCmd < 0 Then Return ""
+        If iCmd < 0 Then Return AnswerNull(sLine)
         Dim sData As String = sLine.Substring(sCmdTx(iCmd).Length)
         Dim sReply As New StringBuilder
         Dim unit As Dictionary(Of String, String)
@@ -237,6 +238,8 @@ Partial Module Controller
                     SetValue(unit, "c082", sPC)
                 End If
                 Return Frame(sCmdRx(82), sPC)
+            Case 13, 48, 81, 87, 89                     ' displays (Controller.Displays.vb)
+                Return DisplayAnswer(iCmd, sData, unit)
             Case 12                                     ' history of the day MMDD
                 Return HistoryDay(unit, sData)
             Case 163                                    ' counters of the current hour
