@@ -232,6 +232,11 @@ Partial Module ModuleGeneral
         End If
 
         stcmd_serialport.scmd_machine(iptr).sdata_rx = sTramaReceived
+        ' The parameters that the main window lets the user change (alarms, flashes, receivers, people counters).
+        Try
+            UpdateParametersFromReply(iptr, sTramaReceived)
+        Catch ex As Exception
+        End Try
         Return True
     End Function
 
