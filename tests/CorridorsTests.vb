@@ -1,0 +1,95 @@
+' The corridors window's job: the systems found on the link, grouped by the corridors file, checked when the
+' controller accepts their password, and moved between corridors from the window.
+<Collection("Program")>
+Public Class CorridorsTests
+
+    Private Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
+    Private Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
+
+    Public Sub New()
+        ProgramFixture.Start()
+    End Sub
+
+    <Fact>
+    Public Sub CorridorsFileGroupsTheFoundSystemsCheckedByPassword()
+        Dim iPort As Integer = ControllerFreePort()
+        Using oController As Process = ControllerStart(iPort)
+            ConnectAndSearch(iPort)
+            File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
+            FormCorridorClass.Show()
+            Dim tv As TreeView = FormCorridorClass.TreeViewCorridors
+            Assert.Equal(1, tv.Nodes.Count)
+            Assert.Equal("Main entrance", tv.Nodes(0).Text)
+            Assert.True(tv.Nodes(0).Checked)
+            Assert.Equal(2, tv.Nodes(0).Nodes.Count)
+            Assert.Equal("Gate left (S/N:0815 - ID:0002)", tv.Nodes(0).Nodes(1).Text)
+            Assert.All(tv.Nodes(0).Nodes.Cast(Of TreeNode), Sub(n) Assert.True(n.Checked))
+
+            ' The node text gives back name, serial and ID (the history window reads it so).
+            Dim sName As String = "", sSerial As String = "", sID As String = ""
+            GetSystemSerialIDFromNode(tv.Nodes(0).Nodes(1).Text, sName, sSerial, sID)
+            Assert.Equal({"Gate left", "0815", "0002"}, {sName, sSerial, sID})
+
+            ' A wrong password in the file leaves its system unchecked, and so its corridor.
+            File.WriteAllLines(spathCorridors, {LINE_0815.Replace("00001234", "00009999"), LINE_0145})
+            SetPassword("0815", "")
+            LoadTreeviewCorridorsFromFile(tv)
+            Assert.False(tv.Nodes(0).Nodes(1).Checked)
+            Assert.Equal(2, tv.Nodes(0).Nodes(1).ImageIndex)
+            Assert.False(tv.Nodes(0).Checked)
+
+            ' Moving a system to a new corridor from the window rewrites its line only.
+            File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
+            LoadTreeviewCorridorsFromFile(tv)
+            tv.SelectedNode = tv.Nodes(0).Nodes(0)
+            DialogAnswerer.Answer("Exit", "Gate right")
+            FormCorridorClass.MenuSystemCorridor.PerformClick()
+            Assert.Equal({LINE_0815, LINE_0145.Replace("Main entrance", "Exit")}, File.ReadAllLines(spathCorridors))
+            Assert.Equal({"Exit", "Main entrance"}, tv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(s) s).ToArray())
+            FormCorridorClass.Hide()
+            Assert.False(bFormCorridorVisible)
+            FormMainClass.MenuDisconnect.PerformClick()
+            oController.Kill()
+        End Using
+    End Sub
+
+    Private Sub SetPassword(ByVal sSerial As String, ByVal sPass As String)
+        Dim m As MachinesOnSystem_type = MachinesOnSystem(sSerial)
+        m.InfoPassword.sPassword = sPass
+        MachinesOnSystem(sSerial) = m
+    End Sub
+
+    Private Sub ConnectAndSearch(ByVal iPort As Integer)
+        stconfig.icommunication_type = 2
+        stconfig.sip = "127.0.0.1"
+        stconfig.sport_ip = CStr(iPort)
+        FormSettingsClass.rbTCPServer.Checked = False
+        FormMainClass.MenuConnect.PerformClick()
+        Dim tEnd As Date = Date.Now.AddSeconds(20)
+        While FormMainClass.TreeViewChannels.Nodes.Count < 2 And Date.Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Function ControllerStart(ByVal iPort As Integer) As Process
+        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim sState As String = Path.Combine(Path.GetTempPath(), "two-gates-" & iPort & ".txt")
+        File.Copy(Path.Combine(sDir, "two-gates.txt"), sState, True)
+        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & sState & """ listen " & iPort)
+        oInfo.UseShellExecute = False
+        oInfo.RedirectStandardOutput = True
+        Dim oProcess As Process = Process.Start(oInfo)
+        oProcess.StandardOutput.ReadLine()
+        Return oProcess
+    End Function
+
+    Private Function ControllerFreePort() As Integer
+        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oListener.Start()
+        ControllerFreePort = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
+        oListener.Stop()
+    End Function
+
+End Class
