@@ -66,6 +66,7 @@ Partial Class FormClave
         '
         'bttOk
         '
+        Me.bttOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.bttOk.UseVisualStyleBackColor = True
         Me.bttOk.Location = New System.Drawing.Point(52, 100)
         Me.bttOk.Name = "bttOk"

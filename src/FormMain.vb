@@ -91,6 +91,12 @@ Public Class FormMain
         AccessSystem(Microsoft.VisualBasic.Right(node.Text, 4))
     End Sub
 
+    ' A double click on a system's node (or on its ID) opens it, as System > Open does.
+    Private Sub TreeViewChannels_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles TreeViewChannels.NodeMouseDoubleClick
+        TreeViewChannels.SelectedNode = e.Node
+        MenuOpenSystem_Click(sender, e)
+    End Sub
+
     Private Sub MenuCloseSystem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCloseSystem.Click
         If sMachineSelected = "" Then Exit Sub
         CloseSystem(sMachineSelected)

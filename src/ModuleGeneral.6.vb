@@ -232,6 +232,7 @@ Partial Module ModuleGeneral
         End If
 
         stcmd_serialport.scmd_machine(iptr).sdata_rx = sTramaReceived
+        If Not UpdateSystemFromReply(iptr, sTramaReceived) Then Return False
         ' The parameters that the main window lets the user change (alarms, flashes, receivers, people counters).
         Try
             UpdateParametersFromReply(iptr, sTramaReceived)
@@ -246,6 +247,7 @@ Partial Module ModuleGeneral
     ''' </summary>
     Public Sub Reset_Variables()
         sMachineSelected = ""
+        sPassword = ""
         bSaveData = False
         bHoraOnTime = False
         ErrorTimesHora = 0
@@ -264,9 +266,249 @@ Partial Module ModuleGeneral
     ''' systems too.
     ''' </summary>
     Public Sub Reset_Controls()
+        Dim ctrl As Control
         If bStatusConnection = 0 Then
             FormMainClass.TreeViewChannels.Nodes.Clear()
         End If
+
+        ' Setting Text or Checked raises the controls' change events: the guard keeps their handlers from sending.
+        brefresh_combovalue = True
+        With FormMainClass
+            .chkMaster.Checked = False
+            ' Blank rather than zero, so an unread value is not taken for a real zero count.
+            For Each ctrl In New Control() {.lblTxtSerial, .lblTxtHardLevel, .lblTxtSoftLevel, _
+                    .lblTxtAlarmsHourAnt1, .lblTxtAlarmsHourAnt2, .lblTxtAlarmsHourAnt3, _
+                    .lblTxtAlarmsDayAnt1, .lblTxtAlarmsDayAnt2, .lblTxtAlarmsDayAnt3, .lblTxtTotalHourNearTagAlarms, _
+                    .lblTxtInsHoursCounter1, .lblTxtOutsHoursCounter1, .lblTxtInsHoursCounter2, .lblTxtOutsHoursCounter2, _
+                    .cmbMultThreshold, .cmbMultThresholdAnt1, .cmbMultThresholdAnt2, .cmbMultThresholdAnt3, _
+                    .cmbBlinksRxAnt1, .cmbOnTimeRxAnt1, .cmbOffTimeRxAnt1, _
+                    .cmbBlinksRxAnt2, .cmbOnTimeRxAnt2, .cmbOffTimeRxAnt2, _
+                    .cmbBlinksRxAnt3, .cmbOnTimeRxAnt3, .cmbOffTimeRxAnt3}
+                ctrl.Text = ""
+            Next
+            For Each ctrl In .GroupBoxAlarmsSound.Controls
+                If TypeOf ctrl Is ComboBox Then ctrl.Text = ""
+            Next
+            .chkSilenceTagAlarm.Checked = False
+            .optLinear.Checked = False
+            .optGraphical.Checked = True
+            .TabControlAntennasRX.SelectedIndex = 0
+            ClearSlideBars(.lblVL2, .pnlV2Buttons, .lblVL1, .pnlV1Buttons, .lblTemp, .pnlTempButtons, .GroupBoxSlideBarsRx, _
+                           .lblS1ValueAnt1, .lblN1ValueAnt1, .lblS2ValueAnt1, .lblN2ValueAnt1, _
+                           .lblS1ValueAnt2, .lblN1ValueAnt2, .lblS2ValueAnt2, .lblN2ValueAnt2, _
+                           .lblS1ValueAnt3, .lblN1ValueAnt3, .lblS2ValueAnt3, .lblN2ValueAnt3)
+        End With
+        brefresh_combovalue = False
+        ' The scope and discovery pictures are wiped by the next scan.
+        bClearGraphics = True
     End Sub
+
+    ''' <summary>
+    ''' Reads the open system once its channel and password are open (AccessSystem, RefreshParameters,
+    ''' ResetParameters): the version (71) gives model and firmware, then the read sequence of that model and
+    ''' firmware (GetCommands, sent by UpdateCommandsForVersion) fills the main window, which then shows the
+    ''' pages and controls of that model. An aborted read (TimeOutAnswer clears bAccessMachine) stops it.
+    ''' </summary>
+    Public Sub acces_machine(ByVal oKey As Object)
+        Dim vCmd() As Integer = New Integer() {71}
+
+        bAccessMachine = True
+        Call Reset_Controls()
+        stcmd_serialport.scmd_machine(71).sdata_tx = ""
+        stcmd_serialport.scmd_machine(71).sdata_rx = ""
+        SendSequenceToSystem(oKey, vCmd, True)
+        If bAccessMachine Then
+            UpdateCommandsForVersion(sMachineSelected)
+        End If
+        Call UpdateControlsForVersion()
+        bAccessMachine = False
+    End Sub
+
+    ''' <summary>
+    ''' The commands read from a system of that model and firmware, in order (after 71, which gives them). The
+    ''' report file keeps one line per command in this order, and its three "!TH" lines are taken back as 85, 86
+    ''' and 63 in that order; 98 (multipliers) comes before the thresholds 64-66 that it divides.
+    ''' </summary>
+    Public Function GetCommands(ByVal iModel As Integer, ByVal iVersion As Integer) As Integer()
+        Dim cmds As New List(Of Integer)
+        Dim bNew As Boolean = (iVersion >= 144 Or iModel = 8)   ' alarm groups, LCD texts, RS232 and silences
+
+        ' Status, clock, totals and counters; configuration bits.
+        cmds.AddRange(New Integer() {59, 69, 67, 127, 42})
+        Select Case iModel
+            Case 0, 1, 2
+                cmds.AddRange(New Integer() {49, 85, 86, 63, 50, 26, 8, 118, 43})
+                If iModel = 1 Then cmds.AddRange(New Integer() {17, 80})
+                If iModel = 2 Then cmds.Add(109)
+                If iModel <> 0 Then cmds.AddRange(New Integer() {110, 111, 112, 113})
+            Case 3, 4, 8
+                cmds.AddRange(New Integer() {15, 30, 80, 110, 111, 112, 113, 33, 114, 49, _
+                                             85, 86, 63, 98, 64, 65, 66, 50, 51, 52, 53, 26, 27, 28, 126, _
+                                             35, 36, 37, 38, 39, 40, 99, 100, 101, 19, 20, 21, 93, 92, 10})
+                If iModel = 8 Then cmds.AddRange(New Integer() {165, 170})
+                If iVersion >= 160 Or iModel = 8 Then cmds.Add(134)
+                If iModel = 4 Or iModel = 8 Then
+                    cmds.AddRange(New Integer() {82, 115})
+                    If iVersion >= 21 Or iModel = 8 Then cmds.Add(129)
+                End If
+                If bNew Then
+                    cmds.AddRange(New Integer() {154, 155, 156, 159, 160, 136, 139, 142, 145, 151, _
+                                                 41, 137, 140, 143, 150, 153, 141, 138, 144, 152})
+                    If iModel = 4 Or iModel = 8 Then cmds.AddRange(New Integer() {157, 158, 147, 149, 146, 148})
+                Else
+                    cmds.AddRange(New Integer() {8, 29})
+                End If
+                If iModel = 4 Or iModel = 8 Then cmds.AddRange(New Integer() {120, 121})
+                cmds.AddRange(New Integer() {17, 43})
+        End Select
+        Return cmds.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Enables and shows the main window's pages and controls for the open system's model and firmware (the live
+    ''' twin of UpdateReportControls); with no system open the pages stay disabled. Everything is disabled first,
+    ''' then enabled by model, so a system opened after a richer one keeps nothing of it.
+    ''' </summary>
+    Public Sub UpdateControlsForVersion()
+        Dim ctrl As Control
+        Dim InfoMachineActual As MachinesOnSystem_type
+        Dim iModel, iVersion As Integer
+        Dim bNew As Boolean
+
+        If sMachineSelected <> "" And MachinesOnSystem.ContainsKey(sMachineSelected) Then
+            InfoMachineActual = MachinesOnSystem.Item(sMachineSelected)
+        End If
+        iModel = InfoMachineActual.InfoVersion.iModel
+        iVersion = InfoMachineActual.InfoVersion.iVersion
+        bNew = (iModel = 3 Or iModel = 4) And iVersion >= 144 Or iModel = 8
+
+        With FormMainClass
+            .TabControlMain.Enabled = (sMachineSelected <> "" And Not InfoMachineActual.sSerial Is Nothing)
+
+            ' System page: clock for models 3, 4 and 8; near-tag total from firmware 144 (model 8 always).
+            .GroupBoxClock.Enabled = (iModel = 3 Or iModel = 4 Or iModel = 8)
+            .lblTotalHourNearTagAlarms.Enabled = bNew
+            .lblTxtTotalHourNearTagAlarms.Enabled = bNew
+            .chkMaster.Enabled = (iModel = 1)
+
+            ' Transmitter page: voltages and temperature for models 3, 4 (two loops) and 8 (one loop).
+            .GroupBoxVoltagesTemp.Visible = (iModel = 3 Or iModel = 4 Or iModel = 8)
+            .GroupBoxVoltagesTemp.Enabled = .GroupBoxVoltagesTemp.Visible
+            .pnlV2Buttons.Visible = (iModel <> 8)
+            .lblVoltageLoop2.Visible = (iModel <> 8)
+            .lblVL2.Visible = (iModel <> 8)
+
+            ' Receiver page: one antenna for models 0-2 (no second loop on model 2), three for 3, 4 and 8.
+            .cmbMultThreshold.Enabled = (iModel = 3 Or iModel = 4 Or iModel = 8)
+            For Each ctrl In New Control() {.PanelR1L2Signal, .PanelR1L2Noise, .lblS2ValueAnt1, .lblN2ValueAnt1}
+                ctrl.Visible = (iModel <> 2 And iModel <> 8)
+            Next
+            If iModel = 0 Or iModel = 1 Then
+                .GroupBoxSlideBarsRx.Text = FormLanguagesClass.DataGridLanguages(stconfig.ilanguage, 128).Value
+            ElseIf iModel = 2 Then
+                .GroupBoxSlideBarsRx.Text = FormLanguagesClass.DataGridLanguages(stconfig.ilanguage, 198).Value
+            Else
+                .GroupBoxSlideBarsRx.Text = .TabControlAntennasRX.TabPages(0).Text
+            End If
+
+            ' Alarm page: the tag-alarm count always; the rest by model and firmware.
+            For Each ctrl In .GroupBoxAlarmsSound.Controls
+                If TypeOf ctrl Is ComboBox Or TypeOf ctrl Is CheckBox Then ctrl.Enabled = False
+            Next
+            .cmbTimesTagAlarm.Enabled = True
+            If iModel = 3 Or iModel = 4 Or iModel = 8 Then
+                .chkSilenceTagAlarm.Enabled = True
+                .cmbOffTimeTagAlarm.Enabled = True
+                .cmbFirstBeepTimeTagAlarm.Enabled = True
+            End If
+            If bNew Then
+                For Each ctrl In New Control() {.cmbEvensBeepTagAlarm, .cmbOddsBeepTagAlarm, _
+                        .cmbTimesNearTag, .cmbFirstBeepTimeNearTag, .cmbOffTimeNearTag, .cmbEvensBeepTimeNearTag, .cmbOddsBeepTimeNearTag, _
+                        .cmbTimesJammerAlarm, .cmbFirstBeepTimeJammerAlarm, .cmbOffTimeJammerAlarm, .cmbEvensBeepTimeJammerAlarm, .cmbOddsBeepTimeJammerAlarm, _
+                        .cmbTimesBadSync, .cmbFirstBeepTimeBadSync, .cmbOffTimeBadSync, .cmbEvensBeepTimeBadSync, .cmbOddsBeepTimeBadSync, _
+                        .cmbTimesPCounterLocked, .cmbFirstBeepTimePCounterLocked, .cmbOffTimePCounterLocked, .cmbEvensBeepTimePCounterLocked, .cmbOddsBeepTimePCounterLocked}
+                    ctrl.Enabled = True
+                Next
+                If iModel = 4 Or iModel = 8 Then
+                    For Each ctrl In New Control() {.cmbTimesIns, .cmbFirstBeepTimeIns, .cmbOffTimeIns, .cmbEvensBeepTimeIns, .cmbOddsBeepTimeIns, _
+                            .cmbTimesOuts, .cmbFirstBeepTimeOuts, .cmbOffTimeOuts, .cmbEvensBeepTimeOuts, .cmbOddsBeepTimeOuts}
+                        ctrl.Enabled = True
+                    Next
+                End If
+            End If
+            ' Tag-alarm flashes of the receivers: models 3, 4 and 8.
+            For Each ctrl In New Control() {.GroupBoxRxAnt1Blinks, .GroupBoxRxAnt2Blinks, .GroupBoxRxAnt3Blinks}
+                ctrl.Enabled = (iModel = 3 Or iModel = 4 Or iModel = 8)
+            Next
+
+            ' People-counter page: models 4 and 8; the antenna icons from firmware 21 (model 8 always).
+            .TabPagePCounter.Enabled = (iModel = 4 Or iModel = 8)
+            .GroupBoxPC1.Enabled = .TabPagePCounter.Enabled
+            .GroupBoxPC2.Enabled = .TabPagePCounter.Enabled
+            .bttPCAutoConfig.Enabled = .TabPagePCounter.Enabled
+            For Each ctrl In New Control() {.lblAntRx1Side1, .lblAntRx1Side2, .lblAntRx2Side1, .lblAntRx2Side2}
+                ctrl.Enabled = (iModel = 4 And iVersion >= 21 Or iModel = 8)
+            Next
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' What a reply of the open system shows on the main window, as HandlerCommandReport does for the report's
+    ''' controls of the same names; model, hardware level, password and the counters of the hour are written back
+    ''' to its record. False for a reply to "!OC" that is neither the serial nor the OK (it is sent again).
+    ''' </summary>
+    Private Function UpdateSystemFromReply(ByVal iptr As Integer, ByVal strama As String) As Boolean
+        Dim mysystem As MachinesOnSystem_type = MachinesOnSystem.Item(sMachineSelected)
+        Dim bOK As Boolean = (strama = "!A0000000000")
+        Dim iValue As Integer
+
+        Select Case iptr
+            Case 71                                     ' model and firmware, hex at 5 and 7
+                mysystem.InfoVersion.iModel = Val("&H" & Mid(strama, 5, 2))
+                mysystem.InfoVersion.iVersion = Val("&H" & Mid(strama, 7, 2))
+            Case 32                                     ' open channel: echo of the serial or the OK
+                If Mid(strama, 5, 4) <> stcmd_serialport.scmd_machine(32).sdata_tx And Not bOK Then Return False
+                Return True
+            Case 22, 174                                ' maintenance password: recorded once accepted
+                If Not bOK Then Return True
+                mysystem.InfoPassword.bPasswordAsked = True
+                mysystem.bAccessMaintenance = True
+            Case 60, 175                                ' password
+                If Not bOK Then Return True
+                mysystem.InfoPassword.bPasswordAsked = True
+                mysystem.bAccessMaintenance = False
+                mysystem.InfoPassword.sPassword = stcmd_serialport.scmd_machine(iptr).sdata_tx
+            Case 23, 61                                 ' password changed
+                If Not bOK Then Return True
+                mysystem.InfoPassword.sPassword = stcmd_serialport.scmd_machine(iptr).sdata_tx
+            Case 59                                     ' serial, hardware and software levels
+                FormMainClass.lblTxtSerial.Text = Mid(strama, 5, 4)
+                FormMainClass.lblTxtHardLevel.Text = Mid(strama, 9, 4)
+                FormMainClass.lblTxtSoftLevel.Text = Mid(strama, 13, 4)
+                mysystem.InfoVersion.iHardwareLevel = Val("&H" + Mid(strama, 9, 4))
+            Case 163                                    ' counters of the current hour (history window)
+                mysystem.AlarmHour = GetHourData(mysystem, strama)
+            Case 69
+                UpdateTime(strama)
+                Return True
+            Case 127
+                UpdatePeopleCounter(mysystem, strama)
+                Return True
+            Case 42                                     ' configuration bits: bit 10 master
+                Try
+                    iValue = CUShort("&H" & Mid(strama, 5, 4))
+                Catch
+                    iValue = 0
+                End Try
+                FormMainClass.chkMaster.Checked = (iValue And 1024) <> 0
+                Return True
+            Case Else
+                Return True
+        End Select
+        If MachinesOnSystem.ContainsKey(sMachineSelected) Then
+            MachinesOnSystem.Item(sMachineSelected) = mysystem
+        End If
+        Return True
+    End Function
 
 End Module

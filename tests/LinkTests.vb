@@ -113,61 +113,9 @@ Public Class LinkTests
         Assert.Equal(2, MachinesOnSystem.Count)
     End Sub
 
-    Private Sub SetLink(ByVal iType As Integer, ByVal iPort As Integer)
-        stconfig.icommunication_type = iType
-        stconfig.sip = "127.0.0.1"
-        stconfig.sport_ip = CStr(iPort)
-        FormSettingsClass.rbTCPServer.Checked = (iType = 3)
-        FormSettingsClass.txtIP.Text = stconfig.sip
-        FormSettingsClass.txtIP_PORT.Text = stconfig.sport_ip
-    End Sub
-
-    Private Function LanguageRow(ByVal iRow As Integer) As String
-        Return CStr(FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, iRow).Value)
-    End Function
-
-    ' The stand-in on a copy of its two-controller state file; returns once it listens or tries to connect.
-    Private Function StartController(ByVal sMode As String, ByVal iPort As Integer) As Process
-        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim sState As String = Path.Combine(Path.GetTempPath(), "two-gates-" & iPort & ".txt")
-        File.Copy(Path.Combine(sDir, "two-gates.txt"), sState, True)
-        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & sState & """ " & sMode & " " & iPort)
-        oInfo.UseShellExecute = False
-        oInfo.RedirectStandardOutput = True
-        Dim oProcess As Process = Process.Start(oInfo)
-        If sMode = "listen" Then oProcess.StandardOutput.ReadLine()
-        Return oProcess
-    End Function
-
-    Private Function FreePort() As Integer
-        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        oListener.Start()
-        Dim iPort As Integer = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
-        oListener.Stop()
-        Return iPort
-    End Function
-
     Private Sub Write(ByVal oStream As Net.Sockets.NetworkStream, ByVal sText As String)
         Dim bytes() As Byte = Text.Encoding.ASCII.GetBytes(sText)
         oStream.Write(bytes, 0, bytes.Length)
-    End Sub
-
-    ' Lets the program's timers run (the tests run on the windows' thread).
-    Private Sub Pump(ByVal iMilliseconds As Integer)
-        Dim tEnd As Date = Date.Now.AddMilliseconds(iMilliseconds)
-        While Date.Now < tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
-
-    Private Sub WaitFor(ByVal bCondition As Func(Of Boolean))
-        Dim tEnd As Date = Date.Now.AddSeconds(20)
-        While Not bCondition() And Date.Now < tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(bCondition())
     End Sub
 
     ' The text of the message box that the action shows (MsgBox), closed as the user would close it.
