@@ -87,6 +87,8 @@ Public Class OpenSystemTests
             Assert.Contains(LanguageRow(246), DialogAnswerer.Shown(0))
             Assert.InRange(CInt(StateValue(iPort, "0815", "clock")), -2, 2)
         Finally
+            ' An answer that no prompt took is used up here, so that it does not answer another test's dialog.
+            If DialogAnswerer.Shown.Count = 0 Then MsgBox("")
             SetConnection(0)
             oController.Kill()
         End Try
