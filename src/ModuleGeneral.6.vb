@@ -254,6 +254,7 @@ Partial Module ModuleGeneral
         scope_on = False
         discovery_on = False
         bAccessMachine = False
+        Timer_1seg.Enabled = False
         If bStatusConnection = 0 Then
             ClearPhysicalLayerData()
             MachinesOnSystem.Clear()
@@ -321,6 +322,8 @@ Partial Module ModuleGeneral
             UpdateCommandsForVersion(sMachineSelected)
         End If
         Call UpdateControlsForVersion()
+        ' From now on the open system is polled (Timer_1seg: its clock and counters on the first page).
+        Timer_1seg.Enabled = bAccessMachine
         bAccessMachine = False
     End Sub
 

@@ -31,6 +31,9 @@ Public Class OpenSystemTests
                 Dim mysystem As MachinesOnSystem_type = MachinesOnSystem("0815")
                 Assert.Equal(4, mysystem.InfoVersion.iModel)
                 Assert.Equal(145, mysystem.InfoVersion.iVersion)
+                ' The open system is polled: its clock goes on.
+                Dim tRead As Date = .pickerTime.Value
+                WaitFor(Function() .pickerTime.Value > tRead)
 
                 .MenuCloseSystem.PerformClick()
                 Assert.False(.TabControlMain.Enabled)
