@@ -492,7 +492,9 @@ Partial Module ModuleGeneral
             Case 163                                    ' counters of the current hour (history window)
                 mysystem.AlarmHour = GetHourData(mysystem, strama)
             Case 69
-                UpdateTime(strama)
+                ' After the scan that took this reply: when the clock is off UpdateTime asks and sends 68, whose
+                ' reply only a later scan can take.
+                FormMainClass.BeginInvoke(New Action(Of String)(AddressOf UpdateTime), strama)
                 Return True
             Case 127
                 UpdatePeopleCounter(mysystem, strama)

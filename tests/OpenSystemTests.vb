@@ -65,7 +65,8 @@ Public Class OpenSystemTests
     End Sub
 
     ' Readings within 15 minutes of the PC's clock pass; beyond, the fourth reading in a row asks (row 246), and OK
-    ' sets the controller's clock to the PC's (command 68).
+    ' sets the controller's clock to the PC's (command 68). The fourth is the polled reading of a controller an hour
+    ' ahead.
     <Fact>
     Public Sub ClockDriftPromptsOnTheFourthReadingAndOKSetsTheControllerClock()
         Dim iPort As Integer = FreePort()
@@ -75,9 +76,11 @@ Public Class OpenSystemTests
             ConnectAndSearch(iPort)
             OpenSystem("0815", "1234")
             Timer_1seg.Enabled = False
+            Pump(300)
             ErrorTimesHora = 0
 
-            DialogAnswerer.Answer("OK")
+            ' OK for the prompt; Abort for a reply that would not come.
+            DialogAnswerer.Answer("OK", "Abort")
             For i As Integer = 1 To 4
                 UpdateTime(ClockFrame(Date.Now.AddMinutes(10)))
             Next
@@ -85,13 +88,17 @@ Public Class OpenSystemTests
                 UpdateTime(ClockFrame(Date.Now.AddMinutes(60)))
             Next
             Assert.Empty(DialogAnswerer.Shown)
-            UpdateTime(ClockFrame(Date.Now.AddMinutes(60)))
-            Assert.Equal(1, DialogAnswerer.Shown.Count)
+            Timer_1seg.Enabled = True
+            WaitFor(Function() DialogAnswerer.Shown.Count > 0)
             Assert.Contains(LanguageRow(246), DialogAnswerer.Shown(0))
-            Assert.InRange(CInt(StateValue(iPort, "0815", "clock")), -2, 2)
+            WaitFor(Function() Math.Abs(CInt(StateValue(iPort, "0815", "clock"))) <= 2)
+            Pump(1000)
+            Assert.Equal(1, DialogAnswerer.Shown.Count)
         Finally
-            ' An answer that no prompt took is used up here, so that it does not answer another test's dialog.
-            If DialogAnswerer.Shown.Count = 0 Then MsgBox("")
+            ' Answers that no dialog took are used up here, so that they do not answer another test's dialogs.
+            For i As Integer = DialogAnswerer.Shown.Count To 1
+                MsgBox("")
+            Next
             SetConnection(0)
             oController.Kill()
         End Try
