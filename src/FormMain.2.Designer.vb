@@ -472,6 +472,11 @@ Partial Class FormMain
     Friend WithEvents lblAntRx1Side2 As System.Windows.Forms.Label
     Friend WithEvents lblAntRx2Side1 As System.Windows.Forms.Label
     Friend WithEvents lblAntRx2Side2 As System.Windows.Forms.Label
+    Friend WithEvents lblAntTxSide1 As System.Windows.Forms.Label
+    Friend WithEvents lblAntTxSide2 As System.Windows.Forms.Label
+    Friend WithEvents lblTX As System.Windows.Forms.Label
+    Friend WithEvents lblRX1 As System.Windows.Forms.Label
+    Friend WithEvents lblRX2 As System.Windows.Forms.Label
     Friend WithEvents pctSystems As System.Windows.Forms.PictureBox
     Friend WithEvents bttPCAutoConfig As System.Windows.Forms.Button
 End Class

@@ -504,6 +504,11 @@ Partial Class FormMain
         Me.lblAntRx1Side2 = New System.Windows.Forms.Label
         Me.lblAntRx2Side1 = New System.Windows.Forms.Label
         Me.lblAntRx2Side2 = New System.Windows.Forms.Label
+        Me.lblAntTxSide1 = New System.Windows.Forms.Label
+        Me.lblAntTxSide2 = New System.Windows.Forms.Label
+        Me.lblTX = New System.Windows.Forms.Label
+        Me.lblRX1 = New System.Windows.Forms.Label
+        Me.lblRX2 = New System.Windows.Forms.Label
         Me.pctSystems = New System.Windows.Forms.PictureBox
         Me.bttPCAutoConfig = New System.Windows.Forms.Button
         Me.MenuStripMain.SuspendLayout()
@@ -5055,6 +5060,11 @@ Partial Class FormMain
         Me.pnlPCPicture.Controls.Add(Me.lblAntRx1Side2)
         Me.pnlPCPicture.Controls.Add(Me.lblAntRx2Side1)
         Me.pnlPCPicture.Controls.Add(Me.lblAntRx2Side2)
+        Me.pnlPCPicture.Controls.Add(Me.lblAntTxSide1)
+        Me.pnlPCPicture.Controls.Add(Me.lblAntTxSide2)
+        Me.pnlPCPicture.Controls.Add(Me.lblTX)
+        Me.pnlPCPicture.Controls.Add(Me.lblRX1)
+        Me.pnlPCPicture.Controls.Add(Me.lblRX2)
         Me.pnlPCPicture.Controls.Add(Me.pctSystems)
         Me.pnlPCPicture.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlPCPicture.Location = New System.Drawing.Point(256, 8)
@@ -5113,6 +5123,48 @@ Partial Class FormMain
         Me.lblAntRx2Side2.Name = "lblAntRx2Side2"
         Me.lblAntRx2Side2.Size = New System.Drawing.Size(16, 16)
         Me.lblAntRx2Side2.TabIndex = 5
+        '
+        'lblAntTxSide1
+        '
+        Me.lblAntTxSide1.ImageList = Me.ImageListAntennas
+        Me.lblAntTxSide1.Location = New System.Drawing.Point(293, 33)
+        Me.lblAntTxSide1.Name = "lblAntTxSide1"
+        Me.lblAntTxSide1.Size = New System.Drawing.Size(16, 16)
+        Me.lblAntTxSide1.TabIndex = 7
+        '
+        'lblAntTxSide2
+        '
+        Me.lblAntTxSide2.ImageList = Me.ImageListAntennas
+        Me.lblAntTxSide2.Location = New System.Drawing.Point(385, 33)
+        Me.lblAntTxSide2.Name = "lblAntTxSide2"
+        Me.lblAntTxSide2.Size = New System.Drawing.Size(16, 16)
+        Me.lblAntTxSide2.TabIndex = 8
+        '
+        'lblTX
+        '
+        Me.lblTX.AutoSize = True
+        Me.lblTX.Location = New System.Drawing.Point(280, 120)
+        Me.lblTX.Name = "lblTX"
+        Me.lblTX.TabIndex = 9
+        Me.lblTX.Text = "TX"
+        '
+        'lblRX1
+        '
+        Me.lblRX1.AutoSize = True
+        Me.lblRX1.Location = New System.Drawing.Point(133, 120)
+        Me.lblRX1.Name = "lblRX1"
+        Me.lblRX1.TabIndex = 10
+        Me.lblRX1.Text = "RX1"
+        Me.lblRX1.Visible = False
+        '
+        'lblRX2
+        '
+        Me.lblRX2.AutoSize = True
+        Me.lblRX2.Location = New System.Drawing.Point(463, 120)
+        Me.lblRX2.Name = "lblRX2"
+        Me.lblRX2.TabIndex = 11
+        Me.lblRX2.Text = "RX2"
+        Me.lblRX2.Visible = False
         '
         'pctSystems
         '

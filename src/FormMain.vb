@@ -145,6 +145,7 @@ Public Class FormMain
     Private Sub bttPCAutoConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttPCAutoConfig.Click
         Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sMachineSelected)
         GetAntennasPosition(mysystem, False)
+        DisplayConfigurationPeopleCounter(mysystem)
     End Sub
 
     ' Models 0-2, and 3-4 before version 144, keep the tag-alarm sound in command 8 (SendMachineBZ).

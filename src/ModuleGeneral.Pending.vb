@@ -12,21 +12,4 @@ Partial Module ModuleGeneral
     Public Sub UpdateControlsForVersion()
     End Sub
 
-
-
-    Public Sub ConfigSystemTransmitterRX1A(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
-    End Sub
-
-    Public Sub ConfigSystemTransmitterRX1B(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
-    End Sub
-
-    Public Sub ConfigSystemTransmitterRX2A(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
-    End Sub
-
-    Public Sub ConfigSystemTransmitterRX2B(ByVal sSerial As String, ByRef InfoMachineActual As MachinesOnSystem_type, ByVal bUseFormCorridors As Boolean)
-    End Sub
-
-
-
-
 End Module
