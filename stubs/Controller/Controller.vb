@@ -238,6 +238,7 @@ Partial Module Controller
                     SetValue(unit, "c082", sPC)
                 End If
                 Return Frame(sCmdRx(82), sPC)
+            Case 83, 84, 98, 129 : Return ParameterAnswer(iCmd, sData, unit)   ' parameters (Controller.Parameters.vb)
             Case 13, 48, 81, 87, 89                     ' displays (Controller.Displays.vb)
                 Return DisplayAnswer(iCmd, sData, unit)
             Case 12                                     ' history of the day MMDD

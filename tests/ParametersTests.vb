@@ -1,0 +1,210 @@
+' The parameters of an open system on the main window (alarm groups, flashes, receivers, antenna icons): a change
+' sent to the controller stand-in and read back, the encodings of the Send* routines and the decoding of the same
+' replies (UpdateParametersFromReply).
+<Collection("Program")>
+Public Class ParametersTests
+
+    Public Sub New()
+        ProgramFixture.Start()
+        SetConnection(0)
+    End Sub
+
+    <Fact>
+    Public Sub TagAlarmChangeIsSentAndReadBackOnRefresh()
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort)
+        Try
+            OpenSystem(iPort, "0815", "00001234")
+            With FormMainClass
+                Assert.Equal("0.5", .cmbFirstBeepTimeTagAlarm.Text)
+                .cmbFirstBeepTimeTagAlarm.SelectedIndex = 7
+                Assert.Contains("c154=00040070003000200010", File.ReadAllText(StateFile(iPort)))
+                brefresh_combovalue = True
+                .cmbFirstBeepTimeTagAlarm.Text = ""
+                brefresh_combovalue = False
+                ReadParameters()
+                Assert.Equal("0.7", .cmbFirstBeepTimeTagAlarm.Text)
+                Assert.Equal("5", .cmbTimesTagAlarm.Text)
+            End With
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
+    End Sub
+
+    ' Index -> hex fields, and the fallbacks when a text matches no item (or the first item of the off, evens
+    ' and odds lists): the Send* routines fill sdata_tx before sending (nothing goes out while disconnected).
+    <Fact>
+    Public Sub SendRoutinesEncodeTheComboIndexes()
+        Dim mysystem As New MachinesOnSystem_type
+        mysystem.sSerial = "0815"
+        mysystem.InfoVersion.iModel = 4
+        MachinesOnSystem("0815") = mysystem
+        sMachineSelected = "0815"
+        brefresh_combovalue = True
+        With FormMainClass
+            SetTexts(.cmbTimesTagAlarm, "5", .cmbFirstBeepTimeTagAlarm, "0.3", .cmbOffTimeTagAlarm, "0.0", .cmbEvensBeepTagAlarm, "x", .cmbOddsBeepTagAlarm, "1.0")
+            SendMachineZ1(mysystem)
+            Assert.Equal("000400300016001600A0", stcmd_serialport.scmd_machine(154).sdata_tx)
+            SetTexts(.cmbTimesTagAlarm, "99", .cmbFirstBeepTimeTagAlarm, "9.99", .cmbOffTimeTagAlarm, "0.1", .cmbEvensBeepTagAlarm, "0.2", .cmbOddsBeepTagAlarm, "0.3")
+            SendMachineZ1(mysystem)
+            Assert.Equal("00050016001000200030", stcmd_serialport.scmd_machine(154).sdata_tx)
+
+            ' Flashes: (on + 1) * 1024 or 256, (off + 1) * 32, blinks; nothing selected counts 0.
+            .cmbOnTimeRxAnt2.SelectedIndex = 1
+            .cmbOffTimeRxAnt2.SelectedIndex = 0
+            .cmbBlinksRxAnt2.Text = "3"
+            SendMachineL2()
+            Assert.Equal("0223", stcmd_serialport.scmd_machine(20).sdata_tx)
+            .cmbOnTimeRxAnt1.SelectedIndex = -1
+            .cmbOffTimeRxAnt1.SelectedIndex = 2
+            .cmbBlinksRxAnt1.Text = "4"
+            SendMachineL1()
+            Assert.Equal("0064", stcmd_serialport.scmd_machine(19).sdata_tx)
+
+            ' Old tag-alarm sound (8): models 3/4/8 add first beep and off time; silence sends times 0.
+            SetTexts(.cmbTimesTagAlarm, "3", .cmbFirstBeepTimeTagAlarm, "0.0", .cmbOffTimeTagAlarm, "0.1", .cmbEvensBeepTagAlarm, "", .cmbOddsBeepTagAlarm, "")
+            SendMachineBZ()
+            Assert.Equal("0443", stcmd_serialport.scmd_machine(8).sdata_tx)
+            SendMachineBZ(True)
+            Assert.Equal("0440", stcmd_serialport.scmd_machine(8).sdata_tx)
+
+            ' Antenna icons: one decimal digit per receiver, PCTX2 * 2 + PCTX1; the multiplier as a register write.
+            SendMachineIR_("0815", 1, 1, 0, 1)
+            Assert.Equal("0031", stcmd_serialport.scmd_machine(129).sdata_tx)
+            SendMultiplierVAC(10)
+            Assert.Equal("001900000AAA", stcmd_serialport.scmd_machine(128).sdata_tx)
+            Assert.Equal("10", .cmbMultThresholdAnt3.Text)
+        End With
+        brefresh_combovalue = False
+    End Sub
+
+    ' The replies shown on the same controls, without sending anything back (the handlers are held off).
+    <Fact>
+    Public Sub RepliesAreShownOnTheMainWindowWithoutSendingBack()
+        Dim mysystem As New MachinesOnSystem_type
+        mysystem.sSerial = "0815"
+        mysystem.InfoVersion.iModel = 4
+        mysystem.InfoVersion.iVersion = 145
+        MachinesOnSystem("0815") = mysystem
+        sMachineSelected = "0815"
+        stcmd_serialport.scmd_machine(155).sdata_tx = ""
+        With FormMainClass
+            UpdateParametersFromReply(155, "!A040004007000300020000F0000")
+            Assert.Equal("5", .cmbTimesNearTag.Text)
+            Assert.Equal("0.7", .cmbFirstBeepTimeNearTag.Text)
+            Assert.Equal("0.3", .cmbOffTimeNearTag.Text)
+            Assert.Equal("0.2", .cmbEvensBeepTimeNearTag.Text)
+            Assert.Equal("0.0", .cmbOddsBeepTimeNearTag.Text)
+            Assert.Equal("", stcmd_serialport.scmd_machine(155).sdata_tx)
+            Assert.False(brefresh_combovalue)
+
+            ' Flashes of antenna 2 as SendMachineL2 encodes them (0223: on item 1, off item 0, 3 blinks).
+            UpdateParametersFromReply(20, "!A00022302230")
+            Assert.Equal(1, .cmbOnTimeRxAnt2.SelectedIndex)
+            Assert.Equal(0, .cmbOffTimeRxAnt2.SelectedIndex)
+            Assert.Equal("3", .cmbBlinksRxAnt2.Text)
+
+            UpdateParametersFromReply(129, "!A00003100310")
+            Assert.Equal("ON", .lblAntRx2Side2.Tag)
+            Assert.Equal("ON", .lblAntRx2Side1.Tag)
+            Assert.Equal("OFF", .lblAntRx1Side2.Tag)
+            Assert.Equal("ON", .lblAntRx1Side1.Tag)
+            UpdateParametersFromReply(82, "!A00010001000")
+            Assert.Equal("ON", .lblIcoPCounter2.Tag)
+            Assert.Equal("OFF", .lblIcoPCounter1.Tag)
+
+            ' Multipliers: one for all before firmware 171, one digit per antenna after.
+            UpdateParametersFromReply(98, "!A00000200020")
+            Assert.Equal("2", .cmbMultThresholdAnt3.Text)
+            mysystem.InfoVersion.iVersion = 180
+            MachinesOnSystem("0815") = mysystem
+            UpdateParametersFromReply(98, "!A00032103210")
+            Assert.Equal("1", .cmbMultThresholdAnt1.Text)
+            Assert.Equal("3", .cmbMultThresholdAnt3.Text)
+
+            ' Old firmware's tag-alarm sound (8), as SendMachineBZ encodes it; newer firmware leaves it alone.
+            Dim sTimes As String = .cmbTimesTagAlarm.Text
+            UpdateParametersFromReply(8, "!A00001F001F0")
+            Assert.Equal(sTimes, .cmbTimesTagAlarm.Text)
+            mysystem.InfoVersion.iVersion = 100
+            MachinesOnSystem("0815") = mysystem
+            UpdateParametersFromReply(8, "!A00044304430")
+            Assert.Equal("3", .cmbTimesTagAlarm.Text)
+            Assert.True(.chkSilenceTagAlarm.Checked)
+            Assert.Equal(0, .cmbFirstBeepTimeTagAlarm.SelectedIndex)
+            Assert.Equal(1, .cmbOffTimeTagAlarm.SelectedIndex)
+        End With
+    End Sub
+
+    Private Sub SetTexts(ByVal ParamArray args() As Object)
+        For i As Integer = 0 To args.Length - 1 Step 2
+            CType(args(i), ComboBox).Text = CStr(args(i + 1))
+        Next
+    End Sub
+
+    ' Connects to the stand-in, lists its systems and opens one with its password.
+    Private Sub OpenSystem(ByVal iPort As Integer, ByVal sSerial As String, ByVal sPassword As String)
+        SetLink(2, iPort)
+        FormMainClass.MenuConnect.PerformClick()
+        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+        Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sSerial)
+        Assert.True(bOpenChannel(mysystem.oKey, sSerial, False))
+        Assert.True(IsPasswordCorrect(sPassword, sSerial, False, False, False))
+        SendSequenceToSystem(mysystem.oKey, New Integer() {71}, False)
+        mysystem = MachinesOnSystem(sSerial)
+        mysystem.InfoVersion.iModel = CInt(Val("&H" & Mid(stcmd_serialport.scmd_machine(71).sdata_rx, 5, 2)))
+        mysystem.InfoVersion.iVersion = CInt(Val("&H" & Mid(stcmd_serialport.scmd_machine(71).sdata_rx, 7, 2)))
+        MachinesOnSystem(sSerial) = mysystem
+        ReadParameters()
+    End Sub
+
+    Private Sub ReadParameters()
+        Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sMachineSelected)
+        SendSequenceToSystem(mysystem.oKey, New Integer() {154, 155, 19, 20, 21, 98, 129, 82}, False)
+    End Sub
+
+    ' (Until the shared test helpers land.)
+    Private Sub SetLink(ByVal iType As Integer, ByVal iPort As Integer)
+        stconfig.icommunication_type = iType
+        stconfig.sip = "127.0.0.1"
+        stconfig.sport_ip = CStr(iPort)
+        FormSettingsClass.rbTCPServer.Checked = (iType = 3)
+        FormSettingsClass.txtIP.Text = stconfig.sip
+        FormSettingsClass.txtIP_PORT.Text = stconfig.sport_ip
+    End Sub
+
+    Private Function StateFile(ByVal iPort As Integer) As String
+        Return Path.Combine(Path.GetTempPath(), "two-gates-p" & iPort & ".txt")
+    End Function
+
+    Private Function StartController(ByVal sMode As String, ByVal iPort As Integer) As Process
+        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
+        File.Copy(Path.Combine(sDir, "two-gates.txt"), StateFile(iPort), True)
+        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & StateFile(iPort) & """ " & sMode & " " & iPort)
+        oInfo.UseShellExecute = False
+        oInfo.RedirectStandardOutput = True
+        Dim oProcess As Process = Process.Start(oInfo)
+        If sMode = "listen" Then oProcess.StandardOutput.ReadLine()
+        Return oProcess
+    End Function
+
+    Private Function FreePort() As Integer
+        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oListener.Start()
+        Dim iPort As Integer = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
+        oListener.Stop()
+        Return iPort
+    End Function
+
+    Private Sub WaitFor(ByVal bCondition As Func(Of Boolean))
+        Dim tEnd As Date = Date.Now.AddSeconds(20)
+        While Not bCondition() And Date.Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(bCondition())
+    End Sub
+
+End Class
