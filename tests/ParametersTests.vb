@@ -32,6 +32,39 @@ Public Class ParametersTests
         End Try
     End Sub
 
+    ' The people-counter auto configuration (split RX1-TX-RX2, command 62 = 3): the receivers that see each beam of
+    ' 0815's counters, on 0815 and on 0145, drawn as the split layout; both controllers keep their receivers and
+    ' counters.
+    <Fact>
+    Public Sub AutoConfigurationFindsTheReceiversOfEachBeam()
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort)
+        Try
+            OpenSystem(iPort, "0815", "00001234")
+            Dim other As MachinesOnSystem_type = MachinesOnSystem("0145")
+            other.InfoPassword.bPasswordAsked = True
+            other.InfoPassword.sPassword = "00005678"
+            MachinesOnSystem("0145") = other
+            FormMainClass.TabControlMain.Enabled = True
+            FormMainClass.TabControlMain.SelectedTab = FormMainClass.TabPagePCounter
+            FormMainClass.bttPCAutoConfig.PerformClick()
+            Dim mysystem As MachinesOnSystem_type = MachinesOnSystem("0815")
+            Assert.Equal("0815", mysystem.InfoPC1.sSystemRx1A)
+            Assert.Equal("0815", mysystem.InfoPC2.sSystemRx2B)
+            Assert.Equal("0145", mysystem.InfoPC2.sSystemRx1B)
+            Assert.Equal("", mysystem.InfoPC1.sSystemRx2B)
+            Assert.Equal(POSITION_SPLIT_010, mysystem.iAntennasPositionView1)
+            Assert.True(FormMainClass.lblRX2.Visible)
+            Dim sState As String = File.ReadAllText(StateFile(iPort))
+            Assert.Contains("c082=0101", sState)
+            Assert.Contains("c129=0031", sState)
+            Assert.Contains("c129=0000", sState)
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
+    End Sub
+
     ' Index -> hex fields, and the fallbacks when a text matches no item (or the first item of the off, evens
     ' and odds lists): the Send* routines fill sdata_tx before sending (nothing goes out while disconnected).
     <Fact>
@@ -162,7 +195,7 @@ Public Class ParametersTests
 
     Private Sub ReadParameters()
         Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sMachineSelected)
-        SendSequenceToSystem(mysystem.oKey, New Integer() {154, 155, 19, 20, 21, 98, 129, 82}, False)
+        SendSequenceToSystem(mysystem.oKey, New Integer() {154, 155, 19, 20, 21, 98, 62, 82, 129}, False)
     End Sub
 
     ' (Until the shared test helpers land.)

@@ -4,7 +4,7 @@
 '     98: the threshold multipliers, kept in register form "0HHH" (the 128 write, digit per antenna 3, 2, 1);
 '         models 3, 4, 8 before firmware 171 and at 172 answer one multiplier for all antennas.
 '     129: digits 7 and 8 = the receiver flags of receiver 2 and 1 (PCTX2 * 2 + PCTX1) as written; the reply
-'         also gives in digits 5 and 6, with the same bits, the enabled receiver sides of receiver 2 and 1 that
+'         (digits 5 and 6 are not written) also gives in digits 5 and 6, with the same bits, the enabled receiver sides of receiver 2 and 1 that
 '         see a beam now. State keys rx1a, rx1b, rx2a, rx2b = "SSSS.N": that receiver side (a = side 1,
 '         b = side 2) faces the beam of people counter N of controller SSSS, lit while that counter is on (c082).
 ' The defaults that the reset commands (45, 46, 102-104) put back are the dNNN lines of the state file.
@@ -28,7 +28,7 @@ Partial Module Controller
                 If (iModel = 3 Or iModel = 4 Or iModel = 8) And (iVersion < 171 Or iVersion = 172) Then sMult = "000" & sMult.Substring(3)
                 Return Frame(sCmdRx(98), sMult)
             Case 129
-                If sData <> "" Then SetValue(unit, "c129", Strings.Right(sData.PadLeft(4, "0"c), 4))
+                If sData <> "" Then SetValue(unit, "c129", "00" & Strings.Right(sData.PadLeft(4, "0"c), 2))
                 Dim sFlags As String = GetValue(unit, "c129").PadLeft(4, "0"c).Substring(2)
                 Return Frame(sCmdRx(129), BeamsSeen(unit, 2, sFlags(0)) & BeamsSeen(unit, 1, sFlags(1)) & sFlags)
         End Select
