@@ -350,8 +350,8 @@ Partial Module ModuleCommunication
             Dim iResult As Integer
             Dim bState As Boolean
             Try
-                fechaest = Format(FormMainClass.pickerTime.Value, "dd/MM/yy hh:mm:ss tt")
-                fechasys = Format(Date.Now, "dd/MM/yy hh:mm:ss tt")
+                fechaest = FormMainClass.pickerTime.Value
+                fechasys = Date.Now
                 iResult = DateDiff(DateInterval.Minute, fechaest, fechasys)
                 ' A drift of more than 15 minutes either way must be seen on three calls first.
                 ' The fourth such call prompts the user, and any reading within range resets the

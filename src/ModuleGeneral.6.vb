@@ -351,7 +351,7 @@ Partial Module ModuleGeneral
                 If iModel = 8 Then cmds.AddRange(New Integer() {165, 170})
                 If iVersion >= 160 Or iModel = 8 Then cmds.Add(134)
                 If iModel = 4 Or iModel = 8 Then
-                    cmds.AddRange(New Integer() {82, 115})
+                    cmds.AddRange(New Integer() {62, 82, 115})
                     If iVersion >= 21 Or iModel = 8 Then cmds.Add(129)
                 End If
                 If bNew Then
