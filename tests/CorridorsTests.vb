@@ -12,9 +12,13 @@ Public Class CorridorsTests
 
     <Fact>
     Public Sub CorridorsFileGroupsTheFoundSystemsCheckedByPassword()
-        Dim iPort As Integer = ControllerFreePort()
-        Using oController As Process = ControllerStart(iPort)
-            ConnectAndSearch(iPort)
+        Dim iPort As Integer = FreePort()
+        Using oController As Process = StartController("listen", iPort)
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            Try
             File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
             FormCorridorClass.Show()
             Dim tv As TreeView = FormCorridorClass.TreeViewCorridors
@@ -48,8 +52,11 @@ Public Class CorridorsTests
             Assert.Equal({"Exit", "Main entrance"}, tv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(s) s).ToArray())
             FormCorridorClass.Hide()
             Assert.False(bFormCorridorVisible)
-            FormMainClass.MenuDisconnect.PerformClick()
-            oController.Kill()
+            Finally
+                FormCorridorClass.Hide()
+                FormMainClass.MenuDisconnect.PerformClick()
+                oController.Kill()
+            End Try
         End Using
     End Sub
 
@@ -58,38 +65,5 @@ Public Class CorridorsTests
         m.InfoPassword.sPassword = sPass
         MachinesOnSystem(sSerial) = m
     End Sub
-
-    Private Sub ConnectAndSearch(ByVal iPort As Integer)
-        stconfig.icommunication_type = 2
-        stconfig.sip = "127.0.0.1"
-        stconfig.sport_ip = CStr(iPort)
-        FormSettingsClass.rbTCPServer.Checked = False
-        FormMainClass.MenuConnect.PerformClick()
-        Dim tEnd As Date = Date.Now.AddSeconds(20)
-        While FormMainClass.TreeViewChannels.Nodes.Count < 2 And Date.Now < tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-    End Sub
-
-    Private Function ControllerStart(ByVal iPort As Integer) As Process
-        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim sState As String = Path.Combine(Path.GetTempPath(), "two-gates-" & iPort & ".txt")
-        File.Copy(Path.Combine(sDir, "two-gates.txt"), sState, True)
-        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & sState & """ listen " & iPort)
-        oInfo.UseShellExecute = False
-        oInfo.RedirectStandardOutput = True
-        Dim oProcess As Process = Process.Start(oInfo)
-        oProcess.StandardOutput.ReadLine()
-        Return oProcess
-    End Function
-
-    Private Function ControllerFreePort() As Integer
-        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        oListener.Start()
-        ControllerFreePort = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
-        oListener.Stop()
-    End Function
 
 End Class

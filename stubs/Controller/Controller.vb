@@ -168,6 +168,15 @@ Partial Module Controller
                     End If
                 Next
                 Return ""
+            Case 173                                    ' maintenance access for a serial: that controller's channel opens
+                OpenUnit = Nothing
+                For Each unit In Units
+                    If String.Equals(unit("serial"), sData, StringComparison.OrdinalIgnoreCase) Then
+                        OpenUnit = unit
+                        Return Frame("!A00", "0000")
+                    End If
+                Next
+                Return ""
             Case 108                                    ' !CI + serial: that controller answers its channel ID
                 For Each unit In Units
                     If sData <> "" And String.Equals(unit("serial"), sData, StringComparison.OrdinalIgnoreCase) Then
@@ -196,8 +205,6 @@ Partial Module Controller
         Select Case iCmd
             Case 22, 60, 174, 175                       ' password check
                 Return If(sData = GetValue(unit, "password"), sOK, sError)
-            Case 173                                    ' maintenance access question for a serial
-                Return If(String.Equals(sData, unit("serial"), StringComparison.OrdinalIgnoreCase), sOK, sError)
             Case 23, 61                                 ' password change
                 If sData = "" Then Return sError
                 SetValue(unit, "password", sData)
