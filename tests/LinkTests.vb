@@ -27,6 +27,26 @@ Public Class LinkTests
         End Try
     End Sub
 
+    ' The keyboard window: a command picked from its list goes to the link, and the reply shows in its text.
+    <Fact>
+    Public Sub KeyboardSendsAPickedCommandAndShowsTheTraffic()
+        Dim iPort As Integer = FreePort()
+        Using oController As Process = StartController("listen", iPort)
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            FormKeyboardClass.Show()
+            FormKeyboardClass.TextBoxKeyboard.Clear()
+            FormKeyboardClass.cmbCommands.SelectedIndex = FormKeyboardClass.cmbCommands.FindStringExact("!ST")
+            FormKeyboardClass.bttSend.PerformClick()
+            WaitFor(Function() FormKeyboardClass.TextBoxKeyboard.Text.Contains("!S080145"))
+            FormKeyboardClass.Hide()
+            FormMainClass.MenuDisconnect.PerformClick()
+            oController.Kill()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServerModeAcceptsTheControllerAndListsBothSystems()
         Dim iPort As Integer = FreePort()
