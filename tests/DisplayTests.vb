@@ -1,4 +1,5 @@
-' The live displays of an open system on the main window: discovery, slide bars, scope (ModuleGeneral.7.vb).
+' The live displays of an open system on the main window (ModuleGeneral.7.vb): discovery of a stand-in system;
+' then the rules the drawing rests on, fed frames: the full scale, the sign of the samples, the slide-bar frame.
 <Collection("Program")>
 Public Class DisplayTests
     Implements IDisposable
@@ -47,40 +48,68 @@ Public Class DisplayTests
         Return iRows
     End Function
 
+    ' The job: on the transmitter page of a stand-in system opened the user's way, the discovery button starts the
+    ' stream; its frames (own transmitter at signal 40 in samples 8-15 and the like, noise 3) are drawn with their
+    ' axis; the button stops it again.
     <Fact>
-    Public Sub DiscoveryReplyTurnsDiscoveryOnAndDrawsTheFrameWithItsAxis()
-        stcmd_serialport.iptr_cmd_tx = 13
-        FormMainClass.lblDiscoverySystem.Image = Nothing
-        FormMainClass.lblDiscYP6.Text = ""
-
-        ' The reply to 13 answers the pending command.
-        Assert.True(HandlerCommandReceived(Nothing, DiscoveryFrame("28", "02")))
-        Assert.True(discovery_on)
-        Assert.Equal("54", FormMainClass.lblDiscYP6.Text)
-        Assert.Equal("-27", FormMainClass.lblDiscYN3.Text)
-        Assert.True(TraceRows(10, 1) > 0)
-        Assert.Equal(0, TraceRows(10, -1))
-
-        ' Later frames of the stream are only drawn; the reply to 87 turns discovery off.
-        stcmd_serialport.iptr_cmd_tx = 71
-        Assert.False(HandlerCommandReceived(Nothing, Frame(48, "3F", Samples("7F", "02") & "0000")))
-        Assert.Equal("168", FormMainClass.lblDiscYP6.Text)
-        stcmd_serialport.iptr_cmd_tx = 87
-        Assert.True(HandlerCommandReceived(Nothing, Frame(87, "00", "00000000")))
-        Assert.False(discovery_on)
-        Assert.True(bClearGraphics)
+    Public Sub DiscoveryOnAnOpenSystemDrawsTheStandInFramesWithTheirAxisUntilStopped()
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort)
+        Try
+            ConnectAndSearch(iPort)
+            OpenSystem("0815", "1234")
+            With FormMainClass
+                .TabControlMain.SelectedIndex = 1
+                .lblDiscoverySystem.Image = Nothing
+                .lblDiscYP6.Text = ""
+                .bttDiscovery.PerformClick()
+                WaitFor(Function() discovery_on And .lblDiscoverySystem.Image IsNot Nothing)
+                Assert.Equal(LanguageRow(113), .bttDiscovery.Text)
+                ' Peak 40 or 41: * 1.3 = 52 or 53, up to 54; steps of 9.
+                Assert.Equal("54", .lblDiscYP6.Text)
+                Assert.Equal("-27", .lblDiscYN3.Text)
+                Assert.True(TraceRows(10, 1) > 0)
+                Assert.Equal(0, TraceRows(10, -1))
+                ' The stream goes on being drawn until the button stops it.
+                Dim oImage As Drawing.Image = .lblDiscoverySystem.Image
+                WaitFor(Function() .lblDiscoverySystem.Image IsNot oImage)
+                .bttDiscovery.PerformClick()
+                WaitFor(Function() Not discovery_on)
+                Assert.Equal(LanguageRow(112), .bttDiscovery.Text)
+                .TabControlMain.SelectedIndex = 0
+            End With
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
     End Sub
 
-    ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6.
-    <Theory>
-    <InlineData("01", "12")>
-    <InlineData("D8", "54")>
-    <InlineData("3C", "84")>
-    Public Sub FullScaleIsRoundedUpToAMultipleOfSix(ByVal sPeak As String, ByVal sFullScale As String)
+    Private Sub ConnectAndSearch(ByVal iPort As Integer)
+        SetLink(2, iPort)
+        FormMainClass.MenuConnect.PerformClick()
+        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ' System > Open on the node of the serial; the password window gets the password.
+    Private Sub OpenSystem(ByVal sSerial As String, ByVal sPassword As String)
+        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
+            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
+        Next
+        DialogAnswerer.Answer(sPassword)
+        FormMainClass.MenuOpenSystem.PerformClick()
+        Assert.Equal(sSerial, FormMainClass.lblTxtSerial.Text)
+    End Sub
+
+    ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6 (also from one).
+    <Fact>
+    Public Sub FullScaleIsRoundedUpToAMultipleOfSix()
         stcmd_serialport.iptr_cmd_tx = 13
-        HandlerCommandReceived(Nothing, DiscoveryFrame(sPeak, "00"))
-        Assert.Equal(sFullScale, FormMainClass.lblDiscYP6.Text)
-        Assert.Equal("-" & sFullScale, FormMainClass.lblDiscYN6.Text)
+        For Each sCase As String() In {({"01", "12"}), ({"D8", "54"}), ({"3C", "84"})}
+            HandlerCommandReceived(Nothing, DiscoveryFrame(sCase(0), "00"))
+            Assert.Equal(sCase(1), FormMainClass.lblDiscYP6.Text)
+            Assert.Equal("-" & sCase(1), FormMainClass.lblDiscYN6.Text)
+        Next
     End Sub
 
     ' Positive samples are the own transmitter (above the middle), negative ones other systems (below), and

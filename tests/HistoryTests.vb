@@ -1,5 +1,5 @@
-' The history window's job: the days downloaded from two systems (their replies parsed by HandlerDataReceived, as the
-' link hands them over) summed per period in the table; then its period rules, its date check and its export.
+' The history window's job: the days downloaded from two stand-in systems summed per day in the table; then, on
+' replies handed to HandlerDataReceived as the link does, its period rules, its date check and its export.
 <Collection("Program")>
 Public Class HistoryTests
 
@@ -25,7 +25,7 @@ Public Class HistoryTests
     End Function
 
     ' Hands sText to HandlerDataReceived as the link's receive buffer of channel oKey: the reply to command 12, with
-    ' no echo of the command in it (iptr_cmd_tx 0: nothing to strip).
+    ' no echo of the command in it (iptr_cmd_tx 0: nothing to strip). The channel is gone again afterwards.
     Private Shared Sub Receive(ByVal oKey As Object, ByVal sText As String)
         stcmd_serialport.iptr_cmd_tx = 0
         Dim tModule As Type = GetType(FormMain).Assembly.GetType("Tuning.ModuleCommunication")
@@ -35,6 +35,7 @@ Public Class HistoryTests
         oLayer.GetType().GetField("sBufferRx").SetValue(oLayer, sText)
         oTable(oKey) = oLayer
         HandlerDataReceived(oKey)
+        oTable.Remove(oKey)
     End Sub
 
     ' Two checked systems in one corridor, each with the days 5 and 6 March 2024 received; the history window open.
@@ -73,23 +74,57 @@ Public Class HistoryTests
         Next
     End Function
 
+    ' The job: two stand-in systems with rows for hours 8 and 9 of the last two days, checked in the corridors
+    ' window; History, Get Data, and the days table holds the sums of both systems, the systems tab their totals.
     <Fact>
-    Public Sub DaysOfTwoSystemsAreSummedPerDay()
-        OpenWithTwoSystems()
-        With FormHistorialDataClass
-            ' Days view: alarms 1 of both systems, hours 8 and 9: (8+9) + (108+109) and (18+19) + (118+119).
-            Assert.Equal(New List(Of String) From {"05/03/24", "06/03/24"}, Column(0))
-            Assert.Equal("Alarms Tx", .HistorialTable.Columns(1).HeaderText)
-            Assert.Equal(New List(Of String) From {"234", "274"}, Column(1))
-            ' Systems tab: the corridor and each system over both days.
-            Assert.Equal("508", .DataGridSystemsTotal(0, 0).Value)
-            Assert.Equal("54", .DataGridSystemsTotal(0, 1).Value)
-            Assert.Equal("454", .DataGridSystemsTotal(0, 2).Value)
-            Assert.Equal(13, .HistorialChart.Series.Count)
-            Assert.Equal(274, .HistorialChart.Series(0).Points(1).YValues(0))
-            .Close()
-        End With
+    Public Sub GetDataDownloadsTheCheckedSystemsAndSumsThemPerDay()
+        Dim tDay1 As Date = Date.Today.AddDays(-2), tDay2 As Date = Date.Today.AddDays(-1)
+        Dim sState As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "two-gates.txt"))
+        sState = sState.Replace("[0815]", "[0815]" & vbLf & DayRows(tDay1, 0) & DayRows(tDay2, 10))
+        sState = sState.Replace("[0145]", "[0145]" & vbLf & DayRows(tDay1, 100) & DayRows(tDay2, 110))
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort, sState)
+        Try
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
+            FormCorridorClass.Show()
+            FormMainClass.MenuHistory.PerformClick()
+            With FormHistorialDataClass
+                .pickerListTo.Value = tDay2
+                .pickerListFrom.Value = tDay1
+                .bttGetAlarmList.PerformClick()
+                ' Alarms 1 of hours 8 and 9: (8+9) + (108+109), then (18+19) + (118+119).
+                Assert.Equal(New List(Of String) From {tDay1.ToString("dd/MM/yy"), tDay2.ToString("dd/MM/yy")}, Column(0))
+                Assert.Equal("Alarms Tx", .HistorialTable.Columns(1).HeaderText)
+                Assert.Equal(New List(Of String) From {"234", "274"}, Column(1))
+                ' Systems tab: the corridor, then its systems (0145 listed first, as the corridors window has them).
+                Assert.Equal("508", .DataGridSystemsTotal(0, 0).Value)
+                Assert.Equal("454", .DataGridSystemsTotal(0, 1).Value)
+                Assert.Equal("54", .DataGridSystemsTotal(0, 2).Value)
+                Assert.Equal(274, .HistorialChart.Series(0).Points(1).YValues(0))
+                .Close()
+            End With
+        Finally
+            FormCorridorClass.Hide()
+            FormMainClass.MenuDisconnect.PerformClick()
+            oController.Kill()
+        End Try
     End Sub
+
+    Private Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
+    Private Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
+
+    ' The stand-in's state line of a day's rows (hYYMMDD), with rows for hours 8 and 9 only.
+    Private Shared Function DayRows(ByVal tDay As Date, ByVal iBase As Integer) As String
+        Dim sRows(23) As String
+        For iHour As Integer = 0 To 23
+            sRows(iHour) = If(iHour = 8 Or iHour = 9, Row(iBase + iHour, 2 * iHour), "")
+        Next
+        Return "h" & tDay.ToString("yyMMdd") & "=" & String.Join("|", sRows) & vbLf
+    End Function
 
     <Fact>
     Public Sub PeriodsAreHoursDaysWeeksCutAtToAndMonths()
