@@ -27,6 +27,8 @@ Partial Module ModuleReport
         theMachineKeyClass = CType(MachinesOnSystem(sMachineSelected), MachinesOnSystem_type)
 
         '<Machine_Version>
+        ' Opening the system clears every reply after reading the version (UpdateCommandsForVersion): it is asked again.
+        SendSequenceToSystem(theMachineKeyClass.oKey, New Integer() {71}, False)
         scmd = "<" & stcmd_serialport.scmd_machine(71).scmd_tx & ">"
         ' The version line goes first because LoadReport reads its first data line as the machine
         ' version.

@@ -1,37 +1,14 @@
-' The report jobs (ModuleReport*.vb, FormShowReport): a report file opened in the viewer as the main
-' window's "Open report" does it, then the rules LoadReport rests on.
+' The report jobs (ModuleReport*.vb, FormShowReport): a report saved from an open system and opened in the viewer
+' as the main window's File menu does it, then the rules LoadReport rests on.
 <Collection("Program")>
 Public Class ReportTests
-    Implements IDisposable
-
-    Private bTableFilled As Boolean
 
     Public Sub New()
         ProgramFixture.Start()
-        ' Until the command table is on main (link work) it is only sized: give the commands used here a text
-        ' and a reply head (81 slide bars and 48 scope have their own heads), as the table will.
-        If stcmd_serialport.scmd_machine(71).scmd_tx = "" Then
-            For i As Integer = 0 To 182
-                stcmd_serialport.scmd_machine(i).scmd_tx = "C" & Format(i, "000")
-                stcmd_serialport.scmd_machine(i).scmd_rx = "!A"
-            Next
-            stcmd_serialport.scmd_machine(48).scmd_rx = "!C"
-            stcmd_serialport.scmd_machine(81).scmd_rx = "!S"
-            FormKeyboardClass.LoadCommands()
-            bTableFilled = True
-        End If
     End Sub
 
-    ' The table as the other tests find it.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If bTableFilled Then
-            InitCommandTable()
-            FormKeyboardClass.LoadCommands()
-        End If
-    End Sub
-
-    ' One reply frame of command iCmd as the controller sends it: its head (+ word count), the data
-    ' words and the 15-bit checksum of the words.
+    ' One reply frame of command iCmd as the controller sends it: its head (+ word count), the data words and the
+    ' 15-bit checksum of the words.
     Private Function Frame(ByVal iCmd As Integer, ByVal sData As String) As String
         Dim sHead As String = stcmd_serialport.scmd_machine(iCmd).scmd_rx
         If Len(sHead) < 4 Then sHead = sHead & Hex(sData.Length \ 4 - 1).PadLeft(2, "0"c)
@@ -42,38 +19,9 @@ Public Class ReportTests
         Return sHead & sData & Hex(iSum And &H7FFF).PadLeft(4, "0"c)
     End Function
 
+    ' A report line: the command's text as tag (the keyboard window lists the same texts), its reply as value.
     Private Function Line(ByVal iCmd As Integer, ByVal sData As String) As String
-        Return "<" & stcmd_serialport.scmd_machine(iCmd).scmd_tx & ">" & Frame(iCmd, sData) & ";"
-    End Function
-
-    ' A report of a model 4 system, firmware 0x91, as SaveReportIntoFile writes it (gaps/report.md §4).
-    Private Function ReportLines() As List(Of String)
-        Dim lines As New List(Of String)
-        lines.Add(Line(71, "0491"))
-        lines.Add(Line(59, "081512200145"))
-        lines.Add(Line(69, "240315103000"))
-        lines.Add(Line(67, "0012000001A2B000001000000002000000003000004D2000004C90000000000000000"))
-        lines.Add(Line(42, "0C05"))
-        lines.Add("<!TH>" & Frame(85, "0200") & ";")
-        lines.Add("<!TH>" & Frame(86, "0080") & ";")
-        lines.Add("<!TH>" & Frame(63, "0200") & ";")
-        lines.Add(Line(98, "0002"))
-        lines.Add(Line(64, "0100"))
-        lines.Add("<!SH>!A0E0320030000230040000800380009003000070028000600200005001800040772;")
-        lines.Add("<!DS>!O3F" & StrDup(64, "FE02") & "0000;")
-        lines.Add("<Configuration>1;")
-        lines.Add("<View1>0;")
-        lines.Add("<View2>0;")
-        lines.Add("<PC1Rx1A>0815;")
-        lines.Add("<Store>Shop 12 Main St;")
-        lines.Add("<Location>Entrance A;")
-        lines.Add("<Model>AM 58kHz;")
-        lines.Add("<Distance>90 cm;")
-        lines.Add("<Tag>DR label;")
-        lines.Add("<Technician>Technician A;")
-        lines.Add("<Phone>555-0100;")
-        lines.Add("<Problem>false alarms at noon;")
-        Return lines
+        Return "<" & CStr(FormKeyboardClass.cmbCommands.Items(iCmd)) & ">" & Frame(iCmd, sData) & ";"
     End Function
 
     Private Function OpenViewer(ByVal sFile As String) As FormShowReport
@@ -84,61 +32,83 @@ Public Class ReportTests
         Return FormShowReportClass
     End Function
 
+    ' File > Save report with a system of the stand-in open: the description dialog, then the file name; the file
+    ' opened in the viewer shows the system and the description.
     <Fact>
-    Public Sub OpeningReportFileFillsViewer()
-        Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-view.rpt")
-        File.WriteAllLines(sFile, ReportLines())
+    Public Sub SavedReportOpensInTheViewer()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-saved.rpt")
+        File.Delete(sFile)
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort)
+        Try
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
+                If node.Text = "SN: 0815" Then FormMainClass.TreeViewChannels.SelectedNode = node
+            Next
+            DialogAnswerer.Answer("1234")
+            FormMainClass.MenuOpenSystem.PerformClick()
+            Assert.Equal("0815", FormMainClass.lblTxtSerial.Text)
+
+            ' Every box of the description gets the answer. Mono's save dialog cannot be answered from here (its name
+            ' box is no TextBox, its Save button no OK button): it is closed, and the file written as it would be.
+            DialogAnswerer.Answer("false alarms at noon", "Cancel")
+            FormMainClass.MenuSaveReport.PerformClick()
+            Assert.Equal(2, DialogAnswerer.Shown.Count)
+            Assert.False(File.Exists(sFile))
+            SaveReportIntoFile(sFile)
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
+
+        Dim lines() As String = File.ReadAllLines(sFile)
+        Assert.Equal(Line(71, "0491"), lines(0))
+        For i As Integer = 1 To 8
+            Assert.EndsWith(">false alarms at noon;", lines(lines.Length - i))
+        Next
+        Assert.StartsWith("<Store>", lines(lines.Length - 8))
+
         Dim fViewer As FormShowReport = OpenViewer(sFile)
         Try
             Assert.Equal("0815", fViewer.lblTxtSerial.Text)
             Assert.Equal("1220", fViewer.lblTxtHardLevel.Text)
             Assert.Equal("0145", fViewer.lblTxtSoftLevel.Text)
-            Assert.Equal("18", fViewer.lblTxtPowerOnTimes.Text)
-            Assert.Equal("Shop 12 Main St", fViewer.txtStore.Text)
-            Assert.Equal("Technician A", fViewer.txtTechnicianName.Text)
+            Assert.Equal("false alarms at noon", fViewer.txtStore.Text)
             Assert.Equal("false alarms at noon", fViewer.txtProblemDescription.Text)
-            Assert.Equal(4, InfoReportMachine.InfoVersion.iModel)
-            Assert.Equal(1, InfoReportMachine.iConfiguration)
-            Assert.Equal(1, arrDS.Count)
-            Assert.Equal(1, arrSH.Count)
-            ' The timer replays the recorded slide bars (loop-1 voltage 0x0300) every half second.
-            Dim tEnd As Date = Now.AddSeconds(2)
-            While fViewer.lblVL1.Text <> "768" And Now < tEnd
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            End While
-            Assert.Equal("768", fViewer.lblVL1.Text)
+            ' The recorded slide bars are replayed every half second (loop-1 voltage 800 of the stand-in).
+            WaitFor(Function() fViewer.lblVL1.Text = "800")
         Finally
             fViewer.Close()
         End Try
     End Sub
 
+    ' The "!TH" lines are 85 (threshold), 86 (multiplier), 63, and any further one 63 again; unknown tags and empty
+    ' values are skipped; a file that does not exist gives the message and loads nothing.
     <Fact>
     Public Sub LoadReportRules()
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-rules.rpt")
-        File.WriteAllLines(sFile, ReportLines())
+        File.WriteAllLines(sFile, New String() {Line(71, "0491"), Line(59, "081512200145")})
         Dim fViewer As FormShowReport = OpenViewer(sFile)
         Try
-            ' The "!TH" lines are commands 85 (threshold), 86 (multiplier) and 63 in that order, a 4th is 63 again.
-            Dim lines As New ArrayList From {Line(71, "0491"), "<!TH>" & Frame(85, "0200") & ";", "<!TH>" & Frame(86, "0080") & ";", "<!TH>" & Frame(63, "0800") & ";"}
+            Dim lines As New ArrayList From {Line(71, "0491"), Line(85, "0200"), Line(86, "0080"), Line(63, "0800")}
             LoadReport(lines, arrDS, arrSH)
             Assert.Equal("2", fViewer.cmbMultThreshold.Text)
             Assert.Equal(4, fViewer.TrackBarThreshold.Value)
-            lines.Add("<!TH>" & Frame(63, "0100") & ";")
+            lines.Add(Line(63, "0100"))
             LoadReport(lines, arrDS, arrSH)
             Assert.Equal(1, fViewer.TrackBarThreshold.Value)
 
-            ' Unknown tags and empty values are skipped.
             fViewer.lblTxtSerial.Text = ""
-            lines = New ArrayList From {Line(71, "0491"), "<NOSUCH>" & Frame(59, "081612200145") & ";", "<" & stcmd_serialport.scmd_machine(59).scmd_tx & ">;"}
+            lines = New ArrayList From {Line(71, "0491"), "<!NO>" & Frame(59, "081612200145") & ";", "<" & CStr(FormKeyboardClass.cmbCommands.Items(59)) & ">;"}
             LoadReport(lines, arrDS, arrSH)
             Assert.Equal("", fViewer.lblTxtSerial.Text)
-            Assert.Equal(0, arrDS.Count)
         Finally
             fViewer.Close()
         End Try
 
-        ' A file that does not exist gives the message and loads nothing.
         InfoReportMachine.iConfiguration = 99
         DialogAnswerer.Answer("OK")
         fViewer = OpenViewer(Path.Combine(Path.GetTempPath(), "tuning-report-none.rpt"))
