@@ -52,8 +52,8 @@ Public Class ReportTests
             FormMainClass.MenuOpenSystem.PerformClick()
             Assert.Equal("0815", FormMainClass.lblTxtSerial.Text)
 
-            ' Every box of the description gets the answer. Mono's save dialog cannot be answered from here (its name
-            ' box is no TextBox, its Save button no OK button): it is closed, and the file written as it would be.
+            ' Every box of the description gets the answer. DialogAnswerer cannot fill Mono's save dialog (given the
+            ' file name, it writes no file): the dialog is closed, and the file written as its OK would write it.
             DialogAnswerer.Answer("false alarms at noon", "Cancel")
             FormMainClass.MenuSaveReport.PerformClick()
             Assert.Equal(2, DialogAnswerer.Shown.Count)
