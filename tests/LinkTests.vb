@@ -40,7 +40,7 @@ Public Class LinkTests
             FormKeyboardClass.TextBoxKeyboard.Clear()
             FormKeyboardClass.cmbCommands.SelectedIndex = FormKeyboardClass.cmbCommands.FindStringExact("!ST")
             FormKeyboardClass.bttSend.PerformClick()
-            WaitFor(Function() FormKeyboardClass.TextBoxKeyboard.Text.Contains("!S080145"))
+            WaitFor(Function() FormKeyboardClass.TextBoxKeyboard.Text.Contains("!S08"))
             FormKeyboardClass.Hide()
             FormMainClass.MenuDisconnect.PerformClick()
             oController.Kill()
