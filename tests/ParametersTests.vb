@@ -14,7 +14,7 @@ Public Class ParametersTests
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort)
         Try
-            OpenSystem(iPort, "0815", "00001234")
+            OpenSystem(iPort, "0815", "1234")
             With FormMainClass
                 Assert.Equal("0.5", .cmbFirstBeepTimeTagAlarm.Text)
                 .cmbFirstBeepTimeTagAlarm.SelectedIndex = 7
@@ -22,7 +22,7 @@ Public Class ParametersTests
                 brefresh_combovalue = True
                 .cmbFirstBeepTimeTagAlarm.Text = ""
                 brefresh_combovalue = False
-                ReadParameters()
+                .MenuRefresh.PerformClick()
                 Assert.Equal("0.7", .cmbFirstBeepTimeTagAlarm.Text)
                 Assert.Equal("5", .cmbTimesTagAlarm.Text)
             End With
@@ -33,21 +33,18 @@ Public Class ParametersTests
     End Sub
 
     ' The people-counter auto configuration (split RX1-TX-RX2, command 62 = 3): the receivers that see each beam of
-    ' 0815's counters, on 0815 and on 0145, drawn as the split layout; both controllers keep their receivers and
-    ' counters.
+    ' 0815's counters, on 0815 and on 0145 (its password asked once), drawn as the split layout; both controllers
+    ' keep their receivers and counters.
     <Fact>
     Public Sub AutoConfigurationFindsTheReceiversOfEachBeam()
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort)
         Try
-            OpenSystem(iPort, "0815", "00001234")
-            Dim other As MachinesOnSystem_type = MachinesOnSystem("0145")
-            other.InfoPassword.bPasswordAsked = True
-            other.InfoPassword.sPassword = "00005678"
-            MachinesOnSystem("0145") = other
-            FormMainClass.TabControlMain.Enabled = True
+            OpenSystem(iPort, "0815", "1234")
             FormMainClass.TabControlMain.SelectedTab = FormMainClass.TabPagePCounter
+            DialogAnswerer.Answer("5678")
             FormMainClass.bttPCAutoConfig.PerformClick()
+            Assert.Equal(1, DialogAnswerer.Shown.Count)
             Dim mysystem As MachinesOnSystem_type = MachinesOnSystem("0815")
             Assert.Equal("0815", mysystem.InfoPC1.sSystemRx1A)
             Assert.Equal("0815", mysystem.InfoPC2.sSystemRx2B)
@@ -176,68 +173,18 @@ Public Class ParametersTests
         Next
     End Sub
 
-    ' Connects to the stand-in, lists its systems and opens one with its password.
+    ' Connects to the stand-in, lists its systems and opens one as a user does (System > Open, its password typed).
     Private Sub OpenSystem(ByVal iPort As Integer, ByVal sSerial As String, ByVal sPassword As String)
         SetLink(2, iPort)
         FormMainClass.MenuConnect.PerformClick()
         WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
         FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-        Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sSerial)
-        Assert.True(bOpenChannel(mysystem.oKey, sSerial, False))
-        Assert.True(IsPasswordCorrect(sPassword, sSerial, False, False, False))
-        SendSequenceToSystem(mysystem.oKey, New Integer() {71}, False)
-        mysystem = MachinesOnSystem(sSerial)
-        mysystem.InfoVersion.iModel = CInt(Val("&H" & Mid(stcmd_serialport.scmd_machine(71).sdata_rx, 5, 2)))
-        mysystem.InfoVersion.iVersion = CInt(Val("&H" & Mid(stcmd_serialport.scmd_machine(71).sdata_rx, 7, 2)))
-        MachinesOnSystem(sSerial) = mysystem
-        ReadParameters()
-    End Sub
-
-    Private Sub ReadParameters()
-        Dim mysystem As MachinesOnSystem_type = MachinesOnSystem(sMachineSelected)
-        SendSequenceToSystem(mysystem.oKey, New Integer() {154, 155, 19, 20, 21, 98, 62, 82, 129}, False)
-    End Sub
-
-    ' (Until the shared test helpers land.)
-    Private Sub SetLink(ByVal iType As Integer, ByVal iPort As Integer)
-        stconfig.icommunication_type = iType
-        stconfig.sip = "127.0.0.1"
-        stconfig.sport_ip = CStr(iPort)
-        FormSettingsClass.rbTCPServer.Checked = (iType = 3)
-        FormSettingsClass.txtIP.Text = stconfig.sip
-        FormSettingsClass.txtIP_PORT.Text = stconfig.sport_ip
-    End Sub
-
-    Private Function StateFile(ByVal iPort As Integer) As String
-        Return Path.Combine(Path.GetTempPath(), "two-gates-p" & iPort & ".txt")
-    End Function
-
-    Private Function StartController(ByVal sMode As String, ByVal iPort As Integer) As Process
-        Dim sDir As String = AppDomain.CurrentDomain.BaseDirectory
-        File.Copy(Path.Combine(sDir, "two-gates.txt"), StateFile(iPort), True)
-        Dim oInfo As New ProcessStartInfo("mono", """" & Path.Combine(sDir, "Controller.exe") & """ """ & StateFile(iPort) & """ " & sMode & " " & iPort)
-        oInfo.UseShellExecute = False
-        oInfo.RedirectStandardOutput = True
-        Dim oProcess As Process = Process.Start(oInfo)
-        If sMode = "listen" Then oProcess.StandardOutput.ReadLine()
-        Return oProcess
-    End Function
-
-    Private Function FreePort() As Integer
-        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        oListener.Start()
-        Dim iPort As Integer = CType(oListener.LocalEndpoint, Net.IPEndPoint).Port
-        oListener.Stop()
-        Return iPort
-    End Function
-
-    Private Sub WaitFor(ByVal bCondition As Func(Of Boolean))
-        Dim tEnd As Date = Date.Now.AddSeconds(20)
-        While Not bCondition() And Date.Now < tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(bCondition())
+        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
+            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
+        Next
+        DialogAnswerer.Answer(sPassword)
+        FormMainClass.MenuOpenSystem.PerformClick()
+        Assert.Equal(sSerial, FormMainClass.lblTxtSerial.Text)
     End Sub
 
 End Class
