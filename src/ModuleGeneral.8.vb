@@ -38,8 +38,8 @@ Partial Module ModuleGeneral
                             .chkSilenceTagAlarm.Checked = (iValue And 31) <> 0
                             .chkSilenceTagAlarm.Image = IIf(.chkSilenceTagAlarm.Checked, My.Resources.SoundSmall, My.Resources.sound_mute)
                             If iModel = 3 Or iModel = 4 Then
-                                .cmbOffTimeTagAlarm.SelectedIndex = ((iValue \ 32) And 31) - 1
-                                .cmbFirstBeepTimeTagAlarm.SelectedIndex = ((iValue \ 1024) And 63) - 1
+                                ShowItem(.cmbOffTimeTagAlarm, ((iValue \ 32) And 31) - 1)
+                                ShowItem(.cmbFirstBeepTimeTagAlarm, ((iValue \ 1024) And 63) - 1)
                             End If
                         End If
                     Case 19
@@ -99,8 +99,15 @@ Partial Module ModuleGeneral
     ' Commands 19-21: blinks in bits 0-4, the off time (item + 1) from bit 5 and the on time (item + 1) at weight iOn.
     Private Sub ShowFlashes(ByVal iValue As Integer, ByVal iOffMask As Integer, ByVal iOn As Integer, ByVal iOnMask As Integer, ByVal cmbBlinks As ComboBox, ByVal cmbOff As ComboBox, ByVal cmbOn As ComboBox)
         cmbBlinks.Text = CStr(iValue And 31)
-        cmbOff.SelectedIndex = ((iValue \ 32) And iOffMask) - 1
-        cmbOn.SelectedIndex = ((iValue \ iOn) And iOnMask) - 1
+        ShowItem(cmbOff, ((iValue \ 32) And iOffMask) - 1)
+        ShowItem(cmbOn, ((iValue \ iOn) And iOnMask) - 1)
+    End Sub
+
+    ' Reset_Controls blanks the combos by their text, which under Mono keeps the selected index: the index is
+    ' cleared first, so that reading the same value again shows its item.
+    Private Sub ShowItem(ByVal cmb As ComboBox, ByVal iIndex As Integer)
+        cmb.SelectedIndex = -1
+        cmb.SelectedIndex = iIndex
     End Sub
 
     ' An antenna or people-counter icon on or off; it keeps its left or right family of images.

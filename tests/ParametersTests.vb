@@ -25,6 +25,7 @@ Public Class ParametersTests
                 .MenuRefresh.PerformClick()
                 Assert.Equal("0.7", .cmbFirstBeepTimeTagAlarm.Text)
                 Assert.Equal("5", .cmbTimesTagAlarm.Text)
+                Assert.Equal("0.1", .cmbOffTimeRxAnt2.Text)
             End With
         Finally
             SetConnection(0)
