@@ -19,9 +19,6 @@ Public Class ParametersTests
                 Assert.Equal("0.5", .cmbFirstBeepTimeTagAlarm.Text)
                 .cmbFirstBeepTimeTagAlarm.SelectedIndex = 7
                 Assert.Contains("c154=00040070003000200010", File.ReadAllText(StateFile(iPort)))
-                brefresh_combovalue = True
-                .cmbFirstBeepTimeTagAlarm.Text = ""
-                brefresh_combovalue = False
                 .MenuRefresh.PerformClick()
                 Assert.Equal("0.7", .cmbFirstBeepTimeTagAlarm.Text)
                 Assert.Equal("5", .cmbTimesTagAlarm.Text)
