@@ -2,6 +2,7 @@ Public Class FormMain
 
     Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadSettings()
+        FormSettingsClass.ShowSettings()
         UpdateLabelsFromLanguagesFile()
         StatusLabelCom.Image = My.Resources.DisconnectSmall
         FillComboLists()
@@ -166,6 +167,7 @@ Public Class FormMain
             cmbTimesTagAlarm.SelectedIndexChanged, cmbFirstBeepTimeTagAlarm.SelectedIndexChanged, cmbOffTimeTagAlarm.SelectedIndexChanged, _
             cmbEvensBeepTagAlarm.SelectedIndexChanged, cmbOddsBeepTagAlarm.SelectedIndexChanged, chkSilenceTagAlarm.CheckedChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         If bTagAlarmByCommand8() Then
             ' Unchecked = silent: the count is sent as 0.
             SendMachineBZ(Not chkSilenceTagAlarm.Checked)
@@ -178,6 +180,7 @@ Public Class FormMain
             cmbTimesNearTag.SelectedIndexChanged, cmbFirstBeepTimeNearTag.SelectedIndexChanged, cmbOffTimeNearTag.SelectedIndexChanged, _
             cmbEvensBeepTimeNearTag.SelectedIndexChanged, cmbOddsBeepTimeNearTag.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ2(MachinesOnSystem(sMachineSelected))
     End Sub
 
@@ -185,6 +188,7 @@ Public Class FormMain
             cmbTimesJammerAlarm.SelectedIndexChanged, cmbFirstBeepTimeJammerAlarm.SelectedIndexChanged, cmbOffTimeJammerAlarm.SelectedIndexChanged, _
             cmbEvensBeepTimeJammerAlarm.SelectedIndexChanged, cmbOddsBeepTimeJammerAlarm.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ3(MachinesOnSystem(sMachineSelected))
     End Sub
 
@@ -192,6 +196,7 @@ Public Class FormMain
             cmbTimesIns.SelectedIndexChanged, cmbFirstBeepTimeIns.SelectedIndexChanged, cmbOffTimeIns.SelectedIndexChanged, _
             cmbEvensBeepTimeIns.SelectedIndexChanged, cmbOddsBeepTimeIns.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ4(MachinesOnSystem(sMachineSelected))
     End Sub
 
@@ -199,6 +204,7 @@ Public Class FormMain
             cmbTimesOuts.SelectedIndexChanged, cmbFirstBeepTimeOuts.SelectedIndexChanged, cmbOffTimeOuts.SelectedIndexChanged, _
             cmbEvensBeepTimeOuts.SelectedIndexChanged, cmbOddsBeepTimeOuts.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ5(MachinesOnSystem(sMachineSelected))
     End Sub
 
@@ -206,6 +212,7 @@ Public Class FormMain
             cmbTimesBadSync.SelectedIndexChanged, cmbFirstBeepTimeBadSync.SelectedIndexChanged, cmbOffTimeBadSync.SelectedIndexChanged, _
             cmbEvensBeepTimeBadSync.SelectedIndexChanged, cmbOddsBeepTimeBadSync.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ6(MachinesOnSystem(sMachineSelected))
     End Sub
 
@@ -213,24 +220,28 @@ Public Class FormMain
             cmbTimesPCounterLocked.SelectedIndexChanged, cmbFirstBeepTimePCounterLocked.SelectedIndexChanged, cmbOffTimePCounterLocked.SelectedIndexChanged, _
             cmbEvensBeepTimePCounterLocked.SelectedIndexChanged, cmbOddsBeepTimePCounterLocked.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineZ7(MachinesOnSystem(sMachineSelected))
     End Sub
 
     Private Sub FlashesAnt1_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
             cmbOnTimeRxAnt1.SelectedIndexChanged, cmbOffTimeRxAnt1.SelectedIndexChanged, cmbBlinksRxAnt1.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineL1()
     End Sub
 
     Private Sub FlashesAnt2_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
             cmbOnTimeRxAnt2.SelectedIndexChanged, cmbOffTimeRxAnt2.SelectedIndexChanged, cmbBlinksRxAnt2.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineL2()
     End Sub
 
     Private Sub FlashesAnt3_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
             cmbOnTimeRxAnt3.SelectedIndexChanged, cmbOffTimeRxAnt3.SelectedIndexChanged, cmbBlinksRxAnt3.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMachineL3()
     End Sub
 
@@ -239,6 +250,7 @@ Public Class FormMain
             cmbMultThreshold.SelectedIndexChanged, cmbMultThresholdAnt1.SelectedIndexChanged, _
             cmbMultThresholdAnt2.SelectedIndexChanged, cmbMultThresholdAnt3.SelectedIndexChanged
         If brefresh_combovalue Then Exit Sub
+        bSaveData = True
         SendMultiplierVAC(CInt(CType(sender, ComboBox).Text))
     End Sub
 
@@ -254,6 +266,7 @@ Public Class FormMain
             lbl.Tag = "ON"
             lbl.ImageIndex = IIf(bLeft, ICO_LEFT_ON, ICO_RIGHT_ON)
         End If
+        bSaveData = True
         SendMachineIR()
     End Sub
 
