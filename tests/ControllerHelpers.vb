@@ -50,6 +50,23 @@ Public Module ControllerHelpers
         End While
     End Sub
 
+    ' Connects to the stand-in (TCP client) and lists its two systems, as File > Connect and the search's OK do.
+    Public Sub ConnectAndSearch(ByVal iPort As Integer)
+        SetLink(2, iPort)
+        FormMainClass.MenuConnect.PerformClick()
+        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ' System > Open on the node of the serial; the password window gets the first answer, other dialogs the rest.
+    Public Sub OpenSystem(ByVal sSerial As String, ByVal ParamArray sAnswers() As String)
+        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
+            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
+        Next
+        DialogAnswerer.Answer(sAnswers)
+        FormMainClass.MenuOpenSystem.PerformClick()
+    End Sub
+
     Public Sub WaitFor(ByVal bCondition As Func(Of Boolean))
         Dim tEnd As Date = Date.Now.AddSeconds(20)
         While Not bCondition() And Date.Now < tEnd

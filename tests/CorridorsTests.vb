@@ -14,10 +14,7 @@ Public Class CorridorsTests
     Public Sub CorridorsFileGroupsTheFoundSystemsCheckedByPassword()
         Dim iPort As Integer = FreePort()
         Using oController As Process = StartController("listen", iPort)
-            SetLink(2, iPort)
-            FormMainClass.MenuConnect.PerformClick()
-            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            ConnectAndSearch(iPort)
             Try
             File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
             FormCorridorClass.Show()

@@ -84,22 +84,7 @@ Public Class DisplayTests
         End Try
     End Sub
 
-    Private Sub ConnectAndSearch(ByVal iPort As Integer)
-        SetLink(2, iPort)
-        FormMainClass.MenuConnect.PerformClick()
-        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-    End Sub
 
-    ' System > Open on the node of the serial; the password window gets the password.
-    Private Sub OpenSystem(ByVal sSerial As String, ByVal sPassword As String)
-        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
-            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
-        Next
-        DialogAnswerer.Answer(sPassword)
-        FormMainClass.MenuOpenSystem.PerformClick()
-        Assert.Equal(sSerial, FormMainClass.lblTxtSerial.Text)
-    End Sub
 
     ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6 (also from one).
     <Fact>

@@ -85,10 +85,7 @@ Public Class HistoryTests
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort, sState)
         Try
-            SetLink(2, iPort)
-            FormMainClass.MenuConnect.PerformClick()
-            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+            ConnectAndSearch(iPort)
             File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
             FormCorridorClass.Show()
             FormMainClass.MenuHistory.PerformClick()

@@ -134,20 +134,6 @@ Public Class OpenSystemTests
         Return "!A02" & t.ToString("yyMMddHHmmss") & "0000"
     End Function
 
-    Private Sub ConnectAndSearch(ByVal iPort As Integer)
-        SetLink(2, iPort)
-        FormMainClass.MenuConnect.PerformClick()
-        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-    End Sub
 
-    ' System > Open on the node of the serial; the password window gets the password, then any other dialog its answer.
-    Private Sub OpenSystem(ByVal sSerial As String, ByVal ParamArray sAnswers() As String)
-        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
-            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
-        Next
-        DialogAnswerer.Answer(sAnswers)
-        FormMainClass.MenuOpenSystem.PerformClick()
-    End Sub
 
 End Class

@@ -14,7 +14,9 @@ Public Class ParametersTests
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort)
         Try
-            OpenSystem(iPort, "0815", "1234")
+            ConnectAndSearch(iPort)
+            OpenSystem("0815", "1234")
+            Assert.Equal("0815", FormMainClass.lblTxtSerial.Text)
             With FormMainClass
                 Assert.Equal("0.5", .cmbFirstBeepTimeTagAlarm.Text)
                 .cmbFirstBeepTimeTagAlarm.SelectedIndex = 7
@@ -38,7 +40,9 @@ Public Class ParametersTests
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort)
         Try
-            OpenSystem(iPort, "0815", "1234")
+            ConnectAndSearch(iPort)
+            OpenSystem("0815", "1234")
+            Assert.Equal("0815", FormMainClass.lblTxtSerial.Text)
             FormMainClass.TabControlMain.SelectedTab = FormMainClass.TabPagePCounter
             DialogAnswerer.Answer("5678")
             FormMainClass.bttPCAutoConfig.PerformClick()
@@ -171,18 +175,5 @@ Public Class ParametersTests
         Next
     End Sub
 
-    ' Connects to the stand-in, lists its systems and opens one as a user does (System > Open, its password typed).
-    Private Sub OpenSystem(ByVal iPort As Integer, ByVal sSerial As String, ByVal sPassword As String)
-        SetLink(2, iPort)
-        FormMainClass.MenuConnect.PerformClick()
-        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-        For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
-            If node.Text = "SN: " & sSerial Then FormMainClass.TreeViewChannels.SelectedNode = node
-        Next
-        DialogAnswerer.Answer(sPassword)
-        FormMainClass.MenuOpenSystem.PerformClick()
-        Assert.Equal(sSerial, FormMainClass.lblTxtSerial.Text)
-    End Sub
 
 End Class

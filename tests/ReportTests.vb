@@ -41,15 +41,8 @@ Public Class ReportTests
         Dim iPort As Integer = FreePort()
         Dim oController As Process = StartController("listen", iPort)
         Try
-            SetLink(2, iPort)
-            FormMainClass.MenuConnect.PerformClick()
-            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-            FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
-            For Each node As TreeNode In FormMainClass.TreeViewChannels.Nodes
-                If node.Text = "SN: 0815" Then FormMainClass.TreeViewChannels.SelectedNode = node
-            Next
-            DialogAnswerer.Answer("1234")
-            FormMainClass.MenuOpenSystem.PerformClick()
+            ConnectAndSearch(iPort)
+            OpenSystem("0815", "1234")
             Assert.Equal("0815", FormMainClass.lblTxtSerial.Text)
 
             ' Every box of the description gets the answer. DialogAnswerer cannot fill Mono's save dialog (given the
