@@ -38,7 +38,7 @@ Module ModuleCorridors
 
         Do While oMyFile.Peek >= 0
             strTemp = oMyFile.ReadLine
-            If strTemp.Contains(sSerie) Then
+            If strTemp.Contains("<SN>" & sSerie & "</SN>") Then
 
                 Dim sInicioCorridorName As String = "<CorridorName>"
                 Dim sInicioSystemName As String = "<SystemName>"
@@ -73,7 +73,7 @@ Module ModuleCorridors
         Dim strTemp As String
         Do While fr.Peek >= 0
             strTemp = fr.ReadLine
-            If Not strTemp.Contains(sSerial) And strTemp <> "" Then
+            If Not strTemp.Contains("<SN>" & sSerial & "</SN>") And strTemp <> "" Then
                 sw.WriteLine(strTemp)
             End If
         Loop

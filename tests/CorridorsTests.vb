@@ -39,13 +39,15 @@ Public Class CorridorsTests
             Assert.Equal(2, tv.Nodes(0).Nodes(1).ImageIndex)
             Assert.False(tv.Nodes(0).Checked)
 
-            ' Moving a system to a new corridor from the window rewrites its line only.
-            File.WriteAllLines(spathCorridors, {LINE_0815, LINE_0145})
+            ' Moving a system to a new corridor from the window rewrites its line only, even where another line
+            ' holds its serial in a name.
+            Dim sLine0815 As String = LINE_0815.Replace("Gate left", "Gate left of 0145")
+            File.WriteAllLines(spathCorridors, {sLine0815, LINE_0145})
             LoadTreeviewCorridorsFromFile(tv)
             tv.SelectedNode = tv.Nodes(0).Nodes(0)
             DialogAnswerer.Answer("Exit", "Gate right")
             FormCorridorClass.MenuSystemCorridor.PerformClick()
-            Assert.Equal({LINE_0815, LINE_0145.Replace("Main entrance", "Exit")}, File.ReadAllLines(spathCorridors))
+            Assert.Equal({sLine0815, LINE_0145.Replace("Main entrance", "Exit")}, File.ReadAllLines(spathCorridors))
             Assert.Equal({"Exit", "Main entrance"}, tv.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).OrderBy(Function(s) s).ToArray())
             FormCorridorClass.Hide()
             Assert.False(bFormCorridorVisible)
