@@ -1,4 +1,3 @@
-Imports System.Net
 
 ' ClassWebRetrieve.WebDownload against a web server on 127.0.0.1 that asks for credentials.
 Public Class WebRetrieveTests

@@ -8,8 +8,6 @@
 ' the rest noise in -noise..+noise. After 13 ("0001") the controller keeps sending discovery frames every 500 ms
 ' until 87 (or !CC). Slide bars ("!B0E", layout in the program's ModuleGeneral.7.vb): tx2, tx1, temp, then per
 ' antenna signal loop 1, noise loop 1, signal loop 2, noise loop 2 on the 0..255 receiver scale (2 x the level).
-Imports System.Net.Sockets
-Imports System.Text
 
 Partial Module Controller
 

@@ -14,11 +14,6 @@
 '     clock (seconds that the controller's clock is ahead of the PC's), cNNN = value of command NNN,
 '     dNNN = its default (a reset command puts it back; written from cNNN when missing),
 '     hYYMMDD = the 24 rows of that day's history, separated by "|" (row i without its hour prefix).
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Reflection
-Imports System.Text
 
 Partial Module Controller
 

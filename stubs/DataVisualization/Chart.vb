@@ -4,8 +4,6 @@
 ' control holds its chart areas, series, points, axes, titles and legends, and paints them plainly: title on top,
 ' legend on the right, one area with its axes, grid, custom labels, and each series as bars (Column) or lines
 ' (Line, Spline), over the part of the X axis in view (ScaleView).
-Imports System.ComponentModel
-Imports System.Drawing.Drawing2D
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
 

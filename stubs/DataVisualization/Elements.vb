@@ -1,7 +1,6 @@
 ' STAND-IN (not the program): the chart elements of the small replacement of System.Windows.Forms.DataVisualization
 ' described in Chart.vb. Only the types and members that the history window, ModuleVisualization and DataGridPrinter
 ' use are here; they hold what the program sets, and Chart paints from them.
-Imports System.Collections.ObjectModel
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
