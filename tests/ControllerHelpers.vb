@@ -50,12 +50,12 @@ Public Module ControllerHelpers
         End While
     End Sub
 
-    ' Connects to the stand-in (TCP client) and lists its two systems, as File > Connect and the search's OK do.
+    ' Connects to the stand-in (TCP client) and lists its two systems, as File > Connect and the search panel's OK do.
     Public Sub ConnectAndSearch(ByVal iPort As Integer)
         SetLink(2, iPort)
         FormMainClass.MenuConnect.PerformClick()
-        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
-        FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+        WaitFor(Function() SystemsFound.Count = 2)
+        FormMainClass.bttOkWarning.PerformClick()
     End Sub
 
     ' System > Open on the node of the serial; the password window gets the first answer, other dialogs the rest.

@@ -18,7 +18,10 @@ Public Class LinkTests
             SetLink(2, iPort)
             FormMainClass.MenuConnect.PerformClick()
             Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
-            AssertSearchListsBothSystems()
+            ' The countdown panel shows until its time runs out, then the systems are listed.
+            Assert.True(FormMainClass.pnlSearchSystems.Visible)
+            WaitFor(Function() Not FormMainClass.pnlSearchSystems.Visible)
+            AssertBothSystemsListed()
             FormMainClass.MenuDisconnect.PerformClick()
             Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
             Assert.True(FormMainClass.MenuConnect.Enabled)
@@ -34,7 +37,7 @@ Public Class LinkTests
         Using oController As Process = StartController("listen", iPort)
             SetLink(2, iPort)
             FormMainClass.MenuConnect.PerformClick()
-            WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+            WaitFor(Function() SystemsFound.Count = 2)
             FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
             FormKeyboardClass.Show()
             FormKeyboardClass.TextBoxKeyboard.Clear()
@@ -122,8 +125,12 @@ Public Class LinkTests
 
     ' The end of the search (the countdown's OK) lists each system once, sorted by channel ID, ID as child.
     Private Sub AssertSearchListsBothSystems()
-        WaitFor(Function() FormMainClass.TreeViewChannels.Nodes.Count = 2)
+        WaitFor(Function() SystemsFound.Count = 2)
         FormMainClass.bttOkWarning_Click(Nothing, EventArgs.Empty)
+        AssertBothSystemsListed()
+    End Sub
+
+    Private Sub AssertBothSystemsListed()
         Dim nodes As TreeNodeCollection = FormMainClass.TreeViewChannels.Nodes
         Assert.Equal(2, nodes.Count)
         Assert.Equal("SN: 0145", nodes(0).Text)

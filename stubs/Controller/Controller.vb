@@ -20,6 +20,10 @@ Partial Module Controller
     Private sStateFile As String
     Private Units As New List(Of Dictionary(Of String, String))
     Private OpenUnit As Dictionary(Of String, String)
+    ' Behind the program's TCP client ("listen") the controllers share one line and only an open channel tells its
+    ' ID: the program lists them at the end of its search countdown (DisplaySystemsonTreeView). The program's TCP
+    ' server runs no countdown, so there ("connect") each controller tells its ID at once, on "!ID" and "!CI".
+    Private bSharedLine As Boolean
     Private sCmdTx(182) As String
     Private sCmdRx(182) As String
 
@@ -32,6 +36,7 @@ Partial Module Controller
         LoadCommandTable()
         LoadState()
         Dim iPort As Integer = CInt(args(2))
+        bSharedLine = (args(1) = "listen")
         If args(1) = "listen" Then
             Dim oListener As New TcpListener(IPAddress.Loopback, iPort)
             oListener.Start()
@@ -173,6 +178,7 @@ Partial Module Controller
                 Next
                 Return ""
             Case 108                                    ' !CI + serial: that controller answers its channel ID
+                If bSharedLine Then Return ""
                 For Each unit In Units
                     If sData <> "" And String.Equals(unit("serial"), sData, StringComparison.OrdinalIgnoreCase) Then
                         Return Frame(sCmdRx(133), GetValue(unit, "id"))
@@ -184,7 +190,7 @@ Partial Module Controller
                     If OpenUnit Is Nothing Or unit Is OpenUnit Then
                         If iCmd = 130 Then
                             sReply.Append(Frame(sCmdRx(130), unit("serial") & GetValue(unit, "status")))
-                        Else
+                        ElseIf Not (bSharedLine And OpenUnit Is Nothing) Then
                             sReply.Append(Frame(sCmdRx(133), GetValue(unit, "id")))
                         End If
                     End If
