@@ -604,7 +604,7 @@ Partial Module ModuleCommunication
         Catch ex As Exception
             Exit Sub
         End Try
-        FormMainClass.TreeViewChannels.Nodes.Item(0).EnsureVisible()
+        If FormMainClass.TreeViewChannels.Nodes.Count > 0 Then FormMainClass.TreeViewChannels.Nodes.Item(0).EnsureVisible()
     End Sub
 
 End Module

@@ -396,7 +396,7 @@ Partial Module ModuleGeneral
 
             ' Transmitter page: voltages and temperature for models 3, 4 (two loops) and 8 (one loop).
             .GroupBoxVoltagesTemp.Visible = (iModel = 3 Or iModel = 4 Or iModel = 8)
-            .GroupBoxVoltagesTemp.Enabled = .GroupBoxVoltagesTemp.Visible
+            .GroupBoxVoltagesTemp.Enabled = (iModel = 3 Or iModel = 4 Or iModel = 8)
             .pnlV2Buttons.Visible = (iModel <> 8)
             .lblVoltageLoop2.Visible = (iModel <> 8)
             .lblVL2.Visible = (iModel <> 8)
@@ -496,8 +496,8 @@ Partial Module ModuleGeneral
                 ' reply only a later scan can take.
                 FormMainClass.BeginInvoke(New Action(Of String)(AddressOf UpdateTime), strama)
                 Return True
-            Case 127
-                UpdatePeopleCounter(mysystem, strama)
+            Case 127                                    ' a late reply after Close is not shown
+                If sMachineSelected <> "" Then UpdatePeopleCounter(mysystem, strama)
                 Return True
             Case 42                                     ' configuration bits: bit 10 master
                 Try

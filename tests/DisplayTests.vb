@@ -60,6 +60,8 @@ Public Class DisplayTests
             OpenSystem("0815", "1234")
             With FormMainClass
                 .TabControlMain.SelectedIndex = 1
+                ' Model 4 has the voltages and temperature box: it is not greyed.
+                Assert.True(.GroupBoxVoltagesTemp.Enabled)
                 .lblDiscoverySystem.Image = Nothing
                 .lblDiscYP6.Text = ""
                 .bttDiscovery.PerformClick()

@@ -67,6 +67,26 @@ Public Class LinkTests
         End Try
     End Sub
 
+    ' A search that no controller answers (the stand-in with none in its state file) ends with an empty tree, and
+    ' the link stays up.
+    <Fact>
+    Public Sub SearchThatFindsNoSystemEndsWithAnEmptyTreeAndStaysConnected()
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort, "# no controller" & vbLf)
+        Try
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            Pump(1500)
+            FormMainClass.bttOkWarning.PerformClick()
+            Assert.False(FormMainClass.pnlSearchSystems.Visible)
+            Assert.Equal(0, FormMainClass.TreeViewChannels.Nodes.Count)
+            Assert.Equal(2, bStatusConnection)
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
+    End Sub
+
     ' Frames as CheckSumOK and GetWordsExpected judge them, and as HandlerDataReceived takes them from the link:
     ' a good reply answers the pending command, a bad checksum is dropped, a reply split over two reads waits.
     <Fact>
