@@ -127,6 +127,7 @@ Partial Module ModuleCommunication
                 Exit Sub
             End If
         Catch ex As Exception
+            Exit Sub
         End Try
         ' Only the first accepted client switches the state to connected and updates the status
         ' text.
@@ -142,11 +143,12 @@ Partial Module ModuleCommunication
             'Acepta la conneccion
             ClienteConectado.SocketClient = TCPIP_Listener.AcceptTcpClient
             ClienteConectado.sStrmCliente = ClienteConectado.SocketClient.GetStream
-            ' Clients are keyed by remote IP string. A reconnect from the same IP replaces the
-            ' entry without a new search, and two clients from one IP share a single entry.
+            ' Clients are keyed by remote IP string. A reconnect from the same IP closes and replaces
+            ' the entry without a new search, and two clients from one IP share a single entry.
             sIPAddress = GetIPAddress(ClienteConectado.SocketClient.Client.RemoteEndPoint)
             'Si el cliente no esta conectado se conecta
             If PhysicalLayerData.Contains(sIPAddress) Then
+                PhysicalLayerData(sIPAddress).SocketClient.Close()
                 PhysicalLayerData(sIPAddress) = ClienteConectado
             Else
                 PhysicalLayerData.Add(sIPAddress, ClienteConectado)
@@ -442,6 +444,7 @@ Partial Module ModuleCommunication
                     FormMainClass.StatusLabelComText.Text = FormLanguagesClass.DataGridLanguages.Item(stConfig.iLanguage, 53).Value & " " & sData
                 End If
             Else
+                SocketClient.SocketClient.Close()
                 MsgBox(sMessage & " " & sData, MsgBoxStyle.OkOnly, "Warning")
                 SetConnection(0)
             End If
@@ -506,8 +509,8 @@ Partial Module ModuleCommunication
         FormMainClass.MenuDisconnect.Enabled = True
         FormMainClass.MenuConnect.Enabled = False
         Try
-            ' Timers are started before the listener. If creating it fails, for example on a
-            ' non-numeric port, they are reset again below.
+            ' Timers are started before the listener. If creating or starting it fails, for example
+            ' on a non-numeric port or a port in use, they are reset again below.
             ResetTimers(True)
             ' Listens on all local interfaces, on the port typed in the settings form.
             TCPIP_Listener = New TcpListener(Net.IPAddress.Any, CInt(FormSettingsClass.txtIP_PORT.Text))
@@ -515,11 +518,12 @@ Partial Module ModuleCommunication
                 TCPIP_Listener.Start()
             Catch ex As Exception
                 TCPIP_Listener.Stop()
+                Throw
             End Try
             TCPIP_ListenerStarted = True
         Catch ex As Exception
             ResetTimers(False)
-            TCPIP_Listener.Stop()
+            If TCPIP_Listener IsNot Nothing Then TCPIP_Listener.Stop()
             TCPIP_ListenerStarted = False
         End Try
     End Sub

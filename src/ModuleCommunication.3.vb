@@ -12,7 +12,7 @@ Partial Module ModuleCommunication
         i = 0
         Dim MyTempTreeview As New TreeView()
         'Add to this service key array all nodes on the parent node
-        If MyTreeView.Nodes.Count > 1 Then
+        If MyTreeView.Nodes.Count > 0 Then
             Try
                 For Each ChildNode As TreeNode In MyTreeView.Nodes
                     ' The key is the first child's text read as hex, so "1A" gives 26 and keys
@@ -32,7 +32,8 @@ Partial Module ModuleCommunication
         For i = 0 To arServiceKey.Length - 1
             For Each MySortedNode As TreeNode In MyTreeView.Nodes
                 intServiceKey = CInt("&H" & MySortedNode.Nodes(0).Text)
-                If intServiceKey = arServiceKey(i) Then
+                ' A key that repeats the one before it adds nothing more: its nodes were added then.
+                If intServiceKey = arServiceKey(i) And (i = 0 OrElse arServiceKey(i) <> arServiceKey(i - 1)) Then
                     ' Nodes are cloned because a TreeNode cannot be added to a second TreeView
                     ' while it still belongs to one.
                     MyNode = MySortedNode.Clone()
@@ -291,7 +292,7 @@ SkipCode:
                         ' A "00" day, month or year, or a field that fails to convert, drops the
                         ' whole reply and lets the next command go.
                         If sDia <> "00" And sMes <> "00" And sAno <> "00" Then
-                            tFecha = DateSerial(CInt(sDia), CInt(sMes), CInt(sAno))
+                            tFecha = DateSerial(CInt(sAno), CInt(sMes), CInt(sDia))
                         Else
                             stcmd_serialport.iready_tx = 1
                             infoPhysicalLayer.sBufferRx = ""
@@ -385,7 +386,9 @@ SkipCode:
                     PhysicalLayerData(okey) = infoPhysicalLayer
                 End If
             Catch ex As Exception
-
+                ' A malformed reply is kept as a data error, which the reply timeout shows with Retry.
+                infoPhysicalLayer.sDataError = "Invalid data on date: " & tFecha.Date
+                PhysicalLayerData(okey) = infoPhysicalLayer
             End Try
         End If
     End Sub

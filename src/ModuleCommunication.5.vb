@@ -429,13 +429,15 @@ Partial Module ModuleCommunication
         Next
 
         Dim myPhysicalLayer As New InfoPhysicalLayer
-        ' If several channels produce data, the last one wins. When none does, the plain Object
-        ' created above is returned.
+        Dim sRead As String
+        ' If several channels produce data, the last one wins; a channel with nothing to read
+        ' keeps what an earlier one gave. When none does, the plain Object created above is returned.
+        sDataRx = ""
         For i = 0 To keysarray.Length - 1
             myPhysicalLayer = PhysicalLayerData.Item(keysarray(i))
-            sDataRx = ""
-            sDataRx = ReadData(keysarray(i))
-            If sDataRx <> "" Then
+            sRead = ReadData(keysarray(i))
+            If sRead <> "" Then
+                sDataRx = sRead
                 ret = keysarray(i)
             End If
         Next

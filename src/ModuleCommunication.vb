@@ -31,18 +31,18 @@ Partial Module ModuleCommunication
         Next
 
         'Lee los datos de todos los dispositivos físicos.
-        Try
-            ' An exception from any device ends the loop silently, so the devices after it are not
-            ' cleared or read on this call.
-            For i = 0 To key_vec.Length - 1
+        For i = 0 To key_vec.Length - 1
+            ' An exception from one device ends only its own step, so the devices after it are
+            ' still cleared and read on this call.
+            Try
                 Dim infoPhysicalLayer_i As InfoPhysicalLayer = PhysicalLayerData(key_vec(i))
                 infoPhysicalLayer_i.sBufferRx = ""
                 PhysicalLayerData(key_vec(i)) = infoPhysicalLayer_i
                 ReadSocket(key_vec(i))
-            Next
-        Catch ex As Exception
+            Catch ex As Exception
 
-        End Try
+            End Try
+        Next
     End Sub
 
     Sub Scan()
@@ -59,8 +59,9 @@ Partial Module ModuleCommunication
         Next
 
         'Lee los datos de todos los dispositivos físicos.
-        Try
-            For i = 0 To key_vec.Length - 1
+        For i = 0 To key_vec.Length - 1
+            ' An exception from one device ends only its own step; the devices after it are still read.
+            Try
                 Dim infoPhysicalLayer_i As InfoPhysicalLayer = PhysicalLayerData(key_vec(i))
                 sDatoLeido = ReadData(key_vec(i))
                 infoPhysicalLayer_i.sBufferRx = infoPhysicalLayer_i.sBufferRx + sDatoLeido
@@ -79,10 +80,10 @@ Partial Module ModuleCommunication
                 If infoPhysicalLayer_i.sBufferRx.Length > 0 Then
                     HandlerDataReceived(key_vec(i))
                 End If
-            Next
-        Catch ex As Exception
+            Catch ex As Exception
 
-        End Try
+            End Try
+        Next
     End Sub
 
     Function CheckSumOK(ByVal sTramaRx As String, ByVal iwords_expected As Integer) As Boolean
@@ -168,7 +169,7 @@ Partial Module ModuleCommunication
                     'Sale si hay error o finalizada trasmision
                     If bStatusConnection = 0 Or stcmd_serialport.iready_tx = 4 Or finished = True Then
                         stcmd_serialport.iready_tx = 4
-                        finished = False
+                        finished = True
                         Exit While
                     End If
 

@@ -87,6 +87,25 @@ Public Class LinkTests
         End Try
     End Sub
 
+    ' A search that finds one system (the stand-in with 0815 alone, channel ID 0002) lists it.
+    <Fact>
+    Public Sub SearchThatFindsOneSystemListsIt()
+        Dim sState As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "two-gates.txt"))
+        Dim iPort As Integer = FreePort()
+        Dim oController As Process = StartController("listen", iPort, sState.Substring(0, sState.IndexOf("[0145]")))
+        Try
+            SetLink(2, iPort)
+            FormMainClass.MenuConnect.PerformClick()
+            WaitFor(Function() SystemsFound.Count = 1)
+            FormMainClass.bttOkWarning.PerformClick()
+            Assert.Equal(1, FormMainClass.TreeViewChannels.Nodes.Count)
+            Assert.Equal("SN: 0815", FormMainClass.TreeViewChannels.Nodes(0).Text)
+        Finally
+            SetConnection(0)
+            oController.Kill()
+        End Try
+    End Sub
+
     ' Frames as CheckSumOK and GetWordsExpected judge them, and as HandlerDataReceived takes them from the link:
     ' a good reply answers the pending command, a bad checksum is dropped, a reply split over two reads waits.
     <Fact>
@@ -135,6 +154,22 @@ Public Class LinkTests
         Assert.StartsWith(LanguageRow(208), MessageShownBy(Sub() FormMainClass.MenuConnect.PerformClick()))
         Assert.Equal(0, bStatusConnection)
         Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
+
+        ' TCP server on a port that is not a number, at the first start (no listener yet), then on a port in use:
+        ' nothing listens, and no client is taken as connected.
+        GetType(FormMain).Assembly.GetType("Tuning.ModuleCommunication").GetField("TCPIP_Listener", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
+        SetLink(3, 0)
+        FormSettingsClass.txtIP_PORT.Text = "port"
+        FormMainClass.MenuConnect.PerformClick()
+        FormMainClass.MenuDisconnect.PerformClick()
+        Dim oBusy As New Net.Sockets.TcpListener(Net.IPAddress.Any, FreePort())
+        oBusy.Start()
+        SetLink(3, CType(oBusy.LocalEndpoint, Net.IPEndPoint).Port)
+        FormMainClass.MenuConnect.PerformClick()
+        Pump(1000)
+        oBusy.Stop()
+        Assert.Equal(0, bStatusConnection)
+        FormMainClass.MenuDisconnect.PerformClick()
 
         SetLink(0, 0)
         FormSettingsClass.cmbComm.Text = "/dev/ttyNOSUCHPORT"
