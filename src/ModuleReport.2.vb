@@ -925,13 +925,13 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(800) Then
                         FormShowReportClass.TrackBarThreshold.Value = 5
                     Else
-                        ' The < and > tests order the hex strings as text. For example, "3F" sorts
-                        ' before "40" and sets step 0.
-                        If Hex(iValue) < CStr(40) Then
+                        ' The < and > tests compare the numbers: below 0x40 sets step 0, above 0x800
+                        ' step 5, and a value between two steps leaves the trackbar where it was.
+                        If iValue < &H40 Then
                             FormShowReportClass.TrackBarThreshold.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(800) Then
+                        If iValue > &H800 Then
                             FormShowReportClass.TrackBarThreshold.Value = 5
 
                         End If
@@ -982,8 +982,7 @@ Partial Module ModuleReport
                     Try
                         ' The divisor is the multiplier text now shown on the form, so command 98
                         ' should be answered before 64, 65 and 66. Empty or zero text makes this
-                        ' line throw. iValue then becomes 0, Hex gives "0", and the trackbar goes
-                        ' to step 0.
+                        ' line throw. iValue then becomes 0, and the trackbar goes to step 0.
                         iValue = (CUShort("&H" & Mid(strama, 5, 4)) / (CUShort(FormShowReportClass.cmbMultThresholdAnt1.Text)))
 
                     Catch
@@ -1002,11 +1001,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(800) Then
                         FormShowReportClass.TrackBarThresholdAnt1.Value = 5
                     Else
-                        If Hex(iValue) < CStr(40) Then
+                        If iValue < &H40 Then
                             FormShowReportClass.TrackBarThresholdAnt1.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(800) Then
+                        If iValue > &H800 Then
                             FormShowReportClass.TrackBarThresholdAnt1.Value = 5
 
                         End If
@@ -1032,11 +1031,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(800) Then
                         FormShowReportClass.TrackBarThresholdAnt2.Value = 5
                     Else
-                        If Hex(iValue) < CStr(40) Then
+                        If iValue < &H40 Then
                             FormShowReportClass.TrackBarThresholdAnt2.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(800) Then
+                        If iValue > &H800 Then
                             FormShowReportClass.TrackBarThresholdAnt2.Value = 5
 
                         End If
@@ -1062,11 +1061,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(800) Then
                         FormShowReportClass.TrackBarThresholdAnt3.Value = 5
                     Else
-                        If Hex(iValue) < CStr(40) Then
+                        If iValue < &H40 Then
                             FormShowReportClass.TrackBarThresholdAnt3.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(800) Then
+                        If iValue > &H800 Then
                             FormShowReportClass.TrackBarThresholdAnt3.Value = 5
 
                         End If
@@ -1190,11 +1189,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(100) Then
                         FormShowReportClass.TrackBarGain.Value = 6
                     Else
-                        If Hex(iValue) < CStr(1) Then
+                        If iValue < &H1 Then
                             FormShowReportClass.TrackBarGain.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(100) Then
+                        If iValue > &H100 Then
                             FormShowReportClass.TrackBarGain.Value = 6
 
                         End If
@@ -1221,11 +1220,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(100) Then
                         FormShowReportClass.TrackBarGainAnt1.Value = 6
                     Else
-                        If Hex(iValue) < CStr(1) Then
+                        If iValue < &H1 Then
                             FormShowReportClass.TrackBarGainAnt1.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(100) Then
+                        If iValue > &H100 Then
                             FormShowReportClass.TrackBarGainAnt1.Value = 6
 
                         End If
@@ -1252,11 +1251,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(100) Then
                         FormShowReportClass.TrackBarGainAnt2.Value = 6
                     Else
-                        If Hex(iValue) < CStr(1) Then
+                        If iValue < &H1 Then
                             FormShowReportClass.TrackBarGainAnt2.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(100) Then
+                        If iValue > &H100 Then
                             FormShowReportClass.TrackBarGainAnt2.Value = 6
 
                         End If
@@ -1283,11 +1282,11 @@ Partial Module ModuleReport
                     ElseIf Hex(iValue) = CStr(100) Then
                         FormShowReportClass.TrackBarGainAnt3.Value = 6
                     Else
-                        If Hex(iValue) < CStr(1) Then
+                        If iValue < &H1 Then
                             FormShowReportClass.TrackBarGainAnt3.Value = 0
 
                         End If
-                        If Hex(iValue) > CStr(100) Then
+                        If iValue > &H100 Then
                             FormShowReportClass.TrackBarGainAnt3.Value = 6
 
                         End If

@@ -267,6 +267,7 @@ Partial Module ModuleReport
         FormShowReportClass.GroupBoxTx1Transmitters.Enabled = False
         FormShowReportClass.GroupBoxTx1Transmitters.Visible = True
         FormShowReportClass.GroupBoxVoltagesTemp.Enabled = False
+        FormShowReportClass.GroupBoxVoltagesTemp.Visible = False
 
         FormShowReportClass.chkSynchro.Visible = True
         FormShowReportClass.chkSynchro.Enabled = False
@@ -319,6 +320,7 @@ Partial Module ModuleReport
 
 
         ElseIf InfoMachineActual.InfoVersion.iModel = 8 Then
+            FormShowReportClass.GroupBoxVoltagesTemp.Visible = True
             FormShowReportClass.GroupBoxVoltagesTemp.Enabled = True
             FormShowReportClass.GroupBoxTx1Transmitters.Enabled = True
 

@@ -17,6 +17,8 @@ Partial Module ModuleReport
         FormShowReportClass.chkBackGroundAnt1.Enabled = False
         FormShowReportClass.chkBackGroundAnt2.Enabled = False
         FormShowReportClass.chkBackGroundAnt3.Enabled = False
+        FormShowReportClass.chkReceiverLoop2Ant1.Visible = True
+        FormShowReportClass.GroupBoxRxNoiseMono.Enabled = True
         FormShowReportClass.PanelR1L2Signal.Visible = True
         FormShowReportClass.PanelR1L2Noise.Visible = True
         FormShowReportClass.lblS2ValueAnt1.Visible = True

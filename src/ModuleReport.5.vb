@@ -57,7 +57,7 @@ Partial Module ModuleReport
                 FormShowReportClass.lblIcoPCounter1.ImageIndex = IIf(CStr(FormShowReportClass.lblIcoPCounter1.Tag) = "ON", 1, 3)
                 FormShowReportClass.lblIcoPCounter2.ImageIndex = IIf(CStr(FormShowReportClass.lblIcoPCounter2.Tag) = "ON", 0, 2)
                 '
-            Case 1  'TUNING PC ON EACH SIDE OR PC ON RX2 SIDE 1 TX SIDE 2
+            Case 1, 5  'TUNING PC ON EACH SIDE OR PC ON RX2 SIDE 1 TX SIDE 2
                 FormShowReportClass.lblPeopleCounterTitle.Visible = True
                 FormShowReportClass.lblIcoPCounter1.Visible = True
                 FormShowReportClass.lblIcoPCounter2.Visible = True
@@ -79,7 +79,7 @@ Partial Module ModuleReport
                     FormShowReportClass.lblIcoPCounter2.ImageIndex = IIf(CStr(FormShowReportClass.lblIcoPCounter2.Tag) = "ON", 0, 2)
                 End If
                 '
-            Case 2, 3, 4, 5
+            Case 2, 3, 4
                 FormShowReportClass.lblPeopleCounterTitle.Visible = True
                 FormShowReportClass.lblIcoPCounter1.Visible = True
                 FormShowReportClass.lblIcoPCounter2.Visible = True

@@ -18,6 +18,7 @@ Partial Module ModuleReport
         ' FileMode.Create replaces any existing file of the same name.
         Dim FS_report As New IO.FileStream(sFile, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.Write)
         Dim SW_report As New IO.StreamWriter(FS_report)
+        Try
 
         scmd = ""
         stext = ""
@@ -139,34 +140,47 @@ Partial Module ModuleReport
         scmd = "<PC2Rx2B>" & theMachineKeyClass.InfoPC2.sSystemRx2B & ";"
         SW_report.WriteLine(scmd)
         '<Store>
-        scmd = "<Store>" & FormReportDescriptionClass.txtStore.Text & ";"
+        scmd = "<Store>" & EncodeReportText(FormReportDescriptionClass.txtStore.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Location>
-        scmd = "<Location>" & FormReportDescriptionClass.txtStoreLocation.Text & ";"
+        scmd = "<Location>" & EncodeReportText(FormReportDescriptionClass.txtStoreLocation.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Model>
-        scmd = "<Model>" & FormReportDescriptionClass.txtAntenasModel.Text & ";"
+        scmd = "<Model>" & EncodeReportText(FormReportDescriptionClass.txtAntenasModel.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Distance>
-        scmd = "<Distance>" & FormReportDescriptionClass.txtAntenasDistance.Text & ";"
+        scmd = "<Distance>" & EncodeReportText(FormReportDescriptionClass.txtAntenasDistance.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Tag>
-        scmd = "<Tag>" & FormReportDescriptionClass.txtTag.Text & ";"
+        scmd = "<Tag>" & EncodeReportText(FormReportDescriptionClass.txtTag.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Technician>
-        scmd = "<Technician>" & FormReportDescriptionClass.txtTechnicianName.Text & ";"
+        scmd = "<Technician>" & EncodeReportText(FormReportDescriptionClass.txtTechnicianName.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Phone>
-        scmd = "<Phone>" & FormReportDescriptionClass.txtPhone.Text & ";"
+        scmd = "<Phone>" & EncodeReportText(FormReportDescriptionClass.txtPhone.Text) & ";"
         SW_report.WriteLine(scmd)
         '<Problem>
-        scmd = "<Problem>" & FormReportDescriptionClass.txtProblemDescription.Text & ";"
+        scmd = "<Problem>" & EncodeReportText(FormReportDescriptionClass.txtProblemDescription.Text) & ";"
         SW_report.WriteLine(scmd)
 
         SW_report.Flush()
-        SW_report.Close()
-        FS_report.Close()
+        Finally
+            ' Also when a send or a lookup throws, so the file is not left open and locked.
+            SW_report.Close()
+            FS_report.Close()
+        End Try
     End Sub
+
+    ' A description text is written with its "%", ";" and line breaks as %25, %3B, %0D and %0A, so that its line
+    ' ends at its own ";" and holds the whole text; LoadReport undoes it (text without them reads the same).
+    Private Function EncodeReportText(ByVal sText As String) As String
+        Return sText.Replace("%", "%25").Replace(";", "%3B").Replace(vbCr, "%0D").Replace(vbLf, "%0A")
+    End Function
+
+    Private Function DecodeReportText(ByVal sText As String) As String
+        Return sText.Replace("%0A", vbLf).Replace("%0D", vbCr).Replace("%3B", ";").Replace("%25", "%")
+    End Function
 
     ''' <summary>
     ''' Rebuilds machine data from the report lines and fills the report screen. An empty list fails
@@ -232,14 +246,14 @@ Partial Module ModuleReport
                 Case "PC2Rx2A" : theMachineKeyClass.InfoPC2.sSystemRx2A = sResult
                 Case "PC2Rx2B" : theMachineKeyClass.InfoPC2.sSystemRx2B = sResult
 
-                Case "Store" : FormShowReportClass.txtStore.Text = sResult
-                Case "Location" : FormShowReportClass.txtStoreLocation.Text = sResult
-                Case "Model" : FormShowReportClass.txtAntenasModel.Text = sResult
-                Case "Distance" : FormShowReportClass.txtAntenasDistance.Text = sResult
-                Case "Tag" : FormShowReportClass.txtTag.Text = sResult
-                Case "Technician" : FormShowReportClass.txtTechnicianName.Text = sResult
-                Case "Phone" : FormShowReportClass.txtPhone.Text = sResult
-                Case "Problem" : FormShowReportClass.txtProblemDescription.Text = sResult
+                Case "Store" : FormShowReportClass.txtStore.Text = DecodeReportText(sResult)
+                Case "Location" : FormShowReportClass.txtStoreLocation.Text = DecodeReportText(sResult)
+                Case "Model" : FormShowReportClass.txtAntenasModel.Text = DecodeReportText(sResult)
+                Case "Distance" : FormShowReportClass.txtAntenasDistance.Text = DecodeReportText(sResult)
+                Case "Tag" : FormShowReportClass.txtTag.Text = DecodeReportText(sResult)
+                Case "Technician" : FormShowReportClass.txtTechnicianName.Text = DecodeReportText(sResult)
+                Case "Phone" : FormShowReportClass.txtPhone.Text = DecodeReportText(sResult)
+                Case "Problem" : FormShowReportClass.txtProblemDescription.Text = DecodeReportText(sResult)
 
                 Case Else
                     ' Lines with an empty value are skipped.

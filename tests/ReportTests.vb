@@ -33,7 +33,7 @@ Public Class ReportTests
     End Function
 
     ' File > Save report with a system of the stand-in open: the description dialog, then the file name; the file
-    ' opened in the viewer shows the system and the description.
+    ' opened in the viewer shows the system and the description, its semicolons and line breaks included.
     <Fact>
     Public Sub SavedReportOpensInTheViewer()
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-saved.rpt")
@@ -47,7 +47,7 @@ Public Class ReportTests
 
             ' Every box of the description gets the answer. DialogAnswerer cannot fill Mono's save dialog (given the
             ' file name, it writes no file): the dialog is closed, and the file written as its OK would write it.
-            DialogAnswerer.Answer("false alarms at noon", "Cancel")
+            DialogAnswerer.Answer("false alarms; at noon" & vbCrLf & "at night", "Cancel")
             FormMainClass.MenuSaveReport.PerformClick()
             Assert.Equal(2, DialogAnswerer.Shown.Count)
             Assert.False(File.Exists(sFile))
@@ -60,7 +60,7 @@ Public Class ReportTests
         Dim lines() As String = File.ReadAllLines(sFile)
         Assert.Equal(Line(71, "0491"), lines(0))
         For i As Integer = 1 To 8
-            Assert.EndsWith(">false alarms at noon;", lines(lines.Length - i))
+            Assert.EndsWith(">false alarms%3B at noon%0D%0Aat night;", lines(lines.Length - i))
         Next
         Assert.StartsWith("<Store>", lines(lines.Length - 8))
 
@@ -69,10 +69,26 @@ Public Class ReportTests
             Assert.Equal("0815", fViewer.lblTxtSerial.Text)
             Assert.Equal("1220", fViewer.lblTxtHardLevel.Text)
             Assert.Equal("0145", fViewer.lblTxtSoftLevel.Text)
-            Assert.Equal("false alarms at noon", fViewer.txtStore.Text)
-            Assert.Equal("false alarms at noon", fViewer.txtProblemDescription.Text)
+            Assert.Equal("false alarms; at noon" & vbCrLf & "at night", fViewer.txtStore.Text)
+            Assert.Equal("false alarms; at noon" & vbCrLf & "at night", fViewer.txtProblemDescription.Text)
             ' The recorded slide bars are replayed every half second (loop-1 voltage 800 of the stand-in).
             WaitFor(Function() fViewer.lblVL1.Text = "800")
+        Finally
+            fViewer.Close()
+        End Try
+    End Sub
+
+    ' A model 8 report after a model 1 one in the same viewer: the control setup shows the voltages box again.
+    <Fact>
+    Public Sub ViewerSetsTheTransmitterPageByModel()
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-model1.rpt")
+        File.WriteAllLines(sFile, New String() {Line(71, "0191"), Line(59, "081512200145")})
+        Dim fViewer As FormShowReport = OpenViewer(sFile)
+        Try
+            fViewer.TabControlMain.SelectedTab = fViewer.TabPageTransmitter
+            Assert.False(fViewer.GroupBoxVoltagesTemp.Visible)
+            UpdateReportControls(LoadReport(New ArrayList From {Line(71, "0891")}, arrDS, arrSH))
+            Assert.True(fViewer.GroupBoxVoltagesTemp.Visible)
         Finally
             fViewer.Close()
         End Try
