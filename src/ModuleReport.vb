@@ -18,7 +18,6 @@ Partial Module ModuleReport
         ' FileMode.Create replaces any existing file of the same name.
         Dim FS_report As New IO.FileStream(sFile, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.Write)
         Dim SW_report As New IO.StreamWriter(FS_report)
-        Try
 
         scmd = ""
         stext = ""
@@ -165,11 +164,8 @@ Partial Module ModuleReport
         SW_report.WriteLine(scmd)
 
         SW_report.Flush()
-        Finally
-            ' Also when a send or a lookup throws, so the file is not left open and locked.
-            SW_report.Close()
-            FS_report.Close()
-        End Try
+        SW_report.Close()
+        FS_report.Close()
     End Sub
 
     ' A description text is written with its "%", ";" and line breaks as %25, %3B, %0D and %0A, so that its line
