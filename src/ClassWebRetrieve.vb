@@ -9,6 +9,8 @@ Class ClassWebRetrieve
         ' in a subfolder from a webserver that uses
         ' IIS and username and password secured files.
 
+        Dim StreamResponse As Stream = Nothing
+        Dim oFileStream As FileStream = Nothing
         Try
 
             WebDownload = False
@@ -33,12 +35,12 @@ Class ClassWebRetrieve
             WebClientRequest.Credentials = New NetworkCredential(sUserName, sPassword)
 
             Dim WebClientResponse As HttpWebResponse = WebClientRequest.GetResponse()
-            Dim StreamResponse As Stream = WebClientResponse.GetResponseStream()
+            StreamResponse = WebClientResponse.GetResponseStream()
 
             ' There is no way to tell the file size from
             ' IIS as it is streamed back to the local computer
-            ' so in this demo we will use a 100K buffer.
-            ' Modify as needed for files larger than 100K.
+            ' so we start with a 100K buffer and double it
+            ' whenever it is full.
             ' You should figure out an efficient way to 
             ' filter out abusive queries that ask for
             ' extremely large files.
@@ -59,19 +61,23 @@ Class ClassWebRetrieve
 
             Do While iTotalBytesRead > 0
                 ' Read may return fewer bytes than asked, so each call fills from offset
-                ' iBytesRead. The loop ends at end of stream or when the buffer is full.
+                ' iBytesRead. The loop ends at end of stream; a full buffer is doubled.
                 Dim iBytesReadInCurrentOperation As Integer = StreamResponse.Read(sReadBuffer, iBytesRead, iTotalBytesRead)
                 If iBytesReadInCurrentOperation = 0 Then Exit Do
 
                 iBytesRead += iBytesReadInCurrentOperation
                 iTotalBytesRead -= iBytesReadInCurrentOperation
+                If iTotalBytesRead = 0 Then
+                    ReDim Preserve sReadBuffer(2 * sReadBuffer.Length - 1)
+                    iTotalBytesRead = sReadBuffer.Length - iBytesRead
+                End If
             Loop
 
             ' Save the file in the app path. If you are downloading
             ' an executable make sure to change the code below
             ' to something like c:\windows\yourapp.exe
 
-            Dim oFileStream As New FileStream(sLocalFilePath, FileMode.Create, FileAccess.Write)
+            oFileStream = New FileStream(sLocalFilePath, FileMode.Create, FileAccess.Write)
             oFileStream.Write(sReadBuffer, 0, iBytesRead)
 
             StreamResponse.Close()
@@ -80,6 +86,10 @@ Class ClassWebRetrieve
             WebDownload = True
         Catch ex As Exception
             WebDownload = False
+        Finally
+            ' Closes the streams also when a read or write failed; a second Close does nothing.
+            If StreamResponse IsNot Nothing Then StreamResponse.Close()
+            If oFileStream IsNot Nothing Then oFileStream.Close()
         End Try
 
     End Function

@@ -77,6 +77,8 @@ Partial Public Class FormHistorialData
         objPrintSelect.Title = sSelect
         FormPrint.Title = objPrintSelect.Title
         objPrintSelect.ShowDialog()
+        ' Result is a plain field, still readable after the dialog is disposed.
+        objPrintSelect.Dispose()
 
         ' A result of 0 exits before the chart skin and colour are changed, so there is nothing to
         ' restore.
@@ -581,6 +583,8 @@ Partial Public Class FormHistorialData
             For Each myNode2 As TreeNode In MyTreeView2.Nodes
                 ' Nodes are matched on both text and checked state.
                 If myNode1.Text = myNode2.Text And myNode1.Checked = myNode2.Checked Then
+                    ' The system matches only if every one of its machines does.
+                    bFound = True
                     For Each subNode1 As TreeNode In myNode1.Nodes
                         bFound = False
                         For Each subNode2 As TreeNode In myNode2.Nodes
@@ -589,6 +593,7 @@ Partial Public Class FormHistorialData
                                 Exit For
                             End If
                         Next
+                        If bFound = False Then Exit For
                     Next
                 End If
             Next

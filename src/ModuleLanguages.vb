@@ -148,7 +148,8 @@ Module ModuleLanguages
                 s_array = Split(reader.ReadLine, ", ")
                 FormLanguagesClass.DataGridLanguages.Rows.Add()
                 For column = 0 To s_array.Length - 1
-                    FormLanguagesClass.DataGridLanguages.Item(column, irow).Value = s_array(column)
+                    ' A ", " inside a text is saved as a comma and a no-break space; it comes back here.
+                    FormLanguagesClass.DataGridLanguages.Item(column, irow).Value = Replace(s_array(column), "," & ChrW(160), ", ")
                 Next
                 irow = irow + 1
             End While
@@ -175,7 +176,7 @@ Module ModuleLanguages
             With FormLanguagesClass.DataGridLanguages
                 .Columns.Add(CStr(.ColumnCount), str_input)
                 .Columns(.ColumnCount - 1).SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns(1).DisplayIndex = .ColumnCount - 1
+                .Columns(.ColumnCount - 1).DisplayIndex = .ColumnCount - 1
             End With
         End If
 
@@ -274,6 +275,7 @@ Module ModuleLanguages
                     For row = 0 To file_list.Count - 1
                         My.Computer.FileSystem.DeleteFile(file_list(row).ToString)
                     Next
+                    count = 0
                 End If
             End If
 
@@ -360,12 +362,12 @@ Module ModuleLanguages
                     For icolumn = 0 To .ColumnCount - 1
                         ' Empty or single-space cells take the English text, both in the grid
                         ' and in the file, so every row keeps the header's field count. A
-                        ' translation that itself contains ", " adds a field, and
-                        ' IsLanguageFileOk then rejects the file on the next load.
+                        ' translation that itself contains ", " is written with a no-break
+                        ' space after the comma, so it adds no field; the reader puts ", " back.
                         If CStr(.Item(icolumn, irows).Value) = "" Or CStr(.Item(icolumn, irows).Value) = " " Then
                             .Item(icolumn, irows).Value = .Item(0, irows).Value
                         End If
-                        s = s & CStr(.Item(icolumn, irows).Value)
+                        s = s & Replace(CStr(.Item(icolumn, irows).Value), ", ", "," & ChrW(160))
                         If icolumn < (.ColumnCount - 1) Then
                             s = s & ", "
                         End If

@@ -1215,7 +1215,7 @@ Module ModuleVisualization
 
             dataPoint = ModuleGeneral.FormHistorialDataClass.HistorialChart.Series(iSerie).Points.FindMaxByValue()
 
-            If dataPoint.YValues(0) > iMaxValue Then
+            If dataPoint IsNot Nothing AndAlso dataPoint.YValues(0) > iMaxValue Then
                 iMaxValue = dataPoint.YValues(0)
             End If
 
@@ -1580,7 +1580,7 @@ Module ModuleVisualization
 
                     MachineOnSystem = ModuleGeneral.MachinesOnSystem(sSerial)
 
-                    ValueOnserie = Val(GetAlarmListValue(sSerial, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value, 0, 23, iSerieName))
+                    ValueOnserie = Val(GetAlarmListValue(sSerial, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date, 0, 23, iSerieName))
 
                     Value = Value + ValueOnserie
                     ModuleGeneral.FormHistorialDataClass.DataGridSystemsTotal(iColumn - 1, rowHour.Tag).Value = CStr(ValueOnserie)

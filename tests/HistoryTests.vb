@@ -127,6 +127,12 @@ Public Class HistoryTests
     Public Sub PeriodsAreHoursDaysWeeksCutAtToAndMonths()
         OpenWithTwoSystems()
         With FormHistorialDataClass
+            ' The systems tab sums every day from From to To, whatever times of day the pickers hold.
+            .pickerListTo.Value = New Date(2024, 3, 6, 8, 0, 0)
+            .pickerListFrom.Value = New Date(2024, 3, 5, 10, 0, 0)
+            Refresh_HistorialData(True)
+            Assert.Equal("508", .DataGridSystemsTotal(0, 0).Value)
+
             ' Hours of the chosen day: 24 rows, hours without data blank.
             .pickerListDay.Value = New Date(2024, 3, 6)
             .cmbPeriod.SelectedIndex = 0
@@ -171,6 +177,23 @@ Public Class HistoryTests
             Assert.Contains(FormLanguagesClass.DataGridLanguages(stconfig.ilanguage, 257).Value, DialogAnswerer.Shown(0))
             .Close()
         End With
+    End Sub
+
+    ' Two selections match only where each system matches with every one of its machines, machines or none.
+    <Fact>
+    Public Sub SelectionsMatchOnEveryMachine()
+        Dim tv1 As New TreeView, tv2 As New TreeView
+        For Each tv As TreeView In {tv1, tv2}
+            tv.Nodes.Add("Main entrance").Checked = True
+        Next
+        Using f As New FormHistorialData
+            Assert.True(f.bSystemsSelectionMatch(tv1, tv2))
+            For Each tv As TreeView In {tv1, tv2}
+                tv.Nodes(0).Nodes.Add("Gate 0145").Checked = tv Is tv1
+                tv.Nodes(0).Nodes.Add("Gate 0146").Checked = True
+            Next
+            Assert.False(f.bSystemsSelectionMatch(tv1, tv2))
+        End Using
     End Sub
 
     <Fact>

@@ -25,6 +25,11 @@ Public Class LanguagesTests
         UpdateLabelsFromLanguagesFile()
         Assert.True(IsLanguageFileOk())
         Assert.Equal(312, FormLanguagesClass.DataGridLanguages.RowCount)
+
+        ' An English-only file with rows missing is rebuilt whole, header included.
+        File.WriteAllLines(spathLanguages, File.ReadAllLines(spathLanguages).Take(101))
+        Assert.Equal(312, CreateRepairLanguagesFile())
+        Assert.True(IsLanguageFileOk())
     End Sub
 
     <Fact>
@@ -35,12 +40,14 @@ Public Class LanguagesTests
         AddLanguage()
         Assert.Equal(2, Columns())
         FormLanguagesClass.DataGridLanguages.Item(1, 52).Value = "Verbinden"
+        FormLanguagesClass.DataGridLanguages.Item(1, 100).Value = "Ja, gut"
         SaveLanguagesIntoFile()
         Assert.All(File.ReadAllLines(spathLanguages), Sub(l) Assert.Equal(2, Split(l, ", ").Length))
         Assert.Equal("English, Deutsch", File.ReadAllLines(spathLanguages)(0))
 
         ' Chosen in the window, the language goes on the captions and survives a reload of the file.
         UpdateLabelsFromLanguagesFile()
+        Assert.Equal("Ja, gut", FormLanguagesClass.DataGridLanguages.Item(1, 100).Value)
         FormLanguagesClass.cmbLanguages.SelectedItem = "Deutsch"
         Assert.Equal("Verbinden", FormMainClass.MenuConnect.Text)
         UpdateLabelsFromLanguagesFile()

@@ -57,4 +57,18 @@ Public Class WebRetrieveTests
         End Try
     End Sub
 
+    ' A file larger than the 100 KB read buffer comes down whole.
+    <Fact>
+    Public Sub DownloadsFileLargerThanTheBuffer()
+        Dim content(299999) As Byte
+        Call New Random(8).NextBytes(content)
+        Dim server As HttpListener = StartServer(content)
+        Try
+            Assert.True(New ClassWebRetrieve().WebDownload(server.Prefixes.First(), "update.bin", "tech", "s3cret"))
+            Assert.Equal(content, File.ReadAllBytes(Path.Combine(Application.StartupPath, "update.bin")))
+        Finally
+            server.Stop()
+        End Try
+    End Sub
+
 End Class
