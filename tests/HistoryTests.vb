@@ -111,6 +111,18 @@ Public Class HistoryTests
         End Try
     End Sub
 
+    ' A system whose download fails (no link: its password window closed) asks Retry or Cancel; Retry tries again.
+    <Fact>
+    Public Sub GetDataRetriesAFailedSystem()
+        SetConnection(0)
+        OpenWithTwoSystems()
+        DialogAnswerer.Answer("Cancel", "OK", "Retry", "Cancel", "OK", "Cancel")
+        FormHistorialDataClass.bttGetAlarmList.PerformClick()
+        Assert.Equal(6, DialogAnswerer.Shown.Count)
+        Assert.Contains("Cannot receive Historial Data of system: 0145", DialogAnswerer.Shown(5))
+        FormHistorialDataClass.Close()
+    End Sub
+
     Private Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
     Private Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
 
