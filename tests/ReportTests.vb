@@ -78,24 +78,9 @@ Public Class ReportTests
         End Try
     End Sub
 
-    ' A model 8 report after a model 1 one in the same viewer: the control setup shows the voltages box again.
-    <Fact>
-    Public Sub ViewerSetsTheTransmitterPageByModel()
-        Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-model1.rpt")
-        File.WriteAllLines(sFile, New String() {Line(71, "0191"), Line(59, "081512200145")})
-        Dim fViewer As FormShowReport = OpenViewer(sFile)
-        Try
-            fViewer.TabControlMain.SelectedTab = fViewer.TabPageTransmitter
-            Assert.False(fViewer.GroupBoxVoltagesTemp.Visible)
-            UpdateReportControls(LoadReport(New ArrayList From {Line(71, "0891")}, arrDS, arrSH))
-            Assert.True(fViewer.GroupBoxVoltagesTemp.Visible)
-        Finally
-            fViewer.Close()
-        End Try
-    End Sub
-
     ' The "!TH" lines are 85 (threshold), 86 (multiplier), 63, and any further one 63 again; unknown tags and empty
-    ' values are skipped; a file that does not exist gives the message and loads nothing.
+    ' values are skipped; the control setup of a model 8 report after a model 1 one shows the voltages box again; a
+    ' file that does not exist gives the message and loads nothing.
     <Fact>
     Public Sub LoadReportRules()
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "tuning-report-rules.rpt")
@@ -114,6 +99,12 @@ Public Class ReportTests
             lines = New ArrayList From {Line(71, "0491"), "<!NO>" & Frame(59, "081612200145") & ";", "<" & CStr(FormKeyboardClass.cmbCommands.Items(59)) & ">;"}
             LoadReport(lines, arrDS, arrSH)
             Assert.Equal("", fViewer.lblTxtSerial.Text)
+
+            fViewer.TabControlMain.SelectedTab = fViewer.TabPageTransmitter
+            UpdateReportControls(LoadReport(New ArrayList From {Line(71, "0191")}, arrDS, arrSH))
+            Assert.False(fViewer.GroupBoxVoltagesTemp.Visible)
+            UpdateReportControls(LoadReport(New ArrayList From {Line(71, "0891")}, arrDS, arrSH))
+            Assert.True(fViewer.GroupBoxVoltagesTemp.Visible)
         Finally
             fViewer.Close()
         End Try
