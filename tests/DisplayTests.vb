@@ -1,4 +1,4 @@
-' The live displays of an open system on the main window (ModuleGeneral.7.vb): discovery of a stand-in system;
+' The live displays of an open system on the main window (ModuleGeneral.LiveDisplays.vb): discovery of a stand-in system;
 ' then the rules the drawing rests on, fed frames: the full scale, the sign of the samples, the slide-bar frame.
 <Collection("Program")>
 Public Class DisplayTests

@@ -6,7 +6,7 @@
 ' Discovery and scope: "!O3F" + 128 signed samples (2 hex digits) over one mains period: the own transmitter's four
 ' bursts (samples 8-15, 40-47, 72-79, 104-111) are +signal, another system's two bursts (24-31, 88-95) -other,
 ' the rest noise in -noise..+noise. After 13 ("0001") the controller keeps sending discovery frames every 500 ms
-' until 87 (or !CC). Slide bars ("!B0E", layout in the program's ModuleGeneral.7.vb): tx2, tx1, temp, then per
+' until 87 (or !CC). Slide bars ("!B0E", layout in the program's ModuleGeneral.LiveDisplays.vb): tx2, tx1, temp, then per
 ' antenna signal loop 1, noise loop 1, signal loop 2, noise loop 2 on the 0..255 receiver scale (2 x the level).
 
 Partial Module Controller

@@ -1,7 +1,7 @@
 Partial Class FormShowReport
     Inherits System.Windows.Forms.Form
 
-    'The four view items of the people-counter picture (FormShowReport.2.vb: ToolStripSplitView1_Click ...).
+    'The four view items of the people-counter picture (FormShowReport.Events.vb: ToolStripSplitView1_Click ...).
     Friend WithEvents ToolStripSplitView1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSplitView2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripDualView1 As System.Windows.Forms.ToolStripMenuItem

@@ -337,7 +337,7 @@ Partial Module ModuleGeneral
         Return Len(sHead) > 0 AndAlso Left(sTrama, Len(sHead)) = sHead
     End Function
 
-    ' DISCOVERY on the main window: the twin of DrawReportDiscovery (ModuleReport.7.vb), same samples and scale.
+    ' DISCOVERY on the main window: the twin of DrawReportDiscovery (ModuleReport.Displays.vb), same samples and scale.
     Public Sub DrawSystemDiscovery(ByVal sTrama As String)
         Dim DiscoveryCompletArrayList As New ArrayList
         Dim DiscoveryCompletArrayList2 As New ArrayList
