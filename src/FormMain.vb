@@ -7,7 +7,7 @@ Public Class FormMain
         StatusLabelCom.Image = My.Resources.DisconnectSmall
         FillComboLists()
         ProgressBar1.Maximum = SearchSystemsCounter
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     ' Item lists of the combos, in the order the Send* routines read them by index.
@@ -67,7 +67,7 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuDisconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDisconnect.Click
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     Private Sub MenuOpenReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenReport.Click

@@ -187,7 +187,7 @@ Partial Module ModuleCommunication
         Catch ex As Exception
             ' In TCP client mode, a failed write while connected triggers a reconnect. A key
             ' missing from PhysicalLayerData also lands here.
-            If stConfig.iCommunication_Type = 2 And bStatusConnection <> 0 Then
+            If stConfig.iCommunication_Type = 2 And bStatusConnection <> StatusConection.DISCONNECTED Then
                 ConnectTCPIPClient()
             End If
         End Try
@@ -339,12 +339,12 @@ Partial Module ModuleCommunication
                 SendSequenceToSystem(0, iCmdCallNumber, True)
                 TimerAnswerCmd.Interval = iTimerMonitoring
             Else
-                SetConnection(0)
+                SetConnection(StatusConection.DISCONNECTED)
             End If
         Else
             sMessage = FormLanguagesClass.DataGridLanguages.Item(stConfig.iLanguage, 206).Value
             MsgBox(sMessage, MsgBoxStyle.Information, "Warning")
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
         End If
     End Sub
 
@@ -398,7 +398,7 @@ Partial Module ModuleCommunication
             MsgBox(sMessage, MsgBoxStyle.OkOnly, "Warning")
             ' On failure the scan timer is stopped so it does not keep using the unopened port.
             TimerScan.Enabled = False
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
         End Try
         Return bExito
     End Function
@@ -446,11 +446,11 @@ Partial Module ModuleCommunication
             Else
                 SocketClient.SocketClient.Close()
                 MsgBox(sMessage & " " & sData, MsgBoxStyle.OkOnly, "Warning")
-                SetConnection(0)
+                SetConnection(StatusConection.DISCONNECTED)
             End If
         Catch ex As Exception
             MsgBox(sMessage & " " & sData, MsgBoxStyle.OkOnly, "Warning")
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
         End Try
     End Sub
 

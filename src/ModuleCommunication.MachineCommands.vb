@@ -723,7 +723,7 @@ Partial Module ModuleCommunication
         End If
 
         ' Check validity of machine before send command
-        If bStatusConnection = 0 Then
+        If bStatusConnection = StatusConection.DISCONNECTED Then
             GoTo Out
         End If
 

@@ -228,7 +228,7 @@ Partial Module ModuleCommunication
     Public Sub SetConnection(ByVal bconnection_status As Integer)
 
         ' Connections are closed before the status and controls are reset.
-        If bconnection_status = 0 Then
+        If bconnection_status = StatusConection.DISCONNECTED Then
             Call close_connections()
         End If
 
@@ -283,7 +283,7 @@ Partial Module ModuleCommunication
             FormMainClass.MenuConnect.Text = FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, 53).Value
             FormMainClass.MenuDisconnect.Enabled = True
 
-        ElseIf bconnection_status = 0 Then     'disconnect
+        ElseIf bconnection_status = StatusConection.DISCONNECTED Then     'disconnect
             Call ResetTimers(False)
 
             FormMainClass.StatusLabelComText.Text = FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, 55).Value

@@ -154,7 +154,7 @@ Partial Module ModuleCommunication
                 ' iready_tx and finished while the inner loop is idle in state 0.
                 Application.DoEvents()
 
-                If bStatusConnection = 0 Then
+                If bStatusConnection = StatusConection.DISCONNECTED Then
                     Exit While
                 End If
 
@@ -167,7 +167,7 @@ Partial Module ModuleCommunication
                 'Proceso de la maquina de estados dentro de comms
                 While stcmd_serialport.iready_tx <> 0
                     'Sale si hay error o finalizada trasmision
-                    If bStatusConnection = 0 Or stcmd_serialport.iready_tx = 4 Or finished = True Then
+                    If bStatusConnection = StatusConection.DISCONNECTED Or stcmd_serialport.iready_tx = 4 Or finished = True Then
                         stcmd_serialport.iready_tx = 4
                         finished = True
                         Exit While

@@ -19,15 +19,15 @@ Partial Module ModuleGeneral
             SetCommand(stTable, i, "!Q" & Right("00" & CStr(i), 3), "!A00")
         Next
 
-        SetCommand(stTable, 0, "", "")                  ' CS_NULL: only CR LF; 0 is also the search pointer
-        SetCommand(stTable, 1, "!MD", "!A00")           ' CS_SET_MITSUBISHI_DELAY
-        SetCommand(stTable, 2, "!MT", "!A00")           ' CS_SET_MITSUBISHI_TIMERS
-        SetCommand(stTable, 3, "!RF", "!A00")           ' CS_GET_RFI_FRAMEWORK
+        SetCommand(stTable, COMMAND.CS_NULL, "", "") ' only CR LF; 0 is also the search pointer
+        SetCommand(stTable, COMMAND.CS_SET_MITSUBISHI_DELAY, "!MD", "!A00")
+        SetCommand(stTable, COMMAND.CS_SET_MITSUBISHI_TIMERS, "!MT", "!A00")
+        SetCommand(stTable, COMMAND.CS_GET_RFI_FRAMEWORK, "!RF", "!A00")
         SetCommand(stTable, 5, "!GP", "!A00")           ' general parameter
         SetCommand(stTable, 8, "!BZ", "!A00")           ' tag-alarm buzzer (old firmware)
         SetCommand(stTable, 10, "!CA", "!A00")          ' capacitors
         SetCommand(stTable, 12, "!HI", "!D")            ' history of a day (MMDD)
-        SetCommand(stTable, 13, "!DS", "!O3F")          ' discovery samples (CS_SLEEP)
+        SetCommand(stTable, COMMAND.CS_SLEEP, "!DS", "!O3F") ' discovery samples
         SetCommand(stTable, 15, "!HF", "!A00")          ' hard filter
         SetCommand(stTable, 17, "!JT", "!A00")          ' jammer threshold
         SetCommand(stTable, 19, "!L1", "!A00")          ' tag-alarm flashes RX antenna 1
@@ -70,7 +70,7 @@ Partial Module ModuleGeneral
         SetCommand(stTable, 66, "!T3", "!A00")          ' threshold antenna 3
         SetCommand(stTable, 67, "!TC", "!T")            ' total counters
         SetCommand(stTable, 68, "!SK", "!A00")          ' set the clock (YYMMDDhhmmss)
-        SetCommand(stTable, 69, "!HE", "!A02")          ' clock (YYMMDDhhmmss)
+        SetCommand(stTable, COMMAND.CS_Get_REFERENCIAL_CALIBRATED, "!HE", "!A02") ' clock (YYMMDDhhmmss)
         SetCommand(stTable, 71, "!VE", "!A00")          ' model and firmware version
         SetCommand(stTable, 72, "!S1", "!A00")          ' save, part 1
         SetCommand(stTable, 73, "!S2", "!A00")          ' save, part 2
@@ -120,7 +120,7 @@ Partial Module ModuleGeneral
         SetCommand(stTable, 124, "!J3", "!A00")         ' silence ins PC2
         SetCommand(stTable, 125, "!J4", "!A00")         ' silence outs PC2
         SetCommand(stTable, 126, "!BG", "!A00")         ' background
-        SetCommand(stTable, 127, "!PE", "!A0B")         ' people counter and alarms (live)
+        SetCommand(stTable, COMMAND.CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES, "!PE", "!A0B") ' people counter and alarms (live)
         SetCommand(stTable, 128, "!WR", "!A00")         ' register write
         SetCommand(stTable, 129, "!IR", "!A00")         ' people-counter antennas
         SetCommand(stTable, 130, "!ST", "!S08")         ' status (search: word 1 = serial)
@@ -153,25 +153,25 @@ Partial Module ModuleGeneral
         SetCommand(stTable, 159, "!Z6", "!A04")         ' bad sync
         SetCommand(stTable, 160, "!Z7", "!A04")         ' people counter locked
         SetCommand(stTable, 163, "!HC", "!A0B")         ' counters of the current hour
-        SetCommand(stTable, 164, "!LQ", "!A00")         ' ACK_SYSCTRL_SETLEVEL_SEQUENCE
+        SetCommand(stTable, COMMAND.ACK_SYSCTRL_SETLEVEL_SEQUENCE, "!LQ", "!A00")
         SetCommand(stTable, 165, "!CL", "!A00")         ' capacitors loop 1
-        SetCommand(stTable, 166, "!AM", "!A00")         ' ACK_SYSCTRL_ATUOM_SAMPLING
-        SetCommand(stTable, 167, "!LV", "!A00")         ' ACK_SYSCTRL_SETLEVEL
-        SetCommand(stTable, 168, "!OS", "!A00")         ' CS_ACK_SYSCTRL_OUTSENS
-        SetCommand(stTable, 169, "!OA", "!A00")         ' CS_ACK_SYSCTRL_OUTACT
+        SetCommand(stTable, COMMAND.ACK_SYSCTRL_ATUOM_SAMPLING, "!AM", "!A00")
+        SetCommand(stTable, COMMAND.ACK_SYSCTRL_SETLEVEL, "!LV", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTSENS, "!OS", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTACT, "!OA", "!A00")
         SetCommand(stTable, 170, "!CO", "!A00")         ' coil loop 1
-        SetCommand(stTable, 171, "!OT", "!A00")         ' CS_ACK_SYSCTRL_OUTTC
-        SetCommand(stTable, 172, "!OP", "!A00")         ' CS_ACK_SYSCTRL_OUTPF
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTTC, "!OT", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTPF, "!OP", "!A00")
         SetCommand(stTable, 173, "!MQ", "!A00")         ' maintenance access question (data = serial)
         SetCommand(stTable, 174, "!PX", "!A00")         ' maintenance password, no retry
         SetCommand(stTable, 175, "!PY", "!A00")         ' password, no retry
-        SetCommand(stTable, 176, "!OU", "!A00")         ' CS_ACK_SYSCTRL_OUTTS
-        SetCommand(stTable, 177, "!OB", "!A00")         ' CS_ACK_SYSCTRL_OUTTB
-        SetCommand(stTable, 178, "!VS", "!A00")         ' CS_ACK_SYSCTRL_VERSIONSOFT
-        SetCommand(stTable, 179, "!VH", "!A00")         ' CS_ACK_SYSCTRL_VERSIONHAR
-        SetCommand(stTable, 180, "!DT", "!A00")         ' CS_ACK_SYSCTRL_DATE
-        SetCommand(stTable, 181, "!RC", "!A00")         ' CS_ACK_SET_REFERENCIAL_CALIBRATION
-        SetCommand(stTable, 182, "!SA", "!A00")         ' ACK_SYSCTRL_START_SAVING
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTTS, "!OU", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_OUTTB, "!OB", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_VERSIONSOFT, "!VS", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_VERSIONHAR, "!VH", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SYSCTRL_DATE, "!DT", "!A00")
+        SetCommand(stTable, COMMAND.CS_ACK_SET_REFERENCIAL_CALIBRATION, "!RC", "!A00")
+        SetCommand(stTable, COMMAND.ACK_SYSCTRL_START_SAVING, "!SA", "!A00")
 
         ' Modem (icmd_rx_type 0): a reply is found by InStr of scmd_rx in the text received.
         stTable.scmd_modem(0).scmd_tx = "AT"            ' probe
@@ -255,7 +255,7 @@ Partial Module ModuleGeneral
         discovery_on = False
         bAccessMachine = False
         Timer_1seg.Enabled = False
-        If bStatusConnection = 0 Then
+        If bStatusConnection = StatusConection.DISCONNECTED Then
             ClearPhysicalLayerData()
             MachinesOnSystem.Clear()
             SystemsFound.Clear()
@@ -268,7 +268,7 @@ Partial Module ModuleGeneral
     ''' </summary>
     Public Sub Reset_Controls()
         Dim ctrl As Control
-        If bStatusConnection = 0 Then
+        If bStatusConnection = StatusConection.DISCONNECTED Then
             FormMainClass.TreeViewChannels.Nodes.Clear()
         End If
 

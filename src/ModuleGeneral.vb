@@ -99,9 +99,8 @@ Partial Module ModuleGeneral
         Dim AlarmHistorial As Hashtable
     End Structure
 
-    ' Indexes of stcmd_serialport.scmd_machine used by name. CS_NULL sends only CR LF; CS_SLEEP is the discovery
-    ' command (13); page 0 of the main window polls the clock (69) and the people counter (127). The others are
-    ' indexes that this command table leaves free.
+    ' Indexes of stcmd_serialport.scmd_machine used by name (GetCommandTable sets each). CS_NULL sends only CR LF;
+    ' CS_SLEEP is the discovery command (13); page 0 of the main window polls the clock (69) and the people counter (127).
     Public Enum COMMAND
         CS_NULL = 0
         CS_SET_MITSUBISHI_DELAY = 1
@@ -266,7 +265,7 @@ Partial Module ModuleGeneral
         Try
             With FormLanguagesClass.DataGridLanguages
                 If .RowCount <> 312 Or stconfig.ilanguage >= .ColumnCount Then Return False
-                If bStatusConnection = 0 Then
+                If bStatusConnection = StatusConection.DISCONNECTED Then
                     FormMainClass.MenuConnect.Text = CStr(.Item(stconfig.ilanguage, 52).Value)
                     FormMainClass.StatusLabelComText.Text = CStr(.Item(stconfig.ilanguage, 55).Value)
                 Else
