@@ -272,7 +272,7 @@ Module ModuleVisualization
         Dim iDateFull As Integer
         Dim dDateFrom As Date
         Dim dDateTo As Date
-        Dim iDays As DateInterval
+        Dim iInterval As DateInterval
         Dim sDateElements() As String
 
         Select Case ModuleGeneral.FormHistorialDataClass.cmbPeriod.SelectedIndex
@@ -296,19 +296,19 @@ Module ModuleVisualization
 
             Case 1
 
-                ' 4 is DateInterval.Day; DateDiff and DateAdd below take it as the interval.
-                iDays = 4
+                ' DateDiff and DateAdd below take it as the interval.
+                iInterval = DateInterval.Day
 
                 ' Rows run from 0 to iCount, one per day, with both ends included. The 1st to the
                 ' 3rd gives iCount 2 and three rows. A To date before From gives a negative count
                 ' and no rows.
-                iCount = DateDiff(iDays, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
+                iCount = DateDiff(iInterval, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
 
                 For iDate = 0 To iCount
 
                     ModuleGeneral.FormHistorialDataClass.HistorialTable.Rows.Add()
 
-                    dDate = DateAdd(iDays, iDate, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
+                    dDate = DateAdd(iInterval, iDate, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
 
                     ' The year is cut to two digits, so 2024 shows as 24. Any format not listed
                     ' falls back to day/month/year.
@@ -329,9 +329,9 @@ Module ModuleVisualization
 
             Case 2
 
-                iDays = 4
+                iInterval = DateInterval.Day
 
-                iCount = DateDiff(iDays, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
+                iCount = DateDiff(iInterval, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
 
                 ' This counts whole weeks from From; the loop runs to iCount inclusive, which adds
                 ' the last, partial week. Example: the 1st to the 20th is 19 days, Fix(19 / 7) =
@@ -342,7 +342,7 @@ Module ModuleVisualization
 
                     ModuleGeneral.FormHistorialDataClass.HistorialTable.Rows.Add()
 
-                    dDate = DateAdd(iDays, iDate * 7, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
+                    dDate = DateAdd(iInterval, iDate * 7, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
 
 
                     If ModuleGeneral.stconfig.sdateformat = "dd/MM/yyyy" Then
@@ -357,7 +357,7 @@ Module ModuleVisualization
 
                     ' The last day of each week is its start + 6, cut back to the To date. The
                     ' final label then reads 15-20 instead of 15-21.
-                    dDate = DateAdd(iDays, iDate * 7 + 6, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
+                    dDate = DateAdd(iInterval, iDate * 7 + 6, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
 
                     If dDate.Date > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then
                         dDate = ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date
@@ -385,21 +385,20 @@ Module ModuleVisualization
 
             Case 3
 
-                ' 2 is DateInterval.Month.
-                iDays = 2
+                iInterval = DateInterval.Month
 
                 ' DateDiff by month counts month boundaries crossed, not full months. 1 Jan to 20
                 ' Mar gives 2, which means rows for January, February and March.
-                iCount = DateDiff(iDays, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
+                iCount = DateDiff(iInterval, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date, ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date)
                 ' A last step starting after To (15 Jan to 10 Mar crosses 2 boundaries, but 15 Mar is past
                 ' To) would be an empty row, so it is left out.
-                If DateAdd(iDays, iCount, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date) > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then iCount = iCount - 1
+                If DateAdd(iInterval, iCount, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date) > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then iCount = iCount - 1
 
                 For iDate = 0 To iCount
 
                     ModuleGeneral.FormHistorialDataClass.HistorialTable.Rows.Add()
 
-                    dDate = DateAdd(iDays, iDate, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
+                    dDate = DateAdd(iInterval, iDate, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date)
 
                     If ModuleGeneral.stconfig.sdateformat = "dd/MM/yyyy" Then
                         sDate = Right("00" & dDate.Day, 2) & "/" & Right("00" & dDate.Month, 2) & "/" & Right("00" & dDate.Year, 2) & "-"
@@ -413,7 +412,7 @@ Module ModuleVisualization
 
                     ' Each month step ends the day before the next step starts: from 1 Jan this
                     ' gives 31 Jan, then 28 or 29 Feb. The end is then cut at the To date.
-                    dDate = DateAdd(DateInterval.Day, -1, DateAdd(iDays, iDate + 1, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date))
+                    dDate = DateAdd(DateInterval.Day, -1, DateAdd(iInterval, iDate + 1, ModuleGeneral.FormHistorialDataClass.pickerListFrom.Value.Date))
 
                     If dDate.Date > ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date Then
                         dDate = ModuleGeneral.FormHistorialDataClass.pickerListTo.Value.Date
