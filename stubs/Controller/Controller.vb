@@ -99,9 +99,8 @@ Partial Module Controller
 
     Private Sub SaveState()
         Dim sb As New StringBuilder
-        Dim lines() As String = File.ReadAllLines(sStateFile)
         ' The comment lines at the top are kept.
-        For Each sLine As String In lines
+        For Each sLine As String In File.ReadAllLines(sStateFile)
             If Not sLine.StartsWith("#") Then Exit For
             sb.AppendLine(sLine)
         Next
