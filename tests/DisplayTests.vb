@@ -81,7 +81,7 @@ Public Class DisplayTests
                 .TabControlMain.SelectedIndex = 0
             End With
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub

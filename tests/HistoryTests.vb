@@ -114,7 +114,7 @@ Public Class HistoryTests
     ' A system whose download fails (no link: its password window closed) asks Retry or Cancel; Retry tries again.
     <Fact>
     Public Sub GetDataRetriesAFailedSystem()
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
         OpenWithTwoSystems()
         DialogAnswerer.Answer("Cancel", "OK", "Retry", "Cancel", "OK", "Cancel")
         FormHistorialDataClass.bttGetAlarmList.PerformClick()

@@ -7,7 +7,7 @@ Public Class LinkTests
     ' Each test starts from the disconnected program (the other tests may leave systems or channels behind).
     Public Sub New()
         ProgramFixture.Start()
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     <Fact>
@@ -57,7 +57,7 @@ Public Class LinkTests
         FormMainClass.MenuConnect.PerformClick()
         Dim oController As Process = StartController("connect", iPort)
         Try
-            WaitFor(Function() bStatusConnection = 2)
+            WaitFor(Function() bStatusConnection = StatusConection.CONNECTED_TCP)
             Assert.StartsWith(LanguageRow(53), FormMainClass.StatusLabelComText.Text)
             AssertSearchListsBothSystems()
             FormMainClass.MenuDisconnect.PerformClick()
@@ -80,9 +80,9 @@ Public Class LinkTests
             FormMainClass.bttOkWarning.PerformClick()
             Assert.False(FormMainClass.pnlSearchSystems.Visible)
             Assert.Equal(0, FormMainClass.TreeViewChannels.Nodes.Count)
-            Assert.Equal(2, bStatusConnection)
+            Assert.Equal(StatusConection.CONNECTED_TCP, bStatusConnection)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -101,7 +101,7 @@ Public Class LinkTests
             Assert.Equal(1, FormMainClass.TreeViewChannels.Nodes.Count)
             Assert.Equal("SN: 0815", FormMainClass.TreeViewChannels.Nodes(0).Text)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -152,7 +152,7 @@ Public Class LinkTests
     Public Sub ConnectFailuresShowTheirMessageAndStayDisconnected()
         SetLink(2, FreePort())
         Assert.StartsWith(LanguageRow(208), MessageShownBy(Sub() FormMainClass.MenuConnect.PerformClick()))
-        Assert.Equal(0, bStatusConnection)
+        Assert.Equal(StatusConection.DISCONNECTED, bStatusConnection)
         Assert.Equal(LanguageRow(55), FormMainClass.StatusLabelComText.Text)
 
         ' TCP server on a port that is not a number, at the first start (no listener yet), then on a port in use:
@@ -168,13 +168,13 @@ Public Class LinkTests
         FormMainClass.MenuConnect.PerformClick()
         Pump(1000)
         oBusy.Stop()
-        Assert.Equal(0, bStatusConnection)
+        Assert.Equal(StatusConection.DISCONNECTED, bStatusConnection)
         FormMainClass.MenuDisconnect.PerformClick()
 
         SetLink(0, 0)
         FormSettingsClass.cmbComm.Text = "/dev/ttyNOSUCHPORT"
         Assert.Equal(LanguageRow(207), MessageShownBy(Sub() FormMainClass.MenuConnect.PerformClick()))
-        Assert.Equal(0, bStatusConnection)
+        Assert.Equal(StatusConection.DISCONNECTED, bStatusConnection)
         Assert.True(FormMainClass.MenuConnect.Enabled)
     End Sub
 

@@ -5,7 +5,7 @@ Public Class OpenSystemTests
 
     Public Sub New()
         ProgramFixture.Start()
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     <Fact>
@@ -46,7 +46,7 @@ Public Class OpenSystemTests
                 Assert.Equal("", .lblTxtAlarmsHourAnt1.Text)
             End With
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -63,7 +63,7 @@ Public Class OpenSystemTests
             Assert.False(FormMainClass.TabControlMain.Enabled)
             Assert.Equal("", FormMainClass.lblTxtSerial.Text)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -103,7 +103,7 @@ Public Class OpenSystemTests
             For i As Integer = DialogAnswerer.Shown.Count To 1
                 MsgBox("")
             Next
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub

@@ -6,7 +6,7 @@ Public Class ParametersTests
 
     Public Sub New()
         ProgramFixture.Start()
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     <Fact>
@@ -27,7 +27,7 @@ Public Class ParametersTests
                 Assert.Equal("0.1", .cmbOffTimeRxAnt2.Text)
             End With
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -59,7 +59,7 @@ Public Class ParametersTests
             Assert.Contains("c129=0031", sState)
             Assert.Contains("c129=0000", sState)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub

@@ -53,7 +53,7 @@ Public Class ReportTests
             Assert.False(File.Exists(sFile))
             SaveReportIntoFile(sFile)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
 
