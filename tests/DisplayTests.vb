@@ -28,7 +28,7 @@ Public Class DisplayTests
     End Function
 
     Private Function DiscoveryFrame(ByVal sFirst As String, ByVal sSecond As String) As String
-        Return Frame(13, "3F", Samples(sFirst, sSecond) & "0000")
+        Return Frame(COMMAND.CS_SLEEP, "3F", Samples(sFirst, sSecond) & "0000")
     End Function
 
     ' Colour (ARGB) at sample index's column, dy pixels above (+) or below (-) the middle line.
@@ -91,7 +91,7 @@ Public Class DisplayTests
     ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6 (also from one).
     <Fact>
     Public Sub FullScaleIsRoundedUpToAMultipleOfSix()
-        stcmd_serialport.iptr_cmd_tx = 13
+        stcmd_serialport.iptr_cmd_tx = COMMAND.CS_SLEEP
         For Each sCase As String() In {({"01", "12"}), ({"D8", "54"}), ({"3C", "84"})}
             HandlerCommandReceived(Nothing, DiscoveryFrame(sCase(0), "00"))
             Assert.Equal(sCase(1), FormMainClass.lblDiscYP6.Text)
@@ -104,7 +104,7 @@ Public Class DisplayTests
     <Fact>
     Public Sub SampleSignGivesSideAndColourOfTheBlocks()
         FormMainClass.optGraphical.Checked = True
-        stcmd_serialport.iptr_cmd_tx = 13
+        stcmd_serialport.iptr_cmd_tx = COMMAND.CS_SLEEP
         HandlerCommandReceived(Nothing, DiscoveryFrame("28", "D8"))
         Assert.Equal(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, 5))
         Assert.NotEqual(FormMainClass.lblColorSystemTx.BackColor.ToArgb, PixelAt(10, -5))

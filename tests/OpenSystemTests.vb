@@ -41,7 +41,7 @@ Public Class OpenSystemTests
                 Assert.Equal("", .lblTxtAlarmsHourAnt1.Text)
                 Assert.Equal("", sMachineSelected)
                 ' A counters reply that the poll waited for and that comes after Close is taken, not shown.
-                stcmd_serialport.iptr_cmd_tx = 127
+                stcmd_serialport.iptr_cmd_tx = COMMAND.CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES
                 Assert.True(HandlerCommandReceived(Nothing, "!A0B0002000100000010000800000000002A0029000000000300"))
                 Assert.Equal("", .lblTxtAlarmsHourAnt1.Text)
             End With
