@@ -5,7 +5,7 @@ Public Class OpenSystemTests
 
     Public Sub New()
         ProgramFixture.Start()
-        SetConnection(0)
+        SetConnection(StatusConection.DISCONNECTED)
     End Sub
 
     <Fact>
@@ -41,12 +41,12 @@ Public Class OpenSystemTests
                 Assert.Equal("", .lblTxtAlarmsHourAnt1.Text)
                 Assert.Equal("", sMachineSelected)
                 ' A counters reply that the poll waited for and that comes after Close is taken, not shown.
-                stcmd_serialport.iptr_cmd_tx = 127
+                stcmd_serialport.iptr_cmd_tx = COMMAND.CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES
                 Assert.True(HandlerCommandReceived(Nothing, "!A0B0002000100000010000800000000002A0029000000000300"))
                 Assert.Equal("", .lblTxtAlarmsHourAnt1.Text)
             End With
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -63,7 +63,7 @@ Public Class OpenSystemTests
             Assert.False(FormMainClass.TabControlMain.Enabled)
             Assert.Equal("", FormMainClass.lblTxtSerial.Text)
         Finally
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
@@ -103,7 +103,7 @@ Public Class OpenSystemTests
             For i As Integer = DialogAnswerer.Shown.Count To 1
                 MsgBox("")
             Next
-            SetConnection(0)
+            SetConnection(StatusConection.DISCONNECTED)
             oController.Kill()
         End Try
     End Sub
