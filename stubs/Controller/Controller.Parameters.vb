@@ -3,8 +3,8 @@
 '     83 / 84 "100S" / "200S": people counter 1 / 2 switched to state S (kept in c082 as the core's 82 keeps it).
 '     98: the threshold multipliers, kept in register form "0HHH" (the 128 write, digit per antenna 3, 2, 1);
 '         models 3, 4, 8 before firmware 171 and at 172 answer one multiplier for all antennas.
-'     129: digits 7 and 8 = the receiver flags of receiver 2 and 1 (PCTX2 * 2 + PCTX1) as written; the reply
-'         (digits 5 and 6 are not written) also gives in digits 5 and 6, with the same bits, the enabled receiver sides of receiver 2 and 1 that
+'     129: digits 7 and 8 = the receiver flags of receiver 2 and 1 (PCTX2 * 2 + PCTX1) as written; digits 5 and 6
+'         are not written, and the reply gives in them, with the same bits, the enabled sides of receiver 2 and 1 that
 '         see a beam now. State keys rx1a, rx1b, rx2a, rx2b = "SSSS.N": that receiver side (a = side 1,
 '         b = side 2) faces the beam of people counter N of controller SSSS, lit while that counter is on (c082).
 ' The defaults that the reset commands (45, 46, 102-104) put back are the dNNN lines of the state file.
