@@ -337,7 +337,7 @@ Partial Module ModuleGeneral
         Dim bNew As Boolean = (iVersion >= 144 Or iModel = 8)   ' alarm groups, LCD texts, RS232 and silences
 
         ' Status, clock, totals and counters; configuration bits.
-        cmds.AddRange(New Integer() {59, 69, 67, 127, 42})
+        cmds.AddRange(New Integer() {59, COMMAND.CS_Get_REFERENCIAL_CALIBRATED, 67, COMMAND.CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES, 42})
         Select Case iModel
             Case 0, 1, 2
                 cmds.AddRange(New Integer() {49, 85, 86, 63, 50, 26, 8, 118, 43})
@@ -491,12 +491,12 @@ Partial Module ModuleGeneral
                 mysystem.InfoVersion.iHardwareLevel = Val("&H" + Mid(strama, 9, 4))
             Case 163                                    ' counters of the current hour (history window)
                 mysystem.AlarmHour = GetHourData(mysystem, strama)
-            Case 69
+            Case COMMAND.CS_Get_REFERENCIAL_CALIBRATED
                 ' After the scan that took this reply: when the clock is off UpdateTime asks and sends 68, whose
                 ' reply only a later scan can take.
                 FormMainClass.BeginInvoke(New Action(Of String)(AddressOf UpdateTime), strama)
                 Return True
-            Case 127                                    ' a late reply after Close is not shown
+            Case COMMAND.CS_GET_REFERENCIAL_CALIBRATED_TEMPERATURES ' a late reply after Close is not shown
                 If sMachineSelected <> "" Then UpdatePeopleCounter(mysystem, strama)
                 Return True
             Case 42                                     ' configuration bits: bit 10 master

@@ -290,7 +290,7 @@ Partial Module ModuleGeneral
     Public Function DrawLiveFrame(ByVal sTrama As String) As Boolean
         Dim iptr As Integer = stcmd_serialport.iptr_cmd_tx
 
-        If IsFrameOf(sTrama, 13) AndAlso iptr = 13 Then
+        If IsFrameOf(sTrama, COMMAND.CS_SLEEP) AndAlso iptr = COMMAND.CS_SLEEP Then
             discovery_on = True
             FormMainClass.bttDiscovery.Text = FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, 113).Value
             DrawSystemDiscovery(sTrama)
