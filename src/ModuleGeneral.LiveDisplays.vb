@@ -9,7 +9,7 @@ Partial Module ModuleGeneral
     ' The sign tells where the energy comes from: positive = inside the system's own transmitter window, negative =
     ' outside it (other systems). A sample within the first step of the Y axis (full scale / 6) counts as noise.
     '
-    ' Slide-bar frame (reply head of command 81), defined here: 15 data words of 4 hex digits from position 5, in the
+    ' Slide-bar frame (reply head of command 81): 15 data words of 4 hex digits from position 5, in the
     ' order of DrawSlidebars' arguments:
     '   1 loop-2 transmitter voltage (Vpp)  2 loop-1 transmitter voltage (Vpp)  3 temperature (°C)
     '   4..15 for antennas 1, 2, 3: signal loop 1, noise loop 1, signal loop 2, noise loop 2 (receiver level 0..255)

@@ -2,7 +2,7 @@ Partial Module ModuleGeneral
 
     ''' <summary>
     ''' Shows on the main window the parameters of a reply to command iCmd of the open system: the live twin of
-    ''' HandlerCommandReport (ModuleReport.2) for the controls that the Send* routines read back. The handlers of
+    ''' HandlerCommandReport (ModuleReport.Commands.vb) for the controls that the Send* routines read back. The handlers of
     ''' these controls send nothing while brefresh_combovalue is set. The flash and old tag-alarm times are sent as
     ''' item index + 1 (SendMachineL1..L3, SendMachineBZ), so they are shown at field - 1.
     ''' </summary>
@@ -71,7 +71,7 @@ Partial Module ModuleGeneral
                         SetIconState(.lblAntRx1Side1, iValue Mod 2 > 0)
                     Case 62
                         ' The antenna configuration of the people counters (MachinesOnSystem_type.eConfiguration 0..3)
-                        ' that GetAntennasPosition works on (inferred: nothing else gives it).
+                        ' that GetAntennasPosition works on.
                         If iValue <= 3 Then
                             mysystem.iConfiguration = iValue
                             MachinesOnSystem(sMachineSelected) = mysystem
