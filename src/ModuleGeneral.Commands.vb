@@ -19,7 +19,7 @@ Partial Module ModuleGeneral
             SetCommand(stTable, i, "!Q" & Right("00" & CStr(i), 3), "!A00")
         Next
 
-        SetCommand(stTable, COMMAND.CS_NULL, "", "") ' only CR LF; 0 is also the search pointer
+        SetCommand(stTable, COMMAND.CS_NULL, "", "")    ' only CR LF; 0 is also the search pointer
         SetCommand(stTable, COMMAND.CS_SET_MITSUBISHI_DELAY, "!MD", "!A00")
         SetCommand(stTable, COMMAND.CS_SET_MITSUBISHI_TIMERS, "!MT", "!A00")
         SetCommand(stTable, COMMAND.CS_GET_RFI_FRAMEWORK, "!RF", "!A00")

@@ -15,6 +15,10 @@ Public Module ControllerHelpers
         Return CStr(FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, iRow).Value)
     End Function
 
+    ' The corridors file's lines of the two stand-in systems (state file two-gates.txt), both in one corridor.
+    Public Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
+    Public Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
+
     ' The stand-in's state file for a port (a copy of the two-controller file, or sState when given).
     Public Function StateFile(ByVal iPort As Integer) As String
         Return Path.Combine(Path.GetTempPath(), "two-gates-" & iPort & ".txt")

@@ -3,9 +3,6 @@
 <Collection("Program")>
 Public Class CorridorsTests
 
-    Private Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
-    Private Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
-
     Public Sub New()
         ProgramFixture.Start()
     End Sub

@@ -13,7 +13,7 @@ Public Class DisplayTests
     Public Sub Dispose() Implements IDisposable.Dispose
         discovery_on = False
         bClearGraphics = False
-        FormMainClass.bttDiscovery.Text = CStr(FormLanguagesClass.DataGridLanguages.Item(stconfig.ilanguage, 112).Value)
+        FormMainClass.bttDiscovery.Text = LanguageRow(112)
     End Sub
 
     ' A reply frame with command iCmd's reply head, then the data (the caller has checked the checksum).
@@ -85,8 +85,6 @@ Public Class DisplayTests
             oController.Kill()
         End Try
     End Sub
-
-
 
     ' Full scale = peak magnitude * 1.3, at least 6, then always up to the next multiple of 6 (also from one).
     <Fact>

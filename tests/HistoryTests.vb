@@ -123,9 +123,6 @@ Public Class HistoryTests
         FormHistorialDataClass.Close()
     End Sub
 
-    Private Const LINE_0815 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate left</SystemName><SN>0815</SN><PW>00001234</PW>"
-    Private Const LINE_0145 As String = "<CorridorName>Main entrance</CorridorName><SystemName>Gate right</SystemName><SN>0145</SN><PW>00005678</PW>"
-
     ' The stand-in's state line of a day's rows (hYYMMDD), with rows for hours 8 and 9 only.
     Private Shared Function DayRows(ByVal tDay As Date, ByVal iBase As Integer) As String
         Dim sRows(23) As String

@@ -138,6 +138,4 @@ Public Class OpenSystemTests
         Return "!A02" & t.ToString("yyMMddHHmmss") & "0000"
     End Function
 
-
-
 End Class

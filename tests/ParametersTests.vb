@@ -175,5 +175,4 @@ Public Class ParametersTests
         Next
     End Sub
 
-
 End Class

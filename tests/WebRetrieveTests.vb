@@ -1,13 +1,5 @@
-
 ' ClassWebRetrieve.WebDownload against a web server on 127.0.0.1 that asks for credentials.
 Public Class WebRetrieveTests
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        FreePort = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-    End Function
 
     ' Serves sContent as any file to user "tech" with password "s3cret"; anyone else gets 401.
     Private Shared Function StartServer(ByVal sContent As Byte()) As HttpListener
